@@ -1,0 +1,63 @@
+using System;
+using Microsoft.VisualBasic.CompilerServices;
+
+namespace ConsoleApplication1 {
+    [global::Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute]
+    sealed class Module1 {
+        
+        [STAThread]
+        public static void Main() {
+            string C = string.Empty;
+            string[] o = null;
+            string DumpMySqlFile = string.Empty;
+            string DumpPath = string.Empty;
+            string STime = string.Empty;
+            string subq = string.Empty;
+            
+            const string DatabaseName = "RES_POS";
+            const string uid = "SA";
+            string pwd = "YOUR_PASSWORD";
+            
+    
+            DumpPath = "C:\\RES_POS\\DB_BACKUP";
+            o = System.Environment.GetCommandLineArgs();
+    
+            STime = Microsoft.VisualBasic.Strings.Format(Microsoft.VisualBasic.DateAndTime.Now, "yyyyMMdd");
+            
+            C = DumpPath + "\\PosDataAutoExport" + STime + ".DMP";
+            
+            try
+            {
+                string[] files;
+               
+                subq = "exp " + uid + "/" + pwd + "@" + DatabaseName + " file=" + C + " owner=(" + uid + ") ";
+                Microsoft.VisualBasic.Interaction.Shell(subq, Microsoft.VisualBasic.AppWinStyle.Hide, true, -1);
+         
+                files = System.IO.Directory.GetFileSystemEntries(DumpPath, "PosDataAutoExport*.DMP");
+
+                foreach(string S_F in files)
+                {
+                    if (System.DateTime.Compare(Microsoft.VisualBasic.FileSystem.FileDateTime(S_F),
+                            Microsoft.VisualBasic.DateAndTime.DateAdd(Microsoft.VisualBasic.DateInterval.Day,
+                                (-Conversions.ToDouble(o[1])),
+                                Microsoft.VisualBasic.DateAndTime.Now)) < 0)
+                            if ((System.IO.File.Exists(S_F)))
+                            {
+                                Microsoft.VisualBasic.FileSystem.Kill(S_F);
+                            }
+                }
+                       
+           }
+            catch (Exception ex)
+            {
+                ProjectData.SetProjectError(ex);
+                Exception ex2 = ex;
+                Microsoft.VisualBasic.Interaction.MsgBox(ex2.ToString(), Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                ProjectData.ClearProjectError();
+            }
+       
+            }
+       
+
+    }
+}

@@ -1,0 +1,697 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("DTS_36_013_ManTotalSum_RPT"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+Partial Public Class DTS_36_013_ManTotalSum_RPT
+    Inherits Global.System.Data.DataSet
+    
+    Private tableDTS_36_013_ManTotalSum_RPT As DTS_36_013_ManTotalSum_RPTDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("DTS_36_013_ManTotalSum_RPT")) Is Nothing) Then
+                MyBase.Tables.Add(New DTS_36_013_ManTotalSum_RPTDataTable(ds.Tables("DTS_36_013_ManTotalSum_RPT")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property _DTS_36_013_ManTotalSum_RPT() As DTS_36_013_ManTotalSum_RPTDataTable
+        Get
+            Return Me.tableDTS_36_013_ManTotalSum_RPT
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DTS_36_013_ManTotalSum_RPT = CType(MyBase.Clone,DTS_36_013_ManTotalSum_RPT)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("DTS_36_013_ManTotalSum_RPT")) Is Nothing) Then
+                MyBase.Tables.Add(New DTS_36_013_ManTotalSum_RPTDataTable(ds.Tables("DTS_36_013_ManTotalSum_RPT")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableDTS_36_013_ManTotalSum_RPT = CType(MyBase.Tables("DTS_36_013_ManTotalSum_RPT"),DTS_36_013_ManTotalSum_RPTDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDTS_36_013_ManTotalSum_RPT) Is Nothing) Then
+                Me.tableDTS_36_013_ManTotalSum_RPT.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "DTS_36_013_ManTotalSum_RPT"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DTS_36_013_ManTotalSum_RPT.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableDTS_36_013_ManTotalSum_RPT = New DTS_36_013_ManTotalSum_RPTDataTable
+        MyBase.Tables.Add(Me.tableDTS_36_013_ManTotalSum_RPT)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerialize_DTS_36_013_ManTotalSum_RPT() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As DTS_36_013_ManTotalSum_RPT = New DTS_36_013_ManTotalSum_RPT
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+        xs.Add(ds.GetSchemaSerializable)
+        Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+        any1.Namespace = ds.Namespace
+        sequence.Items.Add(any1)
+        type.Particle = sequence
+        Return type
+    End Function
+    
+    Public Delegate Sub DTS_36_013_ManTotalSum_RPTRowChangeEventHandler(ByVal sender As Object, ByVal e As DTS_36_013_ManTotalSum_RPTRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class DTS_36_013_ManTotalSum_RPTDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnMTS_NO As Global.System.Data.DataColumn
+        
+        Private columnMTS_CUSTOM As Global.System.Data.DataColumn
+        
+        Private columnMTS_SUM As Global.System.Data.DataColumn
+        
+        Private columnMTS_ITEM As Global.System.Data.DataColumn
+        
+        Private columnMTS_SUM_AVG As Global.System.Data.DataColumn
+        
+        Private columnMTS_CUSTOM_AVG As Global.System.Data.DataColumn
+        
+        Private columnMTS_ITEM_AVG As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DTS_36_013_ManTotalSum_RPT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_CUSTOMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_CUSTOM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_SUMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_SUM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_ITEMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_ITEM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_SUM_AVGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_SUM_AVG
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_CUSTOM_AVGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_CUSTOM_AVG
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MTS_ITEM_AVGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMTS_ITEM_AVG
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DTS_36_013_ManTotalSum_RPTRow
+            Get
+                Return CType(Me.Rows(index),DTS_36_013_ManTotalSum_RPTRow)
+            End Get
+        End Property
+        
+        Public Event DTS_36_013_ManTotalSum_RPTRowChanging As DTS_36_013_ManTotalSum_RPTRowChangeEventHandler
+        
+        Public Event DTS_36_013_ManTotalSum_RPTRowChanged As DTS_36_013_ManTotalSum_RPTRowChangeEventHandler
+        
+        Public Event DTS_36_013_ManTotalSum_RPTRowDeleting As DTS_36_013_ManTotalSum_RPTRowChangeEventHandler
+        
+        Public Event DTS_36_013_ManTotalSum_RPTRowDeleted As DTS_36_013_ManTotalSum_RPTRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddDTS_36_013_ManTotalSum_RPTRow(ByVal row As DTS_36_013_ManTotalSum_RPTRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddDTS_36_013_ManTotalSum_RPTRow(ByVal MTS_NO As String, ByVal MTS_CUSTOM As String, ByVal MTS_SUM As String, ByVal MTS_ITEM As String, ByVal MTS_SUM_AVG As String, ByVal MTS_CUSTOM_AVG As String, ByVal MTS_ITEM_AVG As String) As DTS_36_013_ManTotalSum_RPTRow
+            Dim rowDTS_36_013_ManTotalSum_RPTRow As DTS_36_013_ManTotalSum_RPTRow = CType(Me.NewRow,DTS_36_013_ManTotalSum_RPTRow)
+            Dim columnValuesArray() As Object = New Object() {MTS_NO, MTS_CUSTOM, MTS_SUM, MTS_ITEM, MTS_SUM_AVG, MTS_CUSTOM_AVG, MTS_ITEM_AVG}
+            rowDTS_36_013_ManTotalSum_RPTRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTS_36_013_ManTotalSum_RPTRow)
+            Return rowDTS_36_013_ManTotalSum_RPTRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DTS_36_013_ManTotalSum_RPTDataTable = CType(MyBase.Clone,DTS_36_013_ManTotalSum_RPTDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DTS_36_013_ManTotalSum_RPTDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnMTS_NO = MyBase.Columns("MTS_NO")
+            Me.columnMTS_CUSTOM = MyBase.Columns("MTS_CUSTOM")
+            Me.columnMTS_SUM = MyBase.Columns("MTS_SUM")
+            Me.columnMTS_ITEM = MyBase.Columns("MTS_ITEM")
+            Me.columnMTS_SUM_AVG = MyBase.Columns("MTS_SUM_AVG")
+            Me.columnMTS_CUSTOM_AVG = MyBase.Columns("MTS_CUSTOM_AVG")
+            Me.columnMTS_ITEM_AVG = MyBase.Columns("MTS_ITEM_AVG")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnMTS_NO = New Global.System.Data.DataColumn("MTS_NO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_NO)
+            Me.columnMTS_CUSTOM = New Global.System.Data.DataColumn("MTS_CUSTOM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_CUSTOM)
+            Me.columnMTS_SUM = New Global.System.Data.DataColumn("MTS_SUM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_SUM)
+            Me.columnMTS_ITEM = New Global.System.Data.DataColumn("MTS_ITEM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_ITEM)
+            Me.columnMTS_SUM_AVG = New Global.System.Data.DataColumn("MTS_SUM_AVG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_SUM_AVG)
+            Me.columnMTS_CUSTOM_AVG = New Global.System.Data.DataColumn("MTS_CUSTOM_AVG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_CUSTOM_AVG)
+            Me.columnMTS_ITEM_AVG = New Global.System.Data.DataColumn("MTS_ITEM_AVG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMTS_ITEM_AVG)
+            Me.ExtendedProperties.Add("Generator_TablePropName", "_DTS_36_013_ManTotalSum_RPT")
+            Me.ExtendedProperties.Add("Generator_UserTableName", "DTS_36_013_ManTotalSum_RPT")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewDTS_36_013_ManTotalSum_RPTRow() As DTS_36_013_ManTotalSum_RPTRow
+            Return CType(Me.NewRow,DTS_36_013_ManTotalSum_RPTRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DTS_36_013_ManTotalSum_RPTRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DTS_36_013_ManTotalSum_RPTRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.DTS_36_013_ManTotalSum_RPTRowChangedEvent) Is Nothing) Then
+                RaiseEvent DTS_36_013_ManTotalSum_RPTRowChanged(Me, New DTS_36_013_ManTotalSum_RPTRowChangeEvent(CType(e.Row,DTS_36_013_ManTotalSum_RPTRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.DTS_36_013_ManTotalSum_RPTRowChangingEvent) Is Nothing) Then
+                RaiseEvent DTS_36_013_ManTotalSum_RPTRowChanging(Me, New DTS_36_013_ManTotalSum_RPTRowChangeEvent(CType(e.Row,DTS_36_013_ManTotalSum_RPTRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.DTS_36_013_ManTotalSum_RPTRowDeletedEvent) Is Nothing) Then
+                RaiseEvent DTS_36_013_ManTotalSum_RPTRowDeleted(Me, New DTS_36_013_ManTotalSum_RPTRowChangeEvent(CType(e.Row,DTS_36_013_ManTotalSum_RPTRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.DTS_36_013_ManTotalSum_RPTRowDeletingEvent) Is Nothing) Then
+                RaiseEvent DTS_36_013_ManTotalSum_RPTRowDeleting(Me, New DTS_36_013_ManTotalSum_RPTRowChangeEvent(CType(e.Row,DTS_36_013_ManTotalSum_RPTRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveDTS_36_013_ManTotalSum_RPTRow(ByVal row As DTS_36_013_ManTotalSum_RPTRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DTS_36_013_ManTotalSum_RPT = New DTS_36_013_ManTotalSum_RPT
+            xs.Add(ds.GetSchemaSerializable)
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "DTS_36_013_ManTotalSum_RPTDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class DTS_36_013_ManTotalSum_RPTRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableDTS_36_013_ManTotalSum_RPT As DTS_36_013_ManTotalSum_RPTDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDTS_36_013_ManTotalSum_RPT = CType(Me.Table,DTS_36_013_ManTotalSum_RPTDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_NO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_NOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_NO' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_NOColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_CUSTOM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_CUSTOM' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_SUM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_SUM' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_ITEM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_ITEM' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_SUM_AVG() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUM_AVGColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_SUM_AVG' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUM_AVGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_CUSTOM_AVG() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOM_AVGColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_CUSTOM_AVG' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOM_AVGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MTS_ITEM_AVG() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEM_AVGColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("資料表 'DTS_36_013_ManTotalSum_RPT' 中資料行 'MTS_ITEM_AVG' 的值是 DBNull。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEM_AVGColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_NONull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_NOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_NONull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_NOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_CUSTOMNull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOMColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_CUSTOMNull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOMColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_SUMNull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUMColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_SUMNull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUMColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_ITEMNull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEMColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_ITEMNull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEMColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_SUM_AVGNull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUM_AVGColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_SUM_AVGNull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_SUM_AVGColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_CUSTOM_AVGNull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOM_AVGColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_CUSTOM_AVGNull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_CUSTOM_AVGColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMTS_ITEM_AVGNull() As Boolean
+            Return Me.IsNull(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEM_AVGColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMTS_ITEM_AVGNull()
+            Me(Me.tableDTS_36_013_ManTotalSum_RPT.MTS_ITEM_AVGColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class DTS_36_013_ManTotalSum_RPTRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DTS_36_013_ManTotalSum_RPTRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As DTS_36_013_ManTotalSum_RPTRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As DTS_36_013_ManTotalSum_RPTRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Partial Class DTS_36_013_ManTotalSum_RPT
+End Class

@@ -1,0 +1,56 @@
+Partial Class fm_10_001_PrdDef
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnl_Left As System.Windows.Forms.Panel
+    Friend WithEvents pel_Control2 As System.Windows.Forms.Panel
+    Friend WithEvents pel_Control1 As System.Windows.Forms.Panel
+    Friend WithEvents btn_AddPrd As System.Windows.Forms.Button
+    Friend WithEvents btn_EditPrd As System.Windows.Forms.Button
+    Friend WithEvents pnl_Info As System.Windows.Forms.Panel
+    Friend WithEvents pnl_PrdName As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Page2 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_PrdClass As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Page1 As System.Windows.Forms.Panel
+    Friend WithEvents btn_Download1 As System.Windows.Forms.Button
+    Friend WithEvents btn_Upload1 As System.Windows.Forms.Button
+    Friend WithEvents btn_Download2 As System.Windows.Forms.Button
+    Friend WithEvents btn_Upload2 As System.Windows.Forms.Button
+    Friend WithEvents btn_PrdInfo As System.Windows.Forms.Button
+    Friend WithEvents btn_FlavorClass As System.Windows.Forms.Button
+    Friend WithEvents dgv_PrdName As System.Windows.Forms.DataGridView
+    Friend WithEvents dgv_PrdClass As System.Windows.Forms.DataGridView
+    Friend WithEvents gpb_PrdInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents gpb_FavorGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents pel_Flavor_Control As System.Windows.Forms.Panel
+    Friend WithEvents btn_OK As System.Windows.Forms.Button
+    Friend WithEvents pnl_FlavorGroup As System.Windows.Forms.Panel
+    Friend WithEvents gpb_AddPrd As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Add_FORCE_FLAVOR As System.Windows.Forms.Button
+    Friend WithEvents btn_Add_NameSyn As System.Windows.Forms.Button
+    Friend WithEvents txt_Add_PrdChName As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_NonFORCE_FLAVOR As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_FORCE_FLAVOR As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_FreeDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_FreeEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Add_SELL_OUT As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_NonSELL_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_SELL_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_FORCE_FLAVOR As System.Windows.Forms.Label
+    Friend WithEvents lbl_Add_FreeFlg As System.Windows.Forms.Label
+    Friend WithEvents lbl_Add_PrdChName As System.Windows.Forms.Label
+    Friend WithEvents lbl_Add_PrtPrompt As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents btn_Add_PrtSet As System.Windows.Forms.Button
+    Friend WithEvents txt_Add_PrtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Add_PrtClass As System.Windows.Forms.Label
+    Friend WithEvents txt_Add_Remarks As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Add_Remarks As System.Windows.Forms.Label
+    Friend WithEvents gpb_Add_Shelf As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_Unshelf As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_Shelf As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Add_Shelf As System.Windows.Forms.Label
+    Friend WithEvents txt_Add_Price As System.Windows.Forms.TextBox
+End Class

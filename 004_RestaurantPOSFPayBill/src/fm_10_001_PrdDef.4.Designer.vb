@@ -1,0 +1,51 @@
+Partial Class fm_10_001_PrdDef
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_Edit_PrdName As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Edit_Price As System.Windows.Forms.Label
+    Friend WithEvents lbl_Edit_PrdName As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Edit_OrderAloneDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Edit_OrderAloneEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Edit_NonPrtPrompt As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Edit_PrtPrompt As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Edit_FreeFlag As System.Windows.Forms.Label
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Edit_FreeFlagDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Edit_FreeFlagEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_Add_FreeFlag As System.Windows.Forms.Label
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_FreeFlagDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_FreeFlagEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents btn_AddPrd_Cancel As System.Windows.Forms.Button
+    Friend WithEvents btn_End As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Main As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Right As System.Windows.Forms.Panel
+    Friend WithEvents btn_Edit_NameSyn As System.Windows.Forms.Button
+    Friend WithEvents lbl_FunMapNo2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_FunMapNo As System.Windows.Forms.Label
+    Friend WithEvents pbx_Keyboard As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_NonCHK_CUR_QTY As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_CHK_CUR_QTY As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Edit_NonCHK_CUR_QTY As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Edit_CHK_CUR_QTY As System.Windows.Forms.RadioButton
+    Friend WithEvents pnl_FlavorGroupTop As System.Windows.Forms.Panel
+    Friend WithEvents pnl_FlavorGroupDown As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Page4 As System.Windows.Forms.Panel
+    Friend WithEvents btn_Download4 As System.Windows.Forms.Button
+    Friend WithEvents btn_Upload4 As System.Windows.Forms.Button
+    Friend WithEvents dgv_FlavorItem As System.Windows.Forms.DataGridView
+    Friend WithEvents txt_FlavorItemDifMon As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_GroupItemMon As System.Windows.Forms.Label
+    Friend WithEvents btn_SetFlavorClass As System.Windows.Forms.Button
+    Friend WithEvents btn_SetDefault As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,57 @@
+Partial Class fm_10_004_PrdClass_Def
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnl_PrdClass As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Control2 As System.Windows.Forms.Panel
+    Friend WithEvents dgv_PrdClass As System.Windows.Forms.DataGridView
+    Friend WithEvents pnl_Page1 As System.Windows.Forms.Panel
+    Friend WithEvents btn_Download1 As System.Windows.Forms.Button
+    Friend WithEvents btn_Upload1 As System.Windows.Forms.Button
+    Friend WithEvents pnl_Right As System.Windows.Forms.Panel
+    Friend WithEvents gpb_AddPrdClass As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Add_SellOut As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_NonSELL_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_SELL_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents txt_Add_Remarks As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Add_Remarks As System.Windows.Forms.Label
+    Friend WithEvents txt_Add_PrtID As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Add_PrtID As System.Windows.Forms.Label
+    Friend WithEvents lbl_Add_PrtFlag As System.Windows.Forms.Label
+    Friend WithEvents txt_Add_PrdClass As System.Windows.Forms.TextBox
+    Friend WithEvents btn_Add_End As System.Windows.Forms.Button
+    Friend WithEvents btn_Add_OK As System.Windows.Forms.Button
+    Friend WithEvents txt_Add_ClassDesc As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Add_PrdDesc As System.Windows.Forms.Label
+    Friend WithEvents lbl_Add_PrdClass As System.Windows.Forms.Label
+    Friend WithEvents gpb_Add_PrtFlag As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Add_PrtDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Add_PrtEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents gpb_EditPrdClass As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_Edit_SellOut As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Edit_NonSELL_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Edit_SELL_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents txt_Edit_Remarks As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Edit_Remarks As System.Windows.Forms.Label
+    Friend WithEvents txt_Edit_PrtID As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Edit_PrtID As System.Windows.Forms.Label
+    Friend WithEvents lbl_Edit_PrtFlag As System.Windows.Forms.Label
+    Friend WithEvents txt_Edit_PrdClass As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Edit_ClassDesc As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Edit_PrdDesc As System.Windows.Forms.Label
+    Friend WithEvents lbl_Edit_PrdClass As System.Windows.Forms.Label
+    Friend WithEvents gpb_Edit_PrtFlag As System.Windows.Forms.GroupBox
+    Friend WithEvents rdi_Edit_PrtDisable As System.Windows.Forms.RadioButton
+    Friend WithEvents rdi_Edit_PrtEnable As System.Windows.Forms.RadioButton
+    Friend WithEvents gpb_PrdClass As System.Windows.Forms.GroupBox
+    Friend WithEvents pnl_PrdClassMap As System.Windows.Forms.Panel
+    Friend WithEvents pnl_PrdName As System.Windows.Forms.Panel
+    Friend WithEvents dgv_PrdName As System.Windows.Forms.DataGridView
+    Friend WithEvents pnl_Page2 As System.Windows.Forms.Panel
+    Friend WithEvents btn_Download2 As System.Windows.Forms.Button
+    Friend WithEvents btn_Upload2 As System.Windows.Forms.Button
+    Friend WithEvents pnl_NewPrdName As System.Windows.Forms.Panel
+    Friend WithEvents dgv_NewPrdName As System.Windows.Forms.DataGridView
+    Friend WithEvents pnl_Page3 As System.Windows.Forms.Panel
+End Class

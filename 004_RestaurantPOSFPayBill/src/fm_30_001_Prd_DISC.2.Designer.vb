@@ -1,0 +1,55 @@
+Partial Class fm_30_001_Prd_DISC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pel_Title As System.Windows.Forms.Panel
+    Friend WithEvents btn_End As System.Windows.Forms.Button
+    Friend WithEvents pnl_DiscClass As System.Windows.Forms.Panel
+    Friend WithEvents btn_Month As System.Windows.Forms.Button
+    Friend WithEvents btn_Day As System.Windows.Forms.Button
+    Friend WithEvents btn_Week As System.Windows.Forms.Button
+    Friend WithEvents btn_Date As System.Windows.Forms.Button
+    Friend WithEvents btn_OK As System.Windows.Forms.Button
+    Friend WithEvents pnl_Month As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Month2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Month1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_TitleMonthE As System.Windows.Forms.Label
+    Friend WithEvents lbl_TitleMonthS As System.Windows.Forms.Label
+    Friend WithEvents pnl_Day As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Week As System.Windows.Forms.Panel
+    Friend WithEvents rob_MonthS1 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnl_MonthS As System.Windows.Forms.Panel
+    Friend WithEvents rob_MonthS6 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS5 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS2 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnl_MonthE As System.Windows.Forms.Panel
+    Friend WithEvents rob_MonthE12 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE11 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE9 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE8 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE7 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE6 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE5 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthE1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS12 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS11 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS9 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS8 As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_MonthS7 As System.Windows.Forms.RadioButton
+    Friend WithEvents lbl_MonthE As System.Windows.Forms.Label
+    Friend WithEvents lbl_MonthS As System.Windows.Forms.Label
+    Friend WithEvents moc_DateS As System.Windows.Forms.MonthCalendar
+    Friend WithEvents moc_DateE As System.Windows.Forms.MonthCalendar
+    Friend WithEvents pnl_WeekS As System.Windows.Forms.Panel
+    Friend WithEvents chb_Week7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chb_Week6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chb_Week5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chb_Week4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chb_Week3 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class fm_30_001_Prd_DISC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chb_Week2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chb_Week1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl_DayS As System.Windows.Forms.Label
+    Friend WithEvents lbl_TitleTimeS As System.Windows.Forms.Label
+    Friend WithEvents lbl_DayE As System.Windows.Forms.Label
+    Friend WithEvents lbl_TitleTimeE As System.Windows.Forms.Label
+    Friend WithEvents btn_MinuteED As System.Windows.Forms.Button
+    Friend WithEvents btn_MinuteSD As System.Windows.Forms.Button
+    Friend WithEvents btn_MinuteEA As System.Windows.Forms.Button
+    Friend WithEvents btn_MinuteSA As System.Windows.Forms.Button
+    Friend WithEvents btn_HourED As System.Windows.Forms.Button
+    Friend WithEvents btn_HourEA As System.Windows.Forms.Button
+    Friend WithEvents btn_HourSD As System.Windows.Forms.Button
+    Friend WithEvents btn_HourSA As System.Windows.Forms.Button
+    Friend WithEvents lbl_DateS As System.Windows.Forms.Label
+    Friend WithEvents lbl_TitleDateE As System.Windows.Forms.Label
+    Friend WithEvents lbl_DateE As System.Windows.Forms.Label
+    Friend WithEvents lbl_TitleDateS As System.Windows.Forms.Label
+    Friend WithEvents btn_DateS As System.Windows.Forms.Button
+    Friend WithEvents btn_DateE As System.Windows.Forms.Button
+    Friend WithEvents pnl_Date As System.Windows.Forms.Panel
+    Friend WithEvents gpb_Meat As System.Windows.Forms.GroupBox
+    Friend WithEvents pnl_Meat As System.Windows.Forms.Panel
+    Friend WithEvents pnl_MeatList As System.Windows.Forms.Panel
+    Friend WithEvents gpb_PrdName As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv_PrdName As System.Windows.Forms.DataGridView
+    Friend WithEvents pnl_MeatPage As System.Windows.Forms.Panel
+    Friend WithEvents btn_Change As System.Windows.Forms.Button
+    Friend WithEvents btn_PrdName_Next As System.Windows.Forms.Button
+    Friend WithEvents btn_PrdName_Prev As System.Windows.Forms.Button
+    Friend WithEvents dgv_ComboData As System.Windows.Forms.DataGridView
+    Friend WithEvents gpb_PrdClass As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv_PrdClass As System.Windows.Forms.DataGridView
+    Friend WithEvents pnl_ClassPage As System.Windows.Forms.Panel
+    Friend WithEvents btn_PrdClass_Next As System.Windows.Forms.Button
+    Friend WithEvents btn_PrdClass_Prev As System.Windows.Forms.Button
+    Friend WithEvents pbx_Keyboard As System.Windows.Forms.PictureBox
+    Friend WithEvents rob_DiffMon As System.Windows.Forms.RadioButton
+    Friend WithEvents rob_DiffPercent As System.Windows.Forms.RadioButton
+    Friend WithEvents txt_DiscPrice As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_DiscPrice As System.Windows.Forms.Label
+    Friend WithEvents lbl_DiscDesc As System.Windows.Forms.Label
+    Friend WithEvents pnl_DiscPrice As System.Windows.Forms.Panel
+    Friend WithEvents gpb_DiscPrd As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv_Disc As System.Windows.Forms.DataGridView
+    Friend WithEvents pnl_DsicControl As System.Windows.Forms.Panel
+    Friend WithEvents btn_DiscNext As System.Windows.Forms.Button
+    Friend WithEvents btn_Disc_Prev As System.Windows.Forms.Button
+    Friend WithEvents btn_DiscDiff As System.Windows.Forms.Button
+    Friend WithEvents TIME_UNIT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DISC_TIME As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DISC_PRICE As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Disc_PrdID As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

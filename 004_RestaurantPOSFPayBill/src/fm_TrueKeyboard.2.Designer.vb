@@ -1,0 +1,52 @@
+Partial Class fm_TrueKeyboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnl_Line2 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Line3 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Line4 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Line5 As System.Windows.Forms.Panel
+    Friend WithEvents pnl_Line1 As System.Windows.Forms.Panel
+    Friend WithEvents btn_Move2 As System.Windows.Forms.Button
+    Friend WithEvents btn_Move1 As System.Windows.Forms.Button
+    Friend WithEvents lbl_3 As System.Windows.Forms.Label
+    Friend WithEvents lbl_2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Diff As System.Windows.Forms.Label
+    Friend WithEvents lbl_0 As System.Windows.Forms.Label
+    Friend WithEvents lbl_9 As System.Windows.Forms.Label
+    Friend WithEvents lbl_8 As System.Windows.Forms.Label
+    Friend WithEvents lbl_7 As System.Windows.Forms.Label
+    Friend WithEvents lbl_6 As System.Windows.Forms.Label
+    Friend WithEvents lbl_5 As System.Windows.Forms.Label
+    Friend WithEvents lbl_4 As System.Windows.Forms.Label
+    Friend WithEvents lbl_W As System.Windows.Forms.Label
+    Friend WithEvents lbl_Q As System.Windows.Forms.Label
+    Friend WithEvents lbl_L As System.Windows.Forms.Label
+    Friend WithEvents lbl_K As System.Windows.Forms.Label
+    Friend WithEvents lbl_E As System.Windows.Forms.Label
+    Friend WithEvents lbl_SP As System.Windows.Forms.Label
+    Friend WithEvents lbl_Amount As System.Windows.Forms.Label
+    Friend WithEvents lbl_Dot As System.Windows.Forms.Label
+    Friend WithEvents lbl_BackSp As System.Windows.Forms.Label
+    Friend WithEvents lbl_R As System.Windows.Forms.Label
+    Friend WithEvents lbl_SS As System.Windows.Forms.Label
+    Friend WithEvents lbl_T As System.Windows.Forms.Label
+    Friend WithEvents lbl_I As System.Windows.Forms.Label
+    Friend WithEvents lbl_U As System.Windows.Forms.Label
+    Friend WithEvents lbl_Y As System.Windows.Forms.Label
+    Friend WithEvents lbl_P As System.Windows.Forms.Label
+    Friend WithEvents lbl_O As System.Windows.Forms.Label
+    Friend WithEvents lbl_RBrackets As System.Windows.Forms.Label
+    Friend WithEvents lbl_LBrackets As System.Windows.Forms.Label
+    Friend WithEvents lbl_LSlope As System.Windows.Forms.Label
+    Friend WithEvents Button39 As System.Windows.Forms.Label
+    Friend WithEvents lbl_D As System.Windows.Forms.Label
+    Friend WithEvents lbl_S As System.Windows.Forms.Label
+    Friend WithEvents lbl_A As System.Windows.Forms.Label
+    Friend WithEvents lbl_J As System.Windows.Forms.Label
+    Friend WithEvents lbl_H As System.Windows.Forms.Label
+    Friend WithEvents lbl_G As System.Windows.Forms.Label
+    Friend WithEvents lbl_F As System.Windows.Forms.Label
+    Friend WithEvents lbl_Quotes As System.Windows.Forms.Label
+    Friend WithEvents lbl_Semicolon As System.Windows.Forms.Label
+End Class
