@@ -33,7 +33,7 @@ Public Class Main_Form
 
 
       ' Only processes under this executable name are counted, so a renamed copy is not detected.
-      myProcesses = Process.GetProcessesByName("Restaurant_POS_F_PayBill")
+      myProcesses = System.Diagnostics.Process.GetProcessesByName("Restaurant_POS_F_PayBill")
 
 
       ' GetProcessesByName includes this copy, so two or more means another copy is running; End

@@ -56,6 +56,7 @@ Public Class fm_12_001_PrescriptionDef
         Return Replace(pValue, "'", "''")
     End Function
     Private Sub fm_12_001_PrescriptionDef_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim i As Integer
         ' Splits the grid area evenly after removing the page-button strip; for example, (400 -
         ' 70) \ 3 = 110 pixels per column.
         temp_AutoW = (pnl_FlavorGroup.Width - pnl_Page1.Width) \ FlavorGroupColCount

@@ -19,7 +19,7 @@ Public Class fm_31_001_StoreContact
         Dim ds As New DataSet
 
         ' Only pbInsert and pbEdit are used on this form. The other flags are filled but not read.
-        Call GLOBAL.Get_Priv("P1-09-01", pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail)
+        Call [GLOBAL].Get_Priv("P1-09-01", pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail)
 
         btn_Insert.Visible = pbInsert
         btn_OK.Visible = pbEdit
@@ -180,7 +180,7 @@ Public Class fm_31_001_StoreContact
 
             ' Reached only after Commit succeeds. A failed statement goes to the Catch and skips
             ' this step and the close.
-            Call GLOBAL.Store_Info()
+            Call [GLOBAL].Store_Info()
 
             fm_TrueKeyboard.Close()
 
@@ -299,7 +299,7 @@ Public Class fm_31_001_StoreContact
 
             otrans.Commit()
 
-            Call GLOBAL.Store_Info()
+            Call [GLOBAL].Store_Info()
 
             fm_TrueKeyboard.Close()
 

@@ -65,7 +65,7 @@ Public Class fm_36_012_BillStatus_RPT
         ds = Nothing
 
         '-------權限----
-        GLOBAL.Get_Priv("P1-23-01", pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail)
+        [GLOBAL].Get_Priv("P1-23-01", pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail)
         ' The print button shows only when the P1-23-01 permission grants printing.
         btn_Print.Visible = pbPrint
     End Sub

@@ -154,18 +154,18 @@ Public Class fm_40_001_TempSave
 
         Try
             ' An empty number means no bill is open, so there is nothing to put on hold.
-            If Not GLOBAL.pSerNo_AddMeal.Trim.Equals("") Then
+            If Not [GLOBAL].pSerNo_AddMeal.Trim.Equals("") Then
                 ' An empty amount is stored as 0 so the UPDATE text gets a number.
                 If GlobalVB.fm09001_ACTUAL_MON.ToString.Trim.Equals("") Then
                     GlobalVB.fm09001_ACTUAL_MON = 0
                 End If
                 ' The amount already paid on the open bill is kept in TMP_MON while the bill is on
                 ' hold. Doubling each quote keeps the number inside the SQL string literal.
-                sql = "update TRAN_MAS_TMP set TMP_SAVE='1',TMP_MON= " & GlobalVB.fm09001_ACTUAL_MON & " where SER_NO = '" & Replace(GLOBAL.pSerNo_AddMeal, "'", "''") & "' "
+                sql = "update TRAN_MAS_TMP set TMP_SAVE='1',TMP_MON= " & GlobalVB.fm09001_ACTUAL_MON & " where SER_NO = '" & Replace([GLOBAL].pSerNo_AddMeal, "'", "''") & "' "
                 Main_Form.fOraCon.UPDATE_SQL_TExecute(sql, tWas)
             End If
-            GLOBAL.pFlag_AddMeal = True
-            GLOBAL.pSerNo_AddMeal = Temp_Sernum
+            [GLOBAL].pFlag_AddMeal = True
+            [GLOBAL].pSerNo_AddMeal = Temp_Sernum
             ' The chosen bill's paid amount moves into the global value. This is why the next
             ' statement can set its TMP_MON back to 0.
             GlobalVB.fm09001_ACTUAL_MON = Int(txt_TmpMon.Text.Trim)
@@ -183,8 +183,8 @@ Public Class fm_40_001_TempSave
 
         ' The order and keyboard screens are refreshed only after the commit succeeds. On failure
         ' the code exits before this point.
-        GLOBAL.pMsg = "流水號:<" & GLOBAL.pSerNo_AddMeal & "> "
-        fm_04_006_OrderMeal2.Show_Message(GLOBAL.pMsg)
+        [GLOBAL].pMsg = "流水號:<" & [GLOBAL].pSerNo_AddMeal & "> "
+        fm_04_006_OrderMeal2.Show_Message([GLOBAL].pMsg)
         fm_04_006_OrderMeal2.Refresh()
         fm_04_006_OrderMeal2.Refresh_Data(Temp_Sernum)
         fm_04_006_OrderMeal2.Refresh_OrderChangeData()

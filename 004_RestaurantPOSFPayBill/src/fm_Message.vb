@@ -1,10 +1,10 @@
 Public Class fm_Message
 
     ''' <summary>
-    ''' iType picks the icon and iBtn the buttons; values outside 0–3 or 0–1 keep the designer
+    ''' MessageType picks the icon and ButtonMode the buttons; values outside 0–3 or 0–1 keep the designer
     ''' defaults, so all four icons show stacked in one spot and both buttons show.
     ''' </summary>
-    Sub New(ByVal iType As Int32, ByVal sMsg As String, ByVal iBtn As Int32)
+    Sub New(Optional ByVal MessageType As Int32 = 0, Optional ByVal MessageText As String = "", Optional ByVal ButtonMode As Int32 = 0)
 
         ' 此為設計工具所需的呼叫。
         InitializeComponent()
@@ -12,10 +12,10 @@ Public Class fm_Message
 
         '0.我知道了
         '1.確認/取消
-        lbl_Msg.Text = sMsg
+        lbl_Msg.Text = MessageText
 
         '0=資訊 1=警告 2=不可變更的錯誤 3=可變更的錯誤
-        Select Case iType
+        Select Case MessageType
             Case 0
                 Me.pb_n1.Visible = True
                 Me.pb_n2.Visible = False
@@ -38,8 +38,8 @@ Public Class fm_Message
                 Me.pb_n4.Visible = True
         End Select
 
-        lbl_Msg.Text = sMsg
-        Select Case iBtn
+        lbl_Msg.Text = MessageText
+        Select Case ButtonMode
             Case 0
                 btn_Ok.Visible = True
                 btn_Cancel.Visible = False

@@ -302,7 +302,7 @@ Partial Public Class fm_SuperKeyBoard
             Try
                 pSQL = "update TRAN_MAS_TMP set DISC_CLASS=1, BILL_DISC_MON= ' " & fm09001_DISC_MON & _
                        "', VIP_DISC_MON=' " & fm09001_VIP_DISC_MON & _
-                       "' where SER_NO = '" & pSerNo_AddMeal & "' And FINISHED = 0 And INVALID = 0 AND MACHINE_NO = '" & GLOBAL.MachineNO & "' "
+                       "' where SER_NO = '" & pSerNo_AddMeal & "' And FINISHED = 0 And INVALID = 0 AND MACHINE_NO = '" & [GLOBAL].MachineNO & "' "
                 Main_Form.fOraCon.UPDATE_SQL_TExecute(pSQL, pTransaction)
                 pTransaction.Commit()
                 DISC_FLAG = 0
