@@ -140,9 +140,9 @@ Partial Class fm_Order
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(2, 4)
+        Me.Label13.Location = New System.Drawing.Point(2, 2)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(40, 20)
+        Me.Label13.Size = New System.Drawing.Size(40, 24)
         Me.Label13.TabIndex = 1
         Me.Label13.Text = "日期"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -150,9 +150,9 @@ Partial Class fm_Order
         'lbl_Login_Time
         '
         Me.lbl_Login_Time.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_Login_Time.Location = New System.Drawing.Point(42, 4)
+        Me.lbl_Login_Time.Location = New System.Drawing.Point(42, 2)
         Me.lbl_Login_Time.Name = "lbl_Login_Time"
-        Me.lbl_Login_Time.Size = New System.Drawing.Size(96, 20)
+        Me.lbl_Login_Time.Size = New System.Drawing.Size(96, 24)
         Me.lbl_Login_Time.TabIndex = 2
         Me.lbl_Login_Time.Text = ""
         Me.lbl_Login_Time.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -168,9 +168,9 @@ Partial Class fm_Order
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(146, 4)
+        Me.Label14.Location = New System.Drawing.Point(146, 2)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(40, 20)
+        Me.Label14.Size = New System.Drawing.Size(40, 24)
         Me.Label14.TabIndex = 4
         Me.Label14.Text = "店號"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -178,9 +178,9 @@ Partial Class fm_Order
         'lbl_Stn_No
         '
         Me.lbl_Stn_No.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_Stn_No.Location = New System.Drawing.Point(186, 4)
+        Me.lbl_Stn_No.Location = New System.Drawing.Point(186, 2)
         Me.lbl_Stn_No.Name = "lbl_Stn_No"
-        Me.lbl_Stn_No.Size = New System.Drawing.Size(60, 20)
+        Me.lbl_Stn_No.Size = New System.Drawing.Size(60, 24)
         Me.lbl_Stn_No.TabIndex = 5
         Me.lbl_Stn_No.Text = ""
         Me.lbl_Stn_No.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -196,9 +196,9 @@ Partial Class fm_Order
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(254, 4)
+        Me.Label30.Location = New System.Drawing.Point(254, 2)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(40, 20)
+        Me.Label30.Size = New System.Drawing.Size(40, 24)
         Me.Label30.TabIndex = 7
         Me.Label30.Text = "班別"
         Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -206,9 +206,9 @@ Partial Class fm_Order
         'lbl_Shift
         '
         Me.lbl_Shift.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_Shift.Location = New System.Drawing.Point(294, 4)
+        Me.lbl_Shift.Location = New System.Drawing.Point(294, 2)
         Me.lbl_Shift.Name = "lbl_Shift"
-        Me.lbl_Shift.Size = New System.Drawing.Size(80, 20)
+        Me.lbl_Shift.Size = New System.Drawing.Size(80, 24)
         Me.lbl_Shift.TabIndex = 8
         Me.lbl_Shift.Text = ""
         Me.lbl_Shift.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -224,9 +224,9 @@ Partial Class fm_Order
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(382, 4)
+        Me.Label31.Location = New System.Drawing.Point(382, 2)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(40, 20)
+        Me.Label31.Size = New System.Drawing.Size(40, 24)
         Me.Label31.TabIndex = 10
         Me.Label31.Text = "機號"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -234,9 +234,9 @@ Partial Class fm_Order
         'lbl_CounterNo
         '
         Me.lbl_CounterNo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_CounterNo.Location = New System.Drawing.Point(422, 4)
+        Me.lbl_CounterNo.Location = New System.Drawing.Point(422, 2)
         Me.lbl_CounterNo.Name = "lbl_CounterNo"
-        Me.lbl_CounterNo.Size = New System.Drawing.Size(70, 20)
+        Me.lbl_CounterNo.Size = New System.Drawing.Size(70, 24)
         Me.lbl_CounterNo.TabIndex = 11
         Me.lbl_CounterNo.Text = ""
         Me.lbl_CounterNo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -283,9 +283,9 @@ Partial Class fm_Order
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(2, 4)
+        Me.Label27.Location = New System.Drawing.Point(2, 2)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(40, 20)
+        Me.Label27.Size = New System.Drawing.Size(40, 24)
         Me.Label27.TabIndex = 14
         Me.Label27.Text = "發票"
         Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -293,18 +293,18 @@ Partial Class fm_Order
         'lbl_RCPT_Number
         '
         Me.lbl_RCPT_Number.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_RCPT_Number.Location = New System.Drawing.Point(42, 4)
+        Me.lbl_RCPT_Number.Location = New System.Drawing.Point(42, 2)
         Me.lbl_RCPT_Number.Name = "lbl_RCPT_Number"
-        Me.lbl_RCPT_Number.Size = New System.Drawing.Size(110, 20)
+        Me.lbl_RCPT_Number.Size = New System.Drawing.Size(110, 24)
         Me.lbl_RCPT_Number.TabIndex = 15
         Me.lbl_RCPT_Number.Text = ""
         Me.lbl_RCPT_Number.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(154, 4)
+        Me.Label28.Location = New System.Drawing.Point(154, 2)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(22, 20)
+        Me.Label28.Size = New System.Drawing.Size(22, 24)
         Me.Label28.TabIndex = 16
         Me.Label28.Text = "剩"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -312,18 +312,18 @@ Partial Class fm_Order
         'Label2
         '
         Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label2.Location = New System.Drawing.Point(176, 4)
+        Me.Label2.Location = New System.Drawing.Point(176, 2)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(36, 20)
+        Me.Label2.Size = New System.Drawing.Size(36, 24)
         Me.Label2.TabIndex = 17
         Me.Label2.Text = "250"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(212, 4)
+        Me.Label1.Location = New System.Drawing.Point(212, 2)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(22, 20)
+        Me.Label1.Size = New System.Drawing.Size(22, 24)
         Me.Label1.TabIndex = 18
         Me.Label1.Text = "張"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -339,9 +339,9 @@ Partial Class fm_Order
         '
         'Label42
         '
-        Me.Label42.Location = New System.Drawing.Point(242, 4)
+        Me.Label42.Location = New System.Drawing.Point(242, 2)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(40, 20)
+        Me.Label42.Size = New System.Drawing.Size(40, 24)
         Me.Label42.TabIndex = 20
         Me.Label42.Text = "統編"
         Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -349,9 +349,9 @@ Partial Class fm_Order
         'lbl_Rcpt_Id
         '
         Me.lbl_Rcpt_Id.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_Rcpt_Id.Location = New System.Drawing.Point(282, 4)
+        Me.lbl_Rcpt_Id.Location = New System.Drawing.Point(282, 2)
         Me.lbl_Rcpt_Id.Name = "lbl_Rcpt_Id"
-        Me.lbl_Rcpt_Id.Size = New System.Drawing.Size(100, 20)
+        Me.lbl_Rcpt_Id.Size = New System.Drawing.Size(100, 24)
         Me.lbl_Rcpt_Id.TabIndex = 21
         Me.lbl_Rcpt_Id.Text = ""
         Me.lbl_Rcpt_Id.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -367,9 +367,9 @@ Partial Class fm_Order
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(390, 4)
+        Me.Label36.Location = New System.Drawing.Point(390, 2)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(40, 20)
+        Me.Label36.Size = New System.Drawing.Size(40, 24)
         Me.Label36.TabIndex = 23
         Me.Label36.Text = "用餐"
         Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -377,18 +377,18 @@ Partial Class fm_Order
         'lbl_TakeOut
         '
         Me.lbl_TakeOut.ForeColor = System.Drawing.Color.Red
-        Me.lbl_TakeOut.Location = New System.Drawing.Point(430, 4)
+        Me.lbl_TakeOut.Location = New System.Drawing.Point(430, 2)
         Me.lbl_TakeOut.Name = "lbl_TakeOut"
-        Me.lbl_TakeOut.Size = New System.Drawing.Size(60, 20)
+        Me.lbl_TakeOut.Size = New System.Drawing.Size(60, 24)
         Me.lbl_TakeOut.TabIndex = 24
         Me.lbl_TakeOut.Text = ""
         Me.lbl_TakeOut.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label43
         '
-        Me.Label43.Location = New System.Drawing.Point(2, 30)
+        Me.Label43.Location = New System.Drawing.Point(2, 28)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(40, 20)
+        Me.Label43.Size = New System.Drawing.Size(40, 24)
         Me.Label43.TabIndex = 25
         Me.Label43.Text = "金額"
         Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -396,18 +396,18 @@ Partial Class fm_Order
         'lbl_Total_Mon
         '
         Me.lbl_Total_Mon.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_Total_Mon.Location = New System.Drawing.Point(42, 30)
+        Me.lbl_Total_Mon.Location = New System.Drawing.Point(42, 28)
         Me.lbl_Total_Mon.Name = "lbl_Total_Mon"
-        Me.lbl_Total_Mon.Size = New System.Drawing.Size(80, 20)
+        Me.lbl_Total_Mon.Size = New System.Drawing.Size(80, 24)
         Me.lbl_Total_Mon.TabIndex = 26
         Me.lbl_Total_Mon.Text = ""
         Me.lbl_Total_Mon.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label37
         '
-        Me.Label37.Location = New System.Drawing.Point(122, 30)
+        Me.Label37.Location = New System.Drawing.Point(122, 28)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(22, 20)
+        Me.Label37.Size = New System.Drawing.Size(22, 24)
         Me.Label37.TabIndex = 27
         Me.Label37.Text = "元"
         Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -423,9 +423,9 @@ Partial Class fm_Order
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(152, 30)
+        Me.Label7.Location = New System.Drawing.Point(152, 28)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(56, 20)
+        Me.Label7.Size = New System.Drawing.Size(56, 24)
         Me.Label7.TabIndex = 29
         Me.Label7.Text = "信用卡"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -433,9 +433,9 @@ Partial Class fm_Order
         'lbl_credit_id
         '
         Me.lbl_credit_id.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_credit_id.Location = New System.Drawing.Point(208, 30)
+        Me.lbl_credit_id.Location = New System.Drawing.Point(208, 28)
         Me.lbl_credit_id.Name = "lbl_credit_id"
-        Me.lbl_credit_id.Size = New System.Drawing.Size(120, 20)
+        Me.lbl_credit_id.Size = New System.Drawing.Size(120, 24)
         Me.lbl_credit_id.TabIndex = 30
         Me.lbl_credit_id.Text = ""
         Me.lbl_credit_id.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -451,9 +451,9 @@ Partial Class fm_Order
         '
         'lbl_Vip_No
         '
-        Me.lbl_Vip_No.Location = New System.Drawing.Point(336, 30)
+        Me.lbl_Vip_No.Location = New System.Drawing.Point(336, 28)
         Me.lbl_Vip_No.Name = "lbl_Vip_No"
-        Me.lbl_Vip_No.Size = New System.Drawing.Size(40, 20)
+        Me.lbl_Vip_No.Size = New System.Drawing.Size(40, 24)
         Me.lbl_Vip_No.TabIndex = 32
         Me.lbl_Vip_No.Text = "會員"
         Me.lbl_Vip_No.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -461,9 +461,9 @@ Partial Class fm_Order
         'lbl_vip_id
         '
         Me.lbl_vip_id.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_vip_id.Location = New System.Drawing.Point(376, 30)
+        Me.lbl_vip_id.Location = New System.Drawing.Point(376, 28)
         Me.lbl_vip_id.Name = "lbl_vip_id"
-        Me.lbl_vip_id.Size = New System.Drawing.Size(116, 20)
+        Me.lbl_vip_id.Size = New System.Drawing.Size(116, 24)
         Me.lbl_vip_id.TabIndex = 33
         Me.lbl_vip_id.Text = ""
         Me.lbl_vip_id.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1104,9 +1104,9 @@ Partial Class fm_Order
         Me.ClientSize = New System.Drawing.Size(504, 758)
         Me.ControlBox = False
         Me.Controls.Add(Me.gpb_Order)
-        Me.Controls.Add(Me.Panel10)
-        Me.Controls.Add(Me.Panel11)
         Me.Controls.Add(Me.gpb_OrderChange)
+        Me.Controls.Add(Me.Panel11)
+        Me.Controls.Add(Me.Panel10)
         Me.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "fm_Order"
@@ -1139,6 +1139,7 @@ Partial Class fm_Order
         Me.ResumeLayout(False)
 
     End Sub
+
 
     Friend WithEvents dgv_PrdClass As System.Windows.Forms.DataGridView
     Friend WithEvents gpb_PrdClass As System.Windows.Forms.GroupBox
