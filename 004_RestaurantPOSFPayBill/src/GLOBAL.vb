@@ -2682,6 +2682,7 @@ Module [GLOBAL]
     Sub DBConn_Loading(ByVal dPercent As Double)
         If dPercent = 0 Then
             fm_DBConnLoading.Show()
+            Application.DoEvents()
         End If
         If dPercent >= 100 Then
             Sleep(100)

@@ -1,0 +1,3 @@
+Public Class fm_DBConnLoading
+
+End Class
