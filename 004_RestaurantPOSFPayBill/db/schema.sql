@@ -1,8 +1,8 @@
--- Tables, sequence and views of the POS database (schema owner SA, TNS alias RES_POS), as the SQL
--- of 004 and 005 uses them. Oracle-style DDL as MariaDB 10.11 takes it with
--- sql_mode=ORACLE,EMPTY_STRING_IS_NULL and lower_case_table_names=1: NUMBER becomes DOUBLE,
--- VARCHAR2 VARCHAR, DATE DATETIME (the time of day is kept). Loaded after stubs/mariadb/compat.sql
--- and before seed.sql by stubs/mariadb/start-db.sh.
+-- Tables, sequence and view of the POS database (schema owner SA, TNS alias RES_POS), as the SQL
+-- of 004 and 005 uses them; Oracle's USER_TABLES is in stubs/mariadb/compat.sql. Oracle-style DDL
+-- as MariaDB 10.11 takes it with sql_mode=ORACLE,EMPTY_STRING_IS_NULL and lower_case_table_names=1:
+-- NUMBER becomes DOUBLE, VARCHAR2 VARCHAR, DATE DATETIME (the time of day is kept). Loaded after
+-- stubs/mariadb/compat.sql and before seed.sql by stubs/mariadb/start-db.sh.
 
 -- ---------------------------------------------------------------- sales
 -- Open bills of the current shift. The shift change copies them with
@@ -385,7 +385,7 @@ CREATE TABLE FLAVOR_CLASS_DEF (
   FLAVOR_CLASS VARCHAR2(10) NOT NULL,
   DESCPT       VARCHAR2(50),
   COMPLEX      NUMBER DEFAULT 0,
-  COLOR        VARCHAR2(20) DEFAULT '-128',
+  COLOR        VARCHAR2(20) DEFAULT '-1',
   PRIMARY KEY (FLAVOR_CLASS)
 );
 
@@ -656,10 +656,3 @@ CREATE TABLE POS_FUNCTION_MAP (
   LL          NUMBER,
   PRIMARY KEY (MAP_NO)
 );
-
--- ---------------------------------------------------------------- Oracle dictionary view
--- USER_TABLES: the tables of this schema (fm_37_001_HistoryData, fm_41_001_ExportDataBase).
-CREATE OR REPLACE VIEW USER_TABLES AS
-SELECT UPPER(TABLE_NAME) AS TABLE_NAME
-  FROM INFORMATION_SCHEMA.TABLES
- WHERE TABLE_SCHEMA = DATABASE() AND TABLE_TYPE = 'BASE TABLE';
