@@ -52,10 +52,10 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly OuterJoin As New Regex("(\w+)\.(\w+)\s*=\s*(\w+)\.(\w+)\s*\(\+\)")
 
         Function Rewrite(ByVal sql As String) As String
-            ' Ideographic spaces between words (outside quoted text) are white space to Oracle.
+            ' Outside quoted text Oracle takes ideographic spaces as white space, and "> =" as ">=".
             Dim parts() As String = sql.Split("'"c)
             For i As Integer = 0 To parts.Length - 1 Step 2
-                parts(i) = parts(i).Replace(ChrW(&H3000), " ")
+                parts(i) = Regex.Replace(parts(i).Replace(ChrW(&H3000), " "), "([<>!])\s+([=>])", "$1$2")
             Next
             sql = String.Join("'", parts)
             ' DELETE table WHERE ... -> DELETE FROM table WHERE ...
