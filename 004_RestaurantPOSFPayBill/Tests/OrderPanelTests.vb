@@ -24,7 +24,7 @@ Public Class OrderPanelTests
     End Function
 
     Private Shared Function Ctl(ByVal f As fm_Order, ByVal name As String) As Object
-        Return f.Controls.Find(name, True)(0)
+        Return GetType(fm_Order).GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
     ' A click on tile i: the cell becomes current, then the grid's CellClick handler runs.

@@ -522,6 +522,8 @@ Partial Public Class fm_Order
 temp_500:
                 Q_Line1.Rows.Add(row)
             Next
+            ' Mono's grid, unlike .NET's, makes no cell current when rows are added to its bound table; the code reads CurrentRow.
+            If dgv_PrdClass.CurrentCell Is Nothing Then dgv_PrdClass.CurrentCell = dgv_PrdClass(0, 0)
             ' The paging buttons appear only when there are more than two full grid rows of
             ' categories, matching the two-row step.
             If aDS.Tables(0).Rows.Count > (temp_count * 2) Then

@@ -72,6 +72,8 @@ Partial Public Class fm_Order
             btn_PrdName_Prev.Visible = False
             btn_PrdName_Next.Visible = False
         End If
+        ' Mono's grid, unlike .NET's, makes no cell current when rows are added to its bound table; the code reads CurrentRow.
+        If dgv_PrdName.CurrentCell Is Nothing Then dgv_PrdName.CurrentCell = dgv_PrdName(0, 0)
 
         Show_Prd_Ds = Nothing
     End Sub

@@ -278,6 +278,8 @@ Partial Public Class fm_Order
                 Next
                 Q_Line4.Rows.Add(row)
             Next
+            ' Mono's grid, unlike .NET's, makes no cell current when rows are added to its bound table; the code reads CurrentRow.
+            If dgv_PrdClass_OC.CurrentCell Is Nothing Then dgv_PrdClass_OC.CurrentCell = dgv_PrdClass_OC(0, 0)
             ' Paging is shown only when the classes fill more than two grid rows.
             If conData.Tables(0).Rows.Count > (temp_count * 2) Then
                 btn_PrdClass_Prev_OC.Visible = True
