@@ -1,0 +1,197 @@
+Imports System.Linq
+Imports System.Reflection
+
+''' <summary>
+''' The bill panel (fm_04_006_OrderMeal2) with its keypad (fm_SuperKeyBoard): dishes are added by
+''' fm_Order's product click and worked on with the function keys, on the program's default form
+''' instances as Main_Form.Show_Main_Form wires them. Every modal fm_Message is answered OK.
+''' </summary>
+Public Class BillPanelTests
+    Implements IDisposable
+    Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
+    Shared ReadOnly Asm As Assembly = GetType(Main_Form).Assembly
+    ReadOnly answer As New Timer With {.Interval = 200}
+    ReadOnly seen As New List(Of String)
+
+    ''' <summary>Default instance (My.Forms) of a 004 form.</summary>
+    Shared Function Frm(name As String) As Object
+        Dim forms = Asm.GetType("Restaurant_POS_F_PayBill.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
+        Return forms.GetType().GetProperty(name, Any).GetValue(forms)
+    End Function
+
+    ''' <summary>Field or property of an object, or of a module given by name ("GLOBAL", "GlobalVB").</summary>
+    Shared Function Mem(o As Object, name As String) As Object
+        Dim t As Type = If(TypeOf o Is String, Asm.GetType("Restaurant_POS_F_PayBill." & o), o.GetType())
+        Dim p = t.GetProperty(name, Any)
+        If p IsNot Nothing Then Return p.GetValue(If(TypeOf o Is String, Nothing, o))
+        Return t.GetField(name, Any).GetValue(If(TypeOf o Is String, Nothing, o))
+    End Function
+
+    Shared Sub SetMem(m As String, name As String, v As Object)
+        Asm.GetType("Restaurant_POS_F_PayBill." & m).GetField(name, Any).SetValue(Nothing, v)
+    End Sub
+
+    Shared Function Run(o As Object, name As String, ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, Any).Invoke(o, args)
+    End Function
+
+    Shared Function Q(sql As String) As DataTable
+        Dim ds As New DataSet
+        Frm("Main_Form").fOraCon.SELECT_SQL_Execute(ds, sql)
+        Return ds.Tables(0)
+    End Function
+
+    Shared ReadOnly Property Bill As Object
+        Get
+            Return Frm("fm_04_006_OrderMeal2")
+        End Get
+    End Property
+
+    Shared Function Grid() As DataGridView
+        Return Mem(Bill, "grd_view1")
+    End Function
+
+    Shared Function Lbl(name As String) As String
+        Return Mem(Bill, name).Text
+    End Function
+
+    ''' <summary>Clicks the cell showing text in grid g of form f through handler.</summary>
+    Shared Sub Click(f As Object, g As DataGridView, text As String, handler As String)
+        For Each r As DataGridViewRow In g.Rows
+            For Each c As DataGridViewCell In r.Cells
+                If c.Value IsNot Nothing AndAlso c.Value.ToString = text Then
+                    g.CurrentCell = c
+                    Run(f, handler, g, New DataGridViewCellEventArgs(c.ColumnIndex, c.RowIndex))
+                    Return
+                End If
+            Next
+        Next
+        Throw New ArgumentException("no cell " & text)
+    End Sub
+
+    Shared Sub Order(dish As String)
+        Click(Frm("fm_Order"), Mem(Frm("fm_Order"), "dgv_PrdName"), dish, "dgv_PrdName_CellClick")
+    End Sub
+
+    Shared Sub Press(key As String, Optional typed As String = "")
+        Dim kb = Frm("fm_SuperKeyBoard")
+        Mem(kb, "txt_Info").Text = typed
+        Click(kb, Mem(kb, "dgv_MainFunction"), key, "dgv_MainFunction_CellClick")
+    End Sub
+
+    Public Sub New()
+        TestEnv.ResetDb()
+        ' The menu used below: class 飲料 with 紅茶 (100) and 綠茶 (50).
+        Dim db = Frm("Main_Form").fOraCon
+        db.INSERT_SQL_Execute("insert into PRD_CLASS_DEF (PRD_CLASS, CLASS_DESC, SELL_OUT) values ('00001', '飲料', 0)")
+        For Each p In {"00001,紅茶,100", "00002,綠茶,50"}
+            Dim v = p.Split(","c)
+            db.INSERT_SQL_Execute("insert into PRD_MAS (PRD_ID, PRD_NAME, PRD_CH_NAME, PRICE, FREE_FLAG, ORDER_ALONE, SHELF, SELL_OUT, FORCE_FLAVOR, CHK_CUR_QTY) values ('" & v(0) & "','" & v(1) & "','" & v(1) & "'," & v(2) & ",'0',1,'1',0,'0',0)")
+            db.INSERT_SQL_Execute("insert into PRD_GROUP_DEF (PRD_CLASS, PRD_ID, FREE_FLAG) values ('00001','" & v(0) & "','0')")
+        Next
+        ' Main_Form_Load / Show_Main_Form set-up, without the licence check.
+        SetMem("GLOBAL", "MachineNO", New IniFile("c:\RES_POS\POS.conf").GetString("機器設定", "機器編號", ""))
+        SetMem("GLOBAL", "pSerNo_AddMeal", "")
+        SetMem("GLOBAL", "pFlag_AddMeal", False)
+        For Each n In {"fm_04_006_OrderMeal2", "fm_SuperKeyBoard", "fm_Order"}
+            Dim forms = Asm.GetType("Restaurant_POS_F_PayBill.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
+            forms.GetType().GetProperty(n, Any).SetValue(forms, Nothing)
+        Next
+        Asm.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetMethod("CreatTable_Q_Line_User", Any).Invoke(Nothing, Nothing)
+        Frm("Main_Form").Login_Default()
+        Frm("Main_Form").Priv_Reload(Q("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0).ToString)
+        SetMem("GLOBAL", "temp_old_form_l", Bill)
+        SetMem("GLOBAL", "temp_old_form_r", Frm("fm_Order"))
+        Frm("fm_Order").Show()
+        Bill.Show()
+        Run(Frm("fm_SuperKeyBoard"), "Refresh_Default_Data")
+        AddHandler answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If f.Modal AndAlso TypeOf f Is fm_Message Then
+                                            seen.Add(Mem(f, "lbl_Msg").Text)
+                                            f.DialogResult = DialogResult.OK
+                                        ElseIf f.Modal AndAlso TypeOf f Is fm_40_001_TempSave Then
+                                            Run(f, "btn_OK_Click", Nothing, EventArgs.Empty)
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answer.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Two_dishes_show_two_lines_and_their_total()
+        Order("紅茶")
+        Order("綠茶")
+        Assert.Equal(2, Grid().Rows.Count)
+        Assert.Equal("綠茶", Grid().CurrentRow.Cells("PRD_NAME").Value)
+        Assert.Equal("150", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal("150", Lbl("lbl_NoReceive"))
+    End Sub
+
+    <Fact>
+    Public Sub Delete_removes_the_clicked_line()
+        Order("紅茶")
+        Order("綠茶")
+        Grid().CurrentCell = Grid().Rows(0).Cells("PRD_NAME")
+        Run(Bill, "grd_view1_CellClick", Grid(), New DataGridViewCellEventArgs(4, 0))
+        Press("刪除餐點")
+        Assert.Equal(1, Grid().Rows.Count)
+        Assert.Equal("綠茶", Grid().Rows(0).Cells("PRD_NAME").Value)
+        Assert.Equal("50", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal("刪除餐點：紅茶", Lbl("lbl_msg"))
+    End Sub
+
+    <Fact>
+    Public Sub X_and_modify_change_the_quantity()
+        Order("紅茶")
+        Press("X", "3")
+        Press("修改")
+        Assert.Equal(3, CInt(Grid().CurrentRow.Cells("AMOUNT").Value))
+        Assert.Equal("300", Lbl("lbl_TOTAL_MON"))
+    End Sub
+
+    <Fact>
+    Public Sub Discount_amount_lowers_the_selected_line()
+        Order("紅茶")
+        Press("折扣金額", "10")
+        Assert.Equal("90", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal(90, CInt(Grid().Rows(0).Cells("TOTAL_MON").Value))
+    End Sub
+
+    <Fact>
+    Public Sub Cash_settles_the_bill_and_shows_the_change()
+        Order("紅茶")
+        Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
+        Press("現金/結帳", "500")
+        Assert.Equal("1", Q("select FINISHED from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
+        Assert.Contains("找零：400元", Lbl("lbl_msg"))
+        Assert.Equal(0, Grid().Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Void_invalidates_the_bill_and_empties_the_panel()
+        Order("紅茶")
+        Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
+        Press("刪單")
+        Assert.Equal("1", Q("select INVALID from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
+        Assert.Equal(0, Grid().Rows.Count)
+        Assert.Equal("0", Lbl("lbl_TOTAL_MON"))
+    End Sub
+
+    <Fact>
+    Public Sub Hold_then_resume_brings_the_bill_back()
+        Order("紅茶")
+        Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
+        Press("暫存")
+        Assert.Equal(0, Grid().Rows.Count)
+        Assert.Equal("1", Q("select TMP_SAVE from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
+        Press("檢視暫存")
+        Assert.Equal(serNo, Mem("GLOBAL", "pSerNo_AddMeal"))
+        Assert.Equal(1, Grid().Rows.Count)
+        Assert.Equal("100", Lbl("lbl_TOTAL_MON"))
+    End Sub
+End Class
