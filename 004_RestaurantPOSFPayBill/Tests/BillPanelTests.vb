@@ -12,6 +12,7 @@ Public Class BillPanelTests
     Shared ReadOnly Asm As Assembly = GetType(Main_Form).Assembly
     ReadOnly answer As New Timer With {.Interval = 200}
     ReadOnly seen As New List(Of String)
+    Dim held As String    ' the bill picked on fm_40_001_TempSave
 
     ''' <summary>Default instance (My.Forms) of a 004 form.</summary>
     Shared Function Frm(name As String) As Object
@@ -69,7 +70,9 @@ Public Class BillPanelTests
         Throw New ArgumentException("no cell " & text)
     End Sub
 
+    ''' <summary>A dish of the seed's class 主餐 (牛肉麵 150, 排骨飯 120); POS.conf adds a 10% service fee.</summary>
     Shared Sub Order(dish As String)
+        Click(Frm("fm_Order"), Mem(Frm("fm_Order"), "dgv_PrdClass"), "主餐", "dgv_PrdClass_CellClick")
         Click(Frm("fm_Order"), Mem(Frm("fm_Order"), "dgv_PrdName"), dish, "dgv_PrdName_CellClick")
     End Sub
 
@@ -79,17 +82,9 @@ Public Class BillPanelTests
         Click(kb, Mem(kb, "dgv_MainFunction"), key, "dgv_MainFunction_CellClick")
     End Sub
 
-    Public Sub New()
+    ''' <summary>Fresh seed; the main screen's two halves built as Main_Form_Load / Show_Main_Form build them, without the licence check.</summary>
+    Sub Open()
         TestEnv.ResetDb()
-        ' The menu used below: class 飲料 with 紅茶 (100) and 綠茶 (50).
-        Dim db = Frm("Main_Form").fOraCon
-        db.INSERT_SQL_Execute("insert into PRD_CLASS_DEF (PRD_CLASS, CLASS_DESC, SELL_OUT) values ('00001', '飲料', 0)")
-        For Each p In {"00001,紅茶,100", "00002,綠茶,50"}
-            Dim v = p.Split(","c)
-            db.INSERT_SQL_Execute("insert into PRD_MAS (PRD_ID, PRD_NAME, PRD_CH_NAME, PRICE, FREE_FLAG, ORDER_ALONE, SHELF, SELL_OUT, FORCE_FLAVOR, CHK_CUR_QTY) values ('" & v(0) & "','" & v(1) & "','" & v(1) & "'," & v(2) & ",'0',1,'1',0,'0',0)")
-            db.INSERT_SQL_Execute("insert into PRD_GROUP_DEF (PRD_CLASS, PRD_ID, FREE_FLAG) values ('00001','" & v(0) & "','0')")
-        Next
-        ' Main_Form_Load / Show_Main_Form set-up, without the licence check.
         SetMem("GLOBAL", "MachineNO", New IniFile("c:\RES_POS\POS.conf").GetString("機器設定", "機器編號", ""))
         SetMem("GLOBAL", "pSerNo_AddMeal", "")
         SetMem("GLOBAL", "pFlag_AddMeal", False)
@@ -111,6 +106,7 @@ Public Class BillPanelTests
                                             seen.Add(Mem(f, "lbl_Msg").Text)
                                             f.DialogResult = DialogResult.OK
                                         ElseIf f.Modal AndAlso TypeOf f Is fm_40_001_TempSave Then
+                                            Click(f, Mem(f, "dgv_TrkMasList"), held, "dgv_TrkMasList_SelectionChanged")
                                             Run(f, "btn_OK_Click", Nothing, EventArgs.Empty)
                                         End If
                                     Next
@@ -124,57 +120,63 @@ Public Class BillPanelTests
 
     <Fact>
     Public Sub Two_dishes_show_two_lines_and_their_total()
-        Order("紅茶")
-        Order("綠茶")
+        Open()
+        Order("牛肉麵")
+        Order("排骨飯")
         Assert.Equal(2, Grid().Rows.Count)
-        Assert.Equal("綠茶", Grid().CurrentRow.Cells("PRD_NAME").Value)
-        Assert.Equal("150", Lbl("lbl_TOTAL_MON"))
-        Assert.Equal("150", Lbl("lbl_NoReceive"))
+        Assert.Equal("排骨飯", Grid().CurrentRow.Cells("PRD_NAME").Value)
+        Assert.Equal("297", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal("297", Lbl("lbl_NoReceive"))
     End Sub
 
     <Fact>
     Public Sub Delete_removes_the_clicked_line()
-        Order("紅茶")
-        Order("綠茶")
+        Open()
+        Order("牛肉麵")
+        Order("排骨飯")
         Grid().CurrentCell = Grid().Rows(0).Cells("PRD_NAME")
         Run(Bill, "grd_view1_CellClick", Grid(), New DataGridViewCellEventArgs(4, 0))
         Press("刪除餐點")
         Assert.Equal(1, Grid().Rows.Count)
-        Assert.Equal("綠茶", Grid().Rows(0).Cells("PRD_NAME").Value)
-        Assert.Equal("50", Lbl("lbl_TOTAL_MON"))
-        Assert.Equal("刪除餐點：紅茶", Lbl("lbl_msg"))
+        Assert.Equal("排骨飯", Grid().Rows(0).Cells("PRD_NAME").Value)
+        Assert.Equal("132", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal("刪除餐點：牛肉麵", Lbl("lbl_msg"))
     End Sub
 
     <Fact>
     Public Sub X_and_modify_change_the_quantity()
-        Order("紅茶")
+        Open()
+        Order("牛肉麵")
         Press("X", "3")
         Press("修改")
         Assert.Equal(3, CInt(Grid().CurrentRow.Cells("AMOUNT").Value))
-        Assert.Equal("300", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal("495", Lbl("lbl_TOTAL_MON"))
     End Sub
 
     <Fact>
     Public Sub Discount_amount_lowers_the_selected_line()
-        Order("紅茶")
+        Open()
+        Order("牛肉麵")
         Press("折扣金額", "10")
-        Assert.Equal("90", Lbl("lbl_TOTAL_MON"))
-        Assert.Equal(90, CInt(Grid().Rows(0).Cells("TOTAL_MON").Value))
+        Assert.Equal("154", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal(140, CInt(Grid().Rows(0).Cells("TOTAL_MON").Value))
     End Sub
 
     <Fact>
     Public Sub Cash_settles_the_bill_and_shows_the_change()
-        Order("紅茶")
+        Open()
+        Order("牛肉麵")
         Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
         Press("現金/結帳", "500")
         Assert.Equal("1", Q("select FINISHED from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
-        Assert.Contains("找零：400元", Lbl("lbl_msg"))
+        Assert.Contains("找零：335元", Lbl("lbl_msg"))
         Assert.Equal(0, Grid().Rows.Count)
     End Sub
 
     <Fact>
     Public Sub Void_invalidates_the_bill_and_empties_the_panel()
-        Order("紅茶")
+        Open()
+        Order("牛肉麵")
         Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
         Press("刪單")
         Assert.Equal("1", Q("select INVALID from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
@@ -184,14 +186,15 @@ Public Class BillPanelTests
 
     <Fact>
     Public Sub Hold_then_resume_brings_the_bill_back()
-        Order("紅茶")
-        Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
+        Open()
+        Order("牛肉麵")
+        held = Mem("GLOBAL", "pSerNo_AddMeal")
         Press("暫存")
         Assert.Equal(0, Grid().Rows.Count)
-        Assert.Equal("1", Q("select TMP_SAVE from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
+        Assert.Equal("1", Q("select TMP_SAVE from TRAN_MAS_TMP where SER_NO = '" & held & "'").Rows(0)(0).ToString)
         Press("檢視暫存")
-        Assert.Equal(serNo, Mem("GLOBAL", "pSerNo_AddMeal"))
+        Assert.Equal(held, Mem("GLOBAL", "pSerNo_AddMeal"))
         Assert.Equal(1, Grid().Rows.Count)
-        Assert.Equal("100", Lbl("lbl_TOTAL_MON"))
+        Assert.Equal("165", Lbl("lbl_TOTAL_MON"))
     End Sub
 End Class
