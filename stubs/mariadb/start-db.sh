@@ -12,6 +12,10 @@ dir=/tmp/res_pos_mariadb_$port
 sock=$dir/mysqld.sock
 db=$here/004_RestaurantPOSFPayBill/db
 
+# One caller at a time (test runs may start it together).
+exec 9>"$dir.lock"
+flock 9
+
 sql() { mariadb --no-defaults -uroot --socket="$sock" --default-character-set=utf8mb4 "$@"; }
 up() { mariadb-admin --no-defaults -uroot --socket="$sock" ping >/dev/null 2>&1; }
 
@@ -46,7 +50,7 @@ CNF
 fi
 
 if ! up; then
-  setsid mariadbd --defaults-file="$dir/my.cnf" --user="$(id -un)" </dev/null >/dev/null 2>&1 &
+  setsid mariadbd --defaults-file="$dir/my.cnf" --user="$(id -un)" </dev/null >/dev/null 2>&1 9>&- &
   pid=$!
   for _ in $(seq 1 300); do up && break; kill -0 $pid 2>/dev/null || break; sleep 0.1; done
   up || { echo "start-db.sh: MariaDB did not start, see $dir/error.log" >&2; exit 1; }
