@@ -361,27 +361,148 @@ Partial Public Class fm_TrueKeyboard
                     Dim limen As String = Mid(obj.Text, 1, obj.SelectionStart)
                     Dim PartThree As String = Mid(obj.Text, obj.SelectionStart + 1, Len(obj.Text) - obj.SelectionStart)
                     ' LanguageFlag is compared case-sensitively and untrimmed, unlike NumStrFlag.
-                    ' If it matches neither value, nothing is sent, but focus still returns to
+                    ' If it matches neither value, nothing is typed, but focus still returns to
                     ' obj.
                     If LanguageFlag.Equals("TN") Then
-                        ' In TN mode the backtick is sent whether or not shift symbols are on.
-                        SendKeys.Send("`")
+                        ' In TN mode the backtick is typed whether or not shift symbols are on.
+                        obj.SelectedText = "`"
                     ElseIf LanguageFlag.Equals("EN") Then
                         If UpperSymbleFlag.Equals("S") Then
-                            ' A bare "~" means Enter to SendKeys, so the braces are needed to send
-                            ' a literal tilde.
-                            SendKeys.Send("{~}")
+                            obj.SelectedText = "~"
                         Else
-                            SendKeys.Send("`")
+                            obj.SelectedText = "`"
                         End If
                     End If
-                    ' The keystroke goes to whichever control has focus, so focus is handed back
-                    ' to the target field.
+                    ' Focus is handed back to the target field.
                     obj.Focus()
 
                 End If
             End If
         End If
+    End Sub
+#End Region
+
+    '***************************************************************************
+    '描述:   系统函数->按鍵標籤函数
+    '入参：  NONE
+    '返回：  NONE
+    '***************************************************************************
+#Region "按鍵標籤函数"
+    ''' <summary>
+    ''' 描述：字元鍵，把鍵面目前的字(注音鍵取上行)打進 obj 的游標處；非 STR 模式只收數字
+    ''' </summary>
+    Private Sub lbl_Key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        lbl_0.Click, lbl_1.Click, lbl_2.Click, lbl_3.Click, lbl_4.Click, lbl_5.Click, lbl_6.Click, lbl_7.Click, lbl_8.Click, lbl_9.Click, _
+        lbl_A.Click, lbl_B.Click, lbl_C.Click, lbl_D.Click, lbl_E.Click, lbl_F.Click, lbl_G.Click, lbl_H.Click, lbl_I.Click, _
+        lbl_J.Click, lbl_K.Click, lbl_L.Click, lbl_M.Click, lbl_N.Click, lbl_O.Click, lbl_P.Click, lbl_Q.Click, lbl_R.Click, _
+        lbl_S.Click, lbl_T.Click, lbl_U.Click, lbl_V.Click, lbl_W.Click, lbl_X.Click, lbl_Y.Click, lbl_Z.Click, _
+        lbl_Diff.Click, lbl_Amount.Click, lbl_LBrackets.Click, lbl_RBrackets.Click, lbl_LSlope.Click, lbl_Semicolon.Click, _
+        lbl_Quotes.Click, lbl_Comma.Click, lbl_Point.Click, lbl_RSlope.Click, lbl_SP.Click
+        Dim sKey As String = Split(sender.Text, vbCr)(0).Replace("&&", "&")
+        If sender Is lbl_SP Then sKey = " "
+        If NumStrFlag.ToUpper.Trim.Equals("STR") Or IsNumeric(sKey) Then
+            If obj IsNot Nothing Then
+                If Len(obj.Text) < obj.MaxLength Then
+                    obj.Focus()
+                    obj.SelectedText = sKey
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub lbl_BackSp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_BackSp.Click
+        If obj IsNot Nothing Then
+            obj.Focus()
+            If obj.SelectionLength = 0 And obj.SelectionStart > 0 Then
+                obj.SelectionStart = obj.SelectionStart - 1
+                obj.SelectionLength = 1
+            End If
+            obj.SelectedText = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 描述：Enter 及方向鍵送給 obj (lbl_UP 送 {UP}，lbl_Enter 送 {ENTER})
+    ''' </summary>
+    Private Sub lbl_Arrow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        lbl_Enter.Click, lbl_UP.Click, lbl_DOWN.Click, lbl_LEFT.Click, lbl_RIGHT.Click
+        If obj IsNot Nothing Then
+            obj.Focus()
+            SendKeys.Send("{" & Mid(sender.Name, 5).ToUpper & "}")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 描述：只隱藏，obj 保留；再按鍵盤圖示即回來
+    ''' </summary>
+    Private Sub lbl_Hide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Hide.Click
+        Me.Hide()
+    End Sub
+#End Region
+
+    '***************************************************************************
+    '描述:   系统函数->上方符號、中英文切換按钮
+    '入参：  NONE
+    '返回：  NONE
+    '***************************************************************************
+#Region "上方符號、中英文切換按钮"
+    Private Sub lbl_SS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_SS.Click
+        Dim myResourceManager As New ComponentResourceManager(GetType(fm_TrueKeyboard))
+        If UpperSymbleFlag.Equals("S") Then
+            UpperSymbleFlag = "N"
+            lbl_SS.Image = myResourceManager.GetObject("lbl_SS.Image")
+        Else
+            UpperSymbleFlag = "S"
+            lbl_SS.Image = myResourceManager.GetObject("lbl_SSpurple.Image")
+        End If
+        UpperSymble()
+        UpperLower()
+    End Sub
+
+    Private Sub lbl_SW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_SW.Click
+        Dim myResourceManager As New ComponentResourceManager(GetType(fm_TrueKeyboard))
+        If LanguageFlag.Equals("EN") Then
+            ComboBox1.SelectedItem = "TN"
+            lbl_SW.Image = myResourceManager.GetObject("lbl_purple.Image")
+        Else
+            ComboBox1.SelectedItem = "EN"
+            lbl_SW.Image = myResourceManager.GetObject("lbl_SW.Image")
+        End If
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        LanguageFlag = ComboBox1.SelectedItem
+        UpperLanguage()
+    End Sub
+#End Region
+
+    '***************************************************************************
+    '描述:   系统函数->視窗載入、關閉、移動
+    '入参：  NONE
+    '返回：  NONE
+    '***************************************************************************
+#Region "視窗載入、關閉、移動"
+    Private Sub fm_TrueKeyboard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ComboBox1.Items.AddRange(New String() {"EN", "TN"})
+        ComboBox1.SelectedItem = LanguageFlag
+    End Sub
+
+    Private Sub fm_TrueKeyboard_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' 描述：按住 Move 拖動鍵盤，放開即停
+    ''' </summary>
+    Private Sub btn_Move_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btn_Move1.MouseDown, btn_Move2.MouseDown
+        FormX = MousePosition.X - Me.Left
+        FormY = MousePosition.Y - Me.Top
+        MoveFlag = True
+        Do While MoveFlag
+            Me.Location = New Point(MousePosition.X - FormX, MousePosition.Y - FormY)
+            Application.DoEvents()
+            MoveFlag = (Control.MouseButtons = Windows.Forms.MouseButtons.Left)
+        Loop
     End Sub
 #End Region
 
