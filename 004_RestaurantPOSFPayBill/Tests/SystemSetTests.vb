@@ -1,0 +1,137 @@
+Imports System.Reflection
+
+''' <summary>Reaches the program's default form instances, controls and private handlers from the tests; closes fm_Message dialogs.</summary>
+Public Class SysUi
+    Public Shared Msgs As New List(Of String)
+    <ThreadStatic> Private Shared Closer As Timer
+
+    ''' <summary>The program's My.Forms default instance of the named form (this thread's).</summary>
+    Public Shared Function Dflt(ByVal name As String) As Object
+        Dim myp As Type = GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.My.MyProject")
+        Dim forms As Object = myp.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return forms.GetType().GetProperty(name).GetValue(forms)
+    End Function
+
+    Public Shared Function Ctl(ByVal f As Control, ByVal name As String) As Object
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Calls a private member of the form, (sender, EventArgs.Empty) for an event handler.</summary>
+    Public Shared Function Run(ByVal f As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Dim m As MethodInfo = f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        If args.Length = 0 AndAlso m.GetParameters().Length = 2 Then args = {Nothing, EventArgs.Empty}
+        Return m.Invoke(f, args)
+    End Function
+
+    ''' <summary>Clicks the grid cell holding text, as a user does.</summary>
+    Public Shared Sub ClickCell(ByVal f As Object, ByVal grid As String, ByVal text As String)
+        Dim g As DataGridView = Ctl(f, grid)
+        For Each r As DataGridViewRow In g.Rows
+            For Each c As DataGridViewCell In r.Cells
+                If CStr(c.FormattedValue) = text Then
+                    g.CurrentCell = c
+                    Run(f, g.Name & "_CellClick", g, New DataGridViewCellEventArgs(c.ColumnIndex, r.Index))
+                    Return
+                End If
+            Next
+        Next
+        Throw New ArgumentException(text & " not in " & grid)
+    End Sub
+
+    ''' <summary>From now on every fm_Message is answered OK at once; its text goes to Msgs.</summary>
+    Public Shared Sub AutoOk()
+        Msgs.Clear()
+        If Closer Is Nothing Then Closer = New Timer With {.Interval = 50, .Enabled = True} : AddHandler Closer.Tick, AddressOf Closer_Tick
+    End Sub
+
+    Private Shared Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.OfType(Of fm_Message)().ToList()
+            Msgs.Add(CStr(Ctl(f, "lbl_Msg").Text))
+            f.DialogResult = DialogResult.OK
+        Next
+    End Sub
+
+    ''' <summary>Main_Form shown (ordering screen built, default user logged in) on this thread.</summary>
+    Public Shared Function MainUp() As Object
+        TestEnv.Start()
+        AutoOk()
+        Dim m As Object = Dflt("Main_Form")
+        If Not m.Visible Then m.Show()
+        Application.DoEvents()
+        Return m
+    End Function
+
+    Public Shared Function Sql(ByVal s As String) As DataTable
+        Dim ds As New DataSet
+        Dflt("Main_Form").fOraCon.SELECT_SQL_Execute(ds, s)
+        Return ds.Tables(0)
+    End Function
+End Class
+
+Public Class SystemSetTests
+    Inherits SysUi
+
+    ''' <summary>Presses 系統設定 on the keypad's function grid.</summary>
+    Private Function OpenMenu() As Form
+        Dim kb As Object = Dflt("fm_SuperKeyBoard")
+        If Not kb.IsHandleCreated Then kb.Show()
+        ClickCell(kb, "dgv_MainFunction", "系統設定")
+        Application.DoEvents()
+        Return Dflt("fm_SystemSet")
+    End Function
+
+    <Fact>
+    Public Sub SystemSet_key_docks_the_menu_and_its_Back_strip_over_the_ordering_screen()
+        Dim m As Form = MainUp()
+        Dim menu As Form = OpenMenu()
+        Assert.Same(m, menu.Parent)
+        Assert.True(menu.Visible)
+        Assert.False(Ctl(m, "SplitContainer1").Visible)
+        Assert.Same(menu, Dflt("fm_SystemSet_r").Parent)
+        Assert.Equal(16, CType(Ctl(menu, "dgv_SysDef"), DataGridView).Rows.Cast(Of DataGridViewRow).Sum(Function(r) r.Cells.Count))
+        Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
+    End Sub
+
+    <Fact>
+    Public Sub A_screen_is_refused_without_its_right()
+        Dim m As Object = MainUp()
+        Dim menu As Form = OpenMenu()
+        Dim pcode As String = Sql("select PCODE from POS_PROG where PNAME = '班別設定'").Rows(0)(0)
+        Dim rights As DataTable = GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetField("Q_Line_User").GetValue(Nothing)
+        For Each r As DataRow In rights.Select("PCODE='" & pcode & "'") : rights.Rows.Remove(r) : Next
+        ClickCell(menu, "dgv_SysDef", "班別設定")
+        Assert.False(Dflt("fm_09_001_ShiftDef").Visible)
+        Assert.Contains("無使用權限!", Application.OpenForms.OfType(Of fm_PopupMessage).Select(Function(p) CStr(Ctl(p, "lbl_Msg").Text)))
+        Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
+    End Sub
+
+    <Fact>
+    Public Sub Back_returns_to_the_ordering_screen()
+        Dim m As Form = MainUp()
+        Dim menu As Form = OpenMenu()
+        Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
+        Application.DoEvents()
+        Assert.True(menu.IsDisposed)
+        Assert.True(Ctl(m, "SplitContainer1").Visible)
+        Assert.Same(Ctl(m, "SplitContainer1").Panel2, Dflt("fm_Order").Parent)
+        Assert.True(Dflt("fm_Order").Visible)
+    End Sub
+
+    ''' <summary>Every listed screen opens from the menu (and is photographed when SHOTS names a folder).</summary>
+    <Fact>
+    Public Sub Every_listed_screen_opens_from_the_menu()
+        Dim m As Form = MainUp()
+        Dim menu As Form = OpenMenu()
+        Dim g As DataGridView = Ctl(menu, "dgv_SysDef")
+        For Each name As String In g.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)).Select(Function(c) CStr(c.Value)).ToList()
+            ClickCell(menu, "dgv_SysDef", name)
+            Application.DoEvents()
+            Dim f As Form = m.Controls(0)
+            Assert.NotSame(menu, f)
+            Assert.True(f.Visible)
+            If Environ("SHOTS") <> "" Then Process.Start("import", "-window root " & Environ("SHOTS") & "/" & f.Name & ".png").WaitForExit()
+            f.Close()
+        Next
+        Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
+    End Sub
+End Class
