@@ -12,6 +12,14 @@ Public Class SysUi
         Return forms.GetType().GetProperty(name).GetValue(forms)
     End Function
 
+    ''' <summary>Calls a member of module [GLOBAL], or reads its field.</summary>
+    Public Shared Function Glob(ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Dim t As Type = GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.GLOBAL")
+        Dim m As MethodInfo = t.GetMethod(name)
+        If m Is Nothing Then Return t.GetField(name).GetValue(Nothing)
+        Return m.Invoke(Nothing, args)
+    End Function
+
     Public Shared Function Ctl(ByVal f As Control, ByVal name As String) As Object
         Return f.Controls.Find(name, True)(0)
     End Function
@@ -97,7 +105,7 @@ Public Class SystemSetTests
         Dim m As Object = MainUp()
         Dim menu As Form = OpenMenu()
         Dim pcode As String = Sql("select PCODE from POS_PROG where PNAME = '班別設定'").Rows(0)(0)
-        Dim rights As DataTable = GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetField("Q_Line_User").GetValue(Nothing)
+        Dim rights As DataTable = Glob("Q_Line_User")
         For Each r As DataRow In rights.Select("PCODE='" & pcode & "'") : rights.Rows.Remove(r) : Next
         ClickCell(menu, "dgv_SysDef", "班別設定")
         Assert.False(Dflt("fm_09_001_ShiftDef").Visible)

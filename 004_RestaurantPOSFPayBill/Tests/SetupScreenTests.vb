@@ -1,0 +1,141 @@
+''' <summary>The setup screens of the system-settings menu: one test per job, through each screen's own handlers.</summary>
+Public Class SetupScreenTests
+    Inherits SysUi
+
+    ''' <summary>Shows the screen's default instance as the menu does, with the default user's rights loaded.</summary>
+    Private Function Open(ByVal name As String) As Form
+        TestEnv.Start()
+        AutoOk()
+        Dim m As Object = Dflt("Main_Form")
+        Glob("CreatTable_Q_Line_User")
+        m.Login_Default()
+        m.Priv_Reload(Sql("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0))
+        Dim f As Form = Dflt(name)
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Sub SetText(ByVal f As Form, ByVal ParamArray pairs() As String)
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            Ctl(f, pairs(i)).Text = pairs(i + 1)
+        Next
+    End Sub
+
+    Private Sub SelectRow(ByVal f As Form, ByVal grid As String, ByVal col As String, ByVal value As String)
+        Dim g As DataGridView = Ctl(f, grid)
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(col).Value) = value).Cells(col)
+    End Sub
+
+    Private Function Cnt(ByVal where As String) As Integer
+        Return CInt(Sql("select count(*) from " & where).Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub Shift_definitions_add_edit_delete()
+        Dim f As Form = Open("fm_09_001_ShiftDef")
+        Run(f, "btn_AddShift_Click")
+        SetText(f, "txt_Add_ShiftNo", "9", "txt_Add_ShiftName", "夜班", "cmb_Add_ST_Hour", "22", "cmb_Add_ET_Hour", "23")
+        Run(f, "btn_Add_OK_Click")
+        Assert.Equal("22:00", Sql("select START_TIME from SHIFT_DEF where SHIFT_NO = 9").Rows(0)(0))
+        SelectRow(f, "grd_ShiftDef", "SHIFT_NO", "9")
+        Run(f, "btn_EditShift_Click")
+        SetText(f, "txt_Edit_ShiftName", "宵夜班")
+        Run(f, "btn_Edit_OK_Click")
+        Assert.Equal("宵夜班", Sql("select SHIFT_NAME from SHIFT_DEF where SHIFT_NO = 9").Rows(0)(0))
+        SelectRow(f, "grd_ShiftDef", "SHIFT_NO", "9")
+        Run(f, "btn_DelShift_Click")
+        Assert.Equal(0, Cnt("SHIFT_DEF where SHIFT_NO = 9"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Store_data_is_saved()
+        Dim f As Form = Open("fm_31_001_StoreContact")
+        SetText(f, "txt_StoreName", "測試餐廳", "txt_Branch", "總店", "txt_BranchID", "001")
+        Run(f, "btn_OK_Click")
+        Assert.Equal("測試餐廳", Sql("select STORE_NAME from STN_DEF").Rows(0)(0))
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Stock_quantities_are_saved()
+        Dim f As Form = Open("fm_34_001_StoreControl")
+        Dim id As String = Ctl(f, "lbl_PrdID").Text
+        SetText(f, "txt_CurQty", "20", "txt_SafeQty", "5")
+        Run(f, "btn_Edit_Click")
+        Assert.Equal(20, CInt(Sql("select CUR_QTY from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub History_purge_keeps_the_last_year()
+        Dim f As Form = Open("fm_37_001_HistoryData")
+        Dim m As Object = Dflt("Main_Form")
+        m.fOraCon.INSERT_SQL_Execute("insert into TRACE_LOG (LOG_TIME) values (SYSDATE - 800)")
+        m.fOraCon.INSERT_SQL_Execute("insert into TRACE_LOG (LOG_TIME) values (SYSDATE)")
+        ClickCell(f, "dgv_TableList", "TRACE_LOG")
+        Dim d As DateTimePicker = Ctl(f, "dtp_Date")
+        Dim limit As Date = d.Value
+        d.Value = Now
+        Run(f, "btn_OK_Click")
+        Assert.Contains("請選擇一年以前的日期！", Msgs)
+        Assert.Equal(limit, d.Value)
+        Run(f, "btn_OK_Click")
+        Assert.Contains("資料刪除完成!", Msgs)
+        Assert.Equal(0, Cnt("TRACE_LOG where LOG_TIME < SYSDATE - 365"))
+        Assert.NotEqual(0, Cnt("TRACE_LOG"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Invoice_ranges_add_query_delete()
+        Dim f As Form = Open("fm_38_001_RCPT_Intvl_Set")
+        CType(Ctl(f, "cmbMonth"), ComboBox).SelectedIndex = (Now.Month - 1) \ 2
+        SetText(f, "txtNoStart", "ZZ12345000", "txtNoEnd", "ZZ12345249")
+        Run(f, "btnInsert_Click")
+        Assert.Equal(1, Cnt("RCPT_SERIAL_NO where SERIAL_START = 'ZZ12345000'"))
+        CType(Ctl(f, "grdData"), DataGridView).DataSource = Nothing
+        Run(f, "btnQry_Click")
+        SelectRow(f, "grdData", "SERIAL_START", "ZZ12345000")
+        Run(f, "btn_Delete_Click")
+        Assert.Equal(0, Cnt("RCPT_SERIAL_NO where SERIAL_START = 'ZZ12345000'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Backup_schedule_is_saved_and_retention_capped_at_30_days()
+        Dim f As Form = Open("fm_41_001_ExportDataBase")
+        Run(f, "TabControl1_SelectedIndexChanged")
+        SetText(f, "cmb_Backup_Hour", "02", "cmb_Backup_Min", "30", "txt_RetainTime", "31")
+        Run(f, "btn_OK2_Click")
+        Assert.Contains("每日備份檔保留天數不可大於30天!", Msgs)
+        SetText(f, "txt_RetainTime", "7")
+        Run(f, "btn_OK2_Click")
+        Dim r As DataRow = Sql("select BACKUP_TIME, RETAIN_TIME from DB_BACKUP").Rows(0)
+        Assert.Equal("0230", r(0))
+        Assert.Equal("7", CStr(r(1)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VIP_members_add_search_edit_delete()
+        Dim f As Form = Open("fm_14_001_VIPDef")
+        Run(f, "btn_Insert_Click")
+        Dim no As String = Ctl(f, "txt_VipNo").Text
+        SetText(f, "txt_Name", "王小明", "txt_Cellphone", "0912345678")
+        Run(f, "btn_ok_Click")
+        SetText(f, "txt_Name1", "王小明")
+        Run(f, "btn_Search_Click")
+        Dim g As DataGridView = Ctl(f, "grd_vipmbr")
+        Assert.Equal(no, g.Rows(0).Cells("VIP_NO").Value)
+        Run(f, "btn_Edit_Click")
+        SetText(f, "txt_Name", "王大明")
+        Run(f, "btn_ok_Click")
+        Assert.Equal("王大明", Sql("select VIP_NAME from VIP_DATA where VIP_NO = '" & no & "'").Rows(0)(0))
+        SelectRow(f, "grd_vipmbr", "VIP_NO", no)
+        Run(f, "btn_Delete_Click")
+        Assert.Equal(0, Cnt("VIP_DATA where VIP_NO = '" & no & "'"))
+        f.Close()
+    End Sub
+End Class
