@@ -138,4 +138,55 @@ Public Class SetupScreenTests
         Assert.Equal(0, Cnt("VIP_DATA where VIP_NO = '" & no & "'"))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub VIP_manual_entry_adds_points()
+        Dim f As Form = Open("fm_15_001_VIPTransMainten")
+        Dim m As Object = Dflt("Main_Form")
+        m.fOraCon.DELETE_SQL_Execute("delete from VIP_TRANS where VIP_NO = '99999999'")
+        m.fOraCon.DELETE_SQL_Execute("delete from VIP_DATA where VIP_NO = '99999999'")
+        m.fOraCon.INSERT_SQL_Execute("insert into VIP_DATA (VIP_NO, VIP_NAME, LST_UPT) values ('99999999', '補登', SYSDATE)")
+        SetText(f, "txt_VipNo", "99999999")
+        Run(f, "btn_Qry_Click")
+        Run(f, "btn_Add_Click")
+        SetText(f, "txt_Add_Credit", "5", "txt_Add_Mon", "100")
+        Run(f, "Button1_Click")
+        Assert.Equal(5, CInt(Sql("select BALANCE from VIP_DATA where VIP_NO = '99999999'").Rows(0)(0)))
+        Assert.Equal(1, Cnt("VIP_TRANS where VIP_NO = '99999999' and MANUAL = 1 and MON = 100"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Flavour_groups_and_items_add_and_delete()
+        Dim f As Form = Open("fm_12_001_PrescriptionDef")
+        Run(f, "btn_GroupInsert_Click")
+        SetText(f, "txt_NewGroupName", "測試辣度")
+        Run(f, "btn_OK_Click")
+        Dim cls As String = Sql("select FLAVOR_CLASS from FLAVOR_CLASS_DEF where DESCPT = '測試辣度'").Rows(0)(0)
+        ClickCell(f, "dgv_FlavorGroup", "測試辣度")
+        Run(f, "btn_ItemInsert_Click")
+        SetText(f, "txt_NewGroupName", "小辣")
+        Run(f, "btn_OK_Click")
+        Assert.Equal(1, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "' and DESCPT = '小辣'"))
+        Run(f, "btn_GroupDelete_Click")
+        Assert.Equal(0, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "'") + Cnt("FLAVOR_CLASS_DEF where FLAVOR_CLASS = '" & cls & "'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Product_classes_add_edit_delete()
+        Dim f As Form = Open("fm_10_004_PrdClass_Def")
+        Run(f, "btn_AddPrdClass_Click")
+        Dim id As String = Ctl(f, "txt_Add_PrdClass").Text
+        SetText(f, "txt_Add_ClassDesc", "測試餐別")
+        Ctl(f, "rdi_Add_NonSELL_OUT").Checked = True
+        Run(f, "btn_Add_OK_Click")
+        Assert.Equal("測試餐別", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS = '" & id & "'").Rows(0)(0))
+        ClickCell(f, "dgv_PrdClass", "測試餐別")
+        SetText(f, "txt_Edit_ClassDesc", "測試甜點")
+        Run(f, "btn_EditPrdClass_Click")
+        Assert.Equal("測試甜點", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS = '" & id & "'").Rows(0)(0))
+        Run(f, "btn_DelPrdClass_Click")
+        Assert.Equal(0, Cnt("PRD_CLASS_DEF where PRD_CLASS = '" & id & "'"))
+        f.Close()
+    End Sub
 End Class
