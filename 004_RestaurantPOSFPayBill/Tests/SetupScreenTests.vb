@@ -189,4 +189,22 @@ Public Class SetupScreenTests
         Assert.Equal(0, Cnt("PRD_CLASS_DEF where PRD_CLASS = '" & id & "'"))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub Products_add_and_edit()
+        Dim f As Form = Open("fm_10_001_PrdDef")
+        ClickCell(f, "dgv_PrdClass", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS <> '00000' order by PRD_CLASS").Rows(0)(0))
+        Run(f, "btn_AddPrd_Click")
+        Dim id As String = Ctl(f, "txt_Add_PrdID").Text
+        SetText(f, "txt_Add_PrdName", "測試牛排" & id, "txt_Add_PrdChName", "牛排", "txt_Add_Price", "250")
+        For Each r As String In {"Shelf", "OrderAloneEnable", "NonSELL_OUT", "FreeFlagDisable", "NonCHK_CUR_QTY", "NonFORCE_FLAVOR", "NonPrtPrompt"}
+            Ctl(f, "rdi_Add_" & r).Checked = True
+        Next
+        Run(f, "btn_Add_OK_Click")
+        Assert.Equal(250, CInt(Sql("select PRICE from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
+        ClickCell(f, "dgv_PrdName", "測試牛排" & id)
+        SetText(f, "txt_Edit_Price", "260")
+        Run(f, "btn_EditPrd_Click")
+        Assert.Equal(260, CInt(Sql("select PRICE from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
+        f.Close()
+    End Sub
 End Class
