@@ -207,4 +207,45 @@ Public Class SetupScreenTests
         Assert.Equal(260, CInt(Sql("select PRICE from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub VIP_discount_rule_for_a_product()
+        Dim f As Form = Open("fm_16_001_VIPDiscSet")
+        CType(Ctl(f, "TabControl"), TabControl).SelectedIndex = 2
+        Run(f, "btn_Edit_Click")
+        Dim id As String = Ctl(f, "txt_Prd_ID").Text
+        SetText(f, "txt_DiscMon", "0", "txt_DiscPrecent", "10")
+        Run(f, "btn_OK_Click")
+        Assert.Equal(10, CInt(Sql("select DISC_PRECENT from VIP_DISC_DEF where VIP_DISC_TYPE = 2 and PRD_ID = '" & id & "'").Rows(0)(0)))
+        Dflt("Main_Form").fOraCon.DELETE_SQL_Execute("delete from VIP_DISC_DEF where PRD_ID = '" & id & "'")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Time_discount_by_weekday()
+        Dim f As Form = Open("fm_30_001_Prd_DISC")
+        Dim p As DataRow = Sql("select c.CLASS_DESC, m.PRD_CH_NAME, m.PRD_ID from PRD_MAS m, PRD_GROUP_DEF g, PRD_CLASS_DEF c where m.PRD_ID = g.PRD_ID and g.PRD_CLASS = c.PRD_CLASS and c.PRD_CLASS <> '00000' order by m.PRD_ID").Rows(0)
+        Run(f, "btn_Week_Click")
+        Ctl(f, "chb_Week1").Checked = True
+        Ctl(f, "rob_DiffMon").Checked = True
+        SetText(f, "txt_DiscPrice", "10")
+        ClickCell(f, "dgv_PrdClass", p(0))
+        ClickCell(f, "dgv_PrdName", p(1))
+        Run(f, "btn_OK_Click")
+        Assert.Equal(1, Cnt("PRD_DISC_DEF where TIME_UNIT = '3' and START_TIME = '1' and DISC_MON = 10 and PRD_ID = '" & p(2) & "'"))
+        Dflt("Main_Form").fOraCon.DELETE_SQL_Execute("delete from PRD_DISC_DEF where PRD_ID = '" & p(2) & "'")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Users_are_added_with_a_role()
+        Dim f As Form = Open("frm_PRIV_UserSet")
+        Dim t As TreeView = Ctl(f, "TreeView_Role")
+        t.SelectedNode = t.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "使用者")
+        Run(f, "B_Add_Click")
+        SetText(f, "TXT_ADDNAME", "amy", "txt_pass", "1", "txt_Add_EmpTEL", "0212345678")
+        CType(Ctl(f, "cmb_ROLE_NAME"), ComboBox).SelectedIndex = 0
+        Run(f, "BTN_OK_Click")
+        Assert.Equal(1, Cnt("POS_ACCOUNT a, POS_PRIV_ROLE r, EMPLOYEE_DATA e where a.UNAME = 'amy' and a.KIND = 'E' and r.UCODE = a.UCODE and e.EMPLOYEE_ID = a.UCODE"))
+        f.Close()
+    End Sub
 End Class
