@@ -248,4 +248,20 @@ Public Class SetupScreenTests
         Assert.Equal(1, Cnt("POS_ACCOUNT a, POS_PRIV_ROLE r, EMPLOYEE_DATA e where a.UNAME = 'amy' and a.KIND = 'E' and r.UCODE = a.UCODE and e.EMPLOYEE_ID = a.UCODE"))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub Roles_are_added_with_rights()
+        Dim f As Form = Open("frm_PRIV_UserSet")
+        Dim t As TreeView = Ctl(f, "TreeView_Role")
+        t.SelectedNode = t.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "角色")
+        InputText = "收銀" & Now.Ticks Mod 1000
+        Run(f, "B_Add_Click")
+        Dim r As Form = Dflt("frm_PRIV_RoleData")
+        CType(Ctl(r, "ListBox1"), ListBox).SelectedIndex = 0
+        Run(r, "B_AddOne_Click")
+        Ctl(r, "CB1").Checked = True
+        Run(r, "B_SetPriv_Click")
+        Run(r, "B_OK_Click")
+        Assert.Equal(1, Cnt("POS_PRIV p, ROLE_DEF d where p.ROLE_ID = d.ROLE_ID and d.ROLE_NAME = '" & InputText & "' and p.P_QUERY = 'Y' and p.P_EXEC = 'N'"))
+        f.Close()
+    End Sub
 End Class

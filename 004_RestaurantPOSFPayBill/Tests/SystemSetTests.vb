@@ -3,6 +3,8 @@ Imports System.Reflection
 ''' <summary>Reaches the program's default form instances, controls and private handlers from the tests; closes fm_Message dialogs.</summary>
 Public Class SysUi
     Public Shared Msgs As New List(Of String)
+    ''' <summary>What the closer types into an fm_InputMessage before pressing OK.</summary>
+    Public Shared InputText As String = ""
     <ThreadStatic> Private Shared Closer As Timer
 
     ''' <summary>The program's My.Forms default instance of the named form (this thread's).</summary>
@@ -46,7 +48,7 @@ Public Class SysUi
         Throw New ArgumentException(text & " not in " & grid)
     End Sub
 
-    ''' <summary>From now on every fm_Message is answered OK at once; its text goes to Msgs.</summary>
+    ''' <summary>From now on every fm_Message is answered OK at once (its text goes to Msgs), every fm_InputMessage with InputText.</summary>
     Public Shared Sub AutoOk()
         Msgs.Clear()
         If Closer Is Nothing Then Closer = New Timer With {.Interval = 50, .Enabled = True} : AddHandler Closer.Tick, AddressOf Closer_Tick
@@ -56,6 +58,10 @@ Public Class SysUi
         For Each f As Form In Application.OpenForms.OfType(Of fm_Message)().ToList()
             Msgs.Add(CStr(Ctl(f, "lbl_Msg").Text))
             f.DialogResult = DialogResult.OK
+        Next
+        For Each f As Form In Application.OpenForms.OfType(Of fm_InputMessage)().ToList()
+            Ctl(f, "txt_input").Text = InputText
+            Run(f, "btn_Ok_Click")
         Next
     End Sub
 
