@@ -223,7 +223,7 @@ Public Class SetupScreenTests
     <Fact>
     Public Sub Time_discount_by_weekday()
         Dim f As Form = Open("fm_30_001_Prd_DISC")
-        Dim p As DataRow = Sql("select c.CLASS_DESC, m.PRD_CH_NAME, m.PRD_ID from PRD_MAS m, PRD_GROUP_DEF g, PRD_CLASS_DEF c where m.PRD_ID = g.PRD_ID and g.PRD_CLASS = c.PRD_CLASS and c.PRD_CLASS <> '00000' order by m.PRD_ID").Rows(0)
+        Dim p As DataRow = Sql("select c.CLASS_DESC, m.PRD_CH_NAME, m.PRD_ID from PRD_MAS m, PRD_GROUP_DEF g, PRD_CLASS_DEF c where m.PRD_ID = g.PRD_ID and g.PRD_CLASS = c.PRD_CLASS and c.PRD_CLASS <> '00000' and m.ORDER_ALONE = 1 order by m.PRD_ID").Rows(0)
         Run(f, "btn_Week_Click")
         Ctl(f, "chb_Week1").Checked = True
         Ctl(f, "rob_DiffMon").Checked = True
@@ -259,6 +259,7 @@ Public Class SetupScreenTests
         CType(Ctl(r, "ListBox1"), ListBox).SelectedIndex = 0
         Run(r, "B_AddOne_Click")
         Ctl(r, "CB1").Checked = True
+        Ctl(r, "CB5").Checked = False
         Run(r, "B_SetPriv_Click")
         Run(r, "B_OK_Click")
         Assert.Equal(1, Cnt("POS_PRIV p, ROLE_DEF d where p.ROLE_ID = d.ROLE_ID and d.ROLE_NAME = '" & InputText & "' and p.P_QUERY = 'Y' and p.P_EXEC = 'N'"))

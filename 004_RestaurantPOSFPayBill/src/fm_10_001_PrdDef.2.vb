@@ -132,6 +132,8 @@ Partial Public Class fm_10_001_PrdDef
     Private Sub Fun_ClickPrdClassList()
         ' The cell holds CLASS_DESC text, not the class code, so the code is requested through
         ' Get_Dsc. Padding cells hold "".
+        ' Mono's grid leaves no current cell when rows are added to its bound table.
+        If dgv_PrdClass.CurrentCell Is Nothing Then dgv_PrdClass.CurrentCell = dgv_PrdClass(0, 0)
         FPRD_CLASS = Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value)
 
         Show_PrdName(FPRD_CLASS)
@@ -154,6 +156,8 @@ Partial Public Class fm_10_001_PrdDef
     End Sub
 
     Private Sub Fun_ClickPrdNameList()
+        ' Mono's grid leaves no current cell when rows are added to its bound table.
+        If dgv_PrdName.CurrentCell Is Nothing Then dgv_PrdName.CurrentCell = dgv_PrdName(0, 0)
         FPRD_ID = Get_Dsc("PRD_ID", "PRD_MAS", "PRD_NAME", dgv_PrdName.CurrentRow.Cells(dgv_PrdName.CurrentCell.ColumnIndex).Value)
         Show_PrdNameInfo(FPRD_CLASS, FPRD_ID, dgv_PrdName.CurrentRow.Cells(dgv_PrdName.CurrentCell.ColumnIndex).Value)
 
@@ -482,6 +486,8 @@ Partial Public Class fm_10_001_PrdDef
 
     Private Sub Fun_ClickFlavorGroupList()
         ' The cell holds the group's DESCPT text, not its FLAVOR_CLASS code.
+        ' Mono's grid leaves no current cell when rows are added to its bound table.
+        If dgv_FlavorGroup.CurrentCell Is Nothing Then dgv_FlavorGroup.CurrentCell = dgv_FlavorGroup(0, 0)
         FFLAVOR_CLASS = Get_Dsc("FLAVOR_CLASS", "FLAVOR_CLASS_DEF", "DESCPT", dgv_FlavorGroup.CurrentRow.Cells(dgv_FlavorGroup.CurrentCell.ColumnIndex).Value)
         Show_FlavorItem(FFLAVOR_CLASS)
     End Sub

@@ -226,10 +226,9 @@ Partial Public Class fm_10_001_PrdDef
                 ' SPRD_ID is set to the clicked dish before the flavour groups are loaded.
                 SPRD_ID = FPRD_ID
                 ShowFlavorGroup()
-                ' This relies on dgv_FlavorGroup having a current cell once ShowFlavorGroup has
-                ' run. The items shown are for that group, not one the user picked.
-                FFLAVOR_CLASS = Get_Dsc("FLAVOR_CLASS", "FLAVOR_CLASS_DEF", "DESCPT", dgv_FlavorGroup.CurrentRow.Cells(dgv_FlavorGroup.CurrentCell.ColumnIndex).Value)
-                Show_FlavorItem(FFLAVOR_CLASS)
+                ' The items shown are for the first group (none without groups), not one the user
+                ' picked.
+                If dgv_FlavorGroup.RowCount > 0 Then Fun_ClickFlavorGroupList()
                 btn_Edit_FORCE_FLAVOR.Enabled = True
 
                 gpb_PrdInfo.Visible = True

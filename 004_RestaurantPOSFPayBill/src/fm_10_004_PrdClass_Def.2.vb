@@ -92,6 +92,8 @@ Partial Public Class fm_10_004_PrdClass_Def
     Private Sub Fun_ClickPrdClassList()
         ' A tile holds only the description, so the category code is looked up from CLASS_DESC.
         ' This assumes one description maps to one category.
+        ' Mono's grid leaves no current cell when rows are added to its bound table.
+        If dgv_PrdClass.CurrentCell Is Nothing Then dgv_PrdClass.CurrentCell = dgv_PrdClass(0, 0)
         FPRD_CLASS = Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value)
         FPRD_CLASS_NAME = dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value
 

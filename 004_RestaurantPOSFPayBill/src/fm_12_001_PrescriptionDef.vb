@@ -108,6 +108,8 @@ Public Class fm_12_001_PrescriptionDef
     Private Sub Fun_ClickFlavorGroupList()
         ' Groups are found by name, so this relies on DESCPT being unique among groups, which the
         ' insert and edit paths check.
+        ' Mono's grid leaves no current cell when rows are added to its bound table.
+        If dgv_FlavorGroup.CurrentCell Is Nothing Then dgv_FlavorGroup.CurrentCell = dgv_FlavorGroup(0, 0)
         FFLAVOR_CLASS = Get_Dsc("FLAVOR_CLASS", "FLAVOR_CLASS_DEF", "DESCPT", dgv_FlavorGroup.CurrentRow.Cells(dgv_FlavorGroup.CurrentCell.ColumnIndex).Value)
         FFCOLOR = Get_Dsc("COLOR", "FLAVOR_CLASS_DEF", "DESCPT", dgv_FlavorGroup.CurrentRow.Cells(dgv_FlavorGroup.CurrentCell.ColumnIndex).Value)
         Dim ix As Integer
