@@ -65,15 +65,25 @@ Public Class SysUi
         Next
     End Sub
 
-    ''' <summary>Main_Form shown (ordering screen built, default user logged in) on this thread.</summary>
+    ''' <summary>Main_Form shown (ordering screen built, default user logged in, licence screen passed unregistered) on this thread.</summary>
     Public Shared Function MainUp() As Object
         TestEnv.Start()
         AutoOk()
         Dim m As Object = Dflt("Main_Form")
         If Not m.Visible Then m.Show()
+        ' Unregistered: the activation screen covers Main_Form; continue unregistered as a user does.
+        For Each a As Form In CType(m, Form).Controls.OfType(Of fm_InputActiveCode)().ToList()
+            Run(a, "btn_Ignore_Click")
+        Next
         Application.DoEvents()
         Return m
     End Function
+
+    ''' <summary>Screenshot of the X display into folder $SHOTS, when set.</summary>
+    Public Shared Sub Shot(ByVal name As String)
+        Application.DoEvents()
+        If Environ("SHOTS") <> "" Then Process.Start("import", "-window root " & Environ("SHOTS") & "/" & name & ".png").WaitForExit()
+    End Sub
 
     Public Shared Function Sql(ByVal s As String) As DataTable
         Dim ds As New DataSet
@@ -114,9 +124,11 @@ Public Class SystemSetTests
         Dim rights As DataTable = Glob("Q_Line_User")
         For Each r As DataRow In rights.Select("PCODE='" & pcode & "'") : rights.Rows.Remove(r) : Next
         ClickCell(menu, "dgv_SysDef", "班別設定")
-        Assert.False(Dflt("fm_09_001_ShiftDef").Visible)
-        Assert.Contains("無使用權限!", Application.OpenForms.OfType(Of fm_PopupMessage).Select(Function(p) CStr(Ctl(p, "lbl_Msg").Text)))
+        Dim opened As Boolean = Dflt("fm_09_001_ShiftDef").Visible
+        Dim popups As List(Of String) = Application.OpenForms.OfType(Of fm_PopupMessage).Select(Function(p) CStr(Ctl(p, "lbl_Msg").Text)).ToList()
         Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
+        Assert.False(opened)
+        Assert.Contains("無使用權限!", popups)
     End Sub
 
     <Fact>
@@ -137,15 +149,17 @@ Public Class SystemSetTests
         Dim m As Form = MainUp()
         Dim menu As Form = OpenMenu()
         Dim g As DataGridView = Ctl(menu, "dgv_SysDef")
+        Shot("00_menu")
         For Each name As String In g.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)).Select(Function(c) CStr(c.Value)).ToList()
             ClickCell(menu, "dgv_SysDef", name)
             Application.DoEvents()
             Dim f As Form = m.Controls(0)
             Assert.NotSame(menu, f)
             Assert.True(f.Visible)
-            If Environ("SHOTS") <> "" Then Process.Start("import", "-window root " & Environ("SHOTS") & "/" & f.Name & ".png").WaitForExit()
+            Shot(f.Name)
             f.Close()
         Next
         Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
+        Shot("99_back")
     End Sub
 End Class

@@ -39,9 +39,10 @@ Partial Public Class fm_SuperKeyBoard
 
     Dim temp_AutoW As Integer                   ' D & W Size
     ''' <summary>
-    ''' VB array bounds are inclusive, so each array holds 100 entries, indexes 0 to 99.
+    ''' VB array bounds are inclusive, so each array holds 100 entries, indexes 0 to 99. temp_pp is
+    ''' shared like the popup counts, so popups still open from a closed keypad stay in the stack.
     ''' </summary>
-    Dim temp_pp(99) As fm_PopupMessage        ' 宣告 PopupMessage 表單
+    Shared temp_pp(99) As fm_PopupMessage        ' 宣告 PopupMessage 表單
     Dim temp_msg(99) As String                 ' 顯示訊息
 
     Dim fCREDIT_CARD As String                  ' 請單  信用卡資料
