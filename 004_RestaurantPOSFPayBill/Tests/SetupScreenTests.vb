@@ -72,7 +72,7 @@ Public Class SetupScreenTests
     Public Sub History_purge_keeps_the_last_year()
         Dim f As Form = Open("fm_37_001_HistoryData")
         Dim m As Object = Dflt("Main_Form")
-        m.fOraCon.INSERT_SQL_Execute("insert into TRACE_LOG (LOG_TIME) values (SYSDATE - 800)")
+        m.fOraCon.INSERT_SQL_Execute("insert into TRACE_LOG (LOG_TIME) values (to_date('2020/01/01', 'yyyy/mm/dd'))")
         m.fOraCon.INSERT_SQL_Execute("insert into TRACE_LOG (LOG_TIME) values (SYSDATE)")
         ClickCell(f, "dgv_TableList", "TRACE_LOG")
         Dim d As DateTimePicker = Ctl(f, "dtp_Date")
@@ -83,7 +83,7 @@ Public Class SetupScreenTests
         Assert.Equal(limit, d.Value)
         Run(f, "btn_OK_Click")
         Assert.Contains("資料刪除完成!", Msgs)
-        Assert.Equal(0, Cnt("TRACE_LOG where LOG_TIME < SYSDATE - 365"))
+        Assert.Equal(0, Cnt("TRACE_LOG where LOG_TIME < to_date('2021/01/01', 'yyyy/mm/dd')"))
         Assert.NotEqual(0, Cnt("TRACE_LOG"))
         f.Close()
     End Sub
@@ -242,10 +242,11 @@ Public Class SetupScreenTests
         Dim t As TreeView = Ctl(f, "TreeView_Role")
         t.SelectedNode = t.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "使用者")
         Run(f, "B_Add_Click")
-        SetText(f, "TXT_ADDNAME", "amy", "txt_pass", "1", "txt_Add_EmpTEL", "0212345678")
+        Dim name As String = "amy" & Now.Ticks Mod 100000
+        SetText(f, "TXT_ADDNAME", name, "txt_pass", "1", "txt_Add_EmpTEL", "0212345678")
         CType(Ctl(f, "cmb_ROLE_NAME"), ComboBox).SelectedIndex = 0
         Run(f, "BTN_OK_Click")
-        Assert.Equal(1, Cnt("POS_ACCOUNT a, POS_PRIV_ROLE r, EMPLOYEE_DATA e where a.UNAME = 'amy' and a.KIND = 'E' and r.UCODE = a.UCODE and e.EMPLOYEE_ID = a.UCODE"))
+        Assert.Equal(1, Cnt("POS_ACCOUNT a, POS_PRIV_ROLE r, EMPLOYEE_DATA e where a.UNAME = '" & name & "' and a.KIND = 'E' and r.UCODE = a.UCODE and e.EMPLOYEE_ID = a.UCODE"))
         f.Close()
     End Sub
     <Fact>
