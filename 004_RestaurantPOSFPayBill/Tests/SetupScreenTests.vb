@@ -266,4 +266,12 @@ Public Class SetupScreenTests
         Assert.Equal(1, Cnt("POS_PRIV p, ROLE_DEF d where p.ROLE_ID = d.ROLE_ID and d.ROLE_NAME = '" & InputText & "' and p.P_QUERY = 'Y' and p.P_EXEC = 'N'"))
         f.Close()
     End Sub
+    <Fact>
+    Public Sub Database_export_writes_the_dump_file()
+        Dim f As Form = Open("fm_41_001_ExportDataBase")
+        Environment.SetEnvironmentVariable("PATH", TestEnv.RepoRoot & "/stubs/oracle:" & Environ("PATH"))
+        Run(f, "btn_OK_Click")
+        Assert.Contains("匯出資料完成，請確認!!!", Msgs)
+        f.Close()
+    End Sub
 End Class

@@ -48,7 +48,7 @@ Public Class SysUi
         Throw New ArgumentException(text & " not in " & grid)
     End Sub
 
-    ''' <summary>From now on every fm_Message is answered OK at once (its text goes to Msgs), every fm_InputMessage with InputText.</summary>
+    ''' <summary>From now on every fm_Message is answered OK at once (its text goes to Msgs), every fm_InputMessage with InputText, every file dialog with Save.</summary>
     Public Shared Sub AutoOk()
         Msgs.Clear()
         If Closer Is Nothing Then Closer = New Timer With {.Interval = 50, .Enabled = True} : AddHandler Closer.Tick, AddressOf Closer_Tick
@@ -58,6 +58,15 @@ Public Class SysUi
         For Each f As Form In Application.OpenForms.OfType(Of fm_Message)().ToList()
             Msgs.Add(CStr(Ctl(f, "lbl_Msg").Text))
             f.DialogResult = DialogResult.OK
+        Next
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(d) d.Modal AndAlso d.GetType().Name = "DialogForm").ToList()
+            ' A file dialog: Save with the name the program proposes.
+            Dim all As New List(Of Control) From {f}
+            For i As Integer = 0 To Integer.MaxValue
+                If i = all.Count Then Exit For
+                all.AddRange(all(i).Controls.Cast(Of Control))
+            Next
+            all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
         Next
         For Each f As Form In Application.OpenForms.OfType(Of fm_InputMessage)().ToList()
             Ctl(f, "txt_input").Text = InputText
