@@ -173,7 +173,7 @@ Public Class SetupScreenTests
     End Sub
 
     <Fact>
-    Public Sub Product_classes_add_edit_delete()
+    Public Sub Product_classes_add_edit_link_delete()
         Dim f As Form = Open("fm_10_004_PrdClass_Def")
         Run(f, "btn_AddPrdClass_Click")
         Dim id As String = Ctl(f, "txt_Add_PrdClass").Text
@@ -185,8 +185,13 @@ Public Class SetupScreenTests
         SetText(f, "txt_Edit_ClassDesc", "測試甜點")
         Run(f, "btn_EditPrdClass_Click")
         Assert.Equal("測試甜點", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS = '" & id & "'").Rows(0)(0))
+        Run(f, "btn_PrdClass_Click")
+        Dim p As DataRow = Sql("select PRD_ID, PRD_NAME from PRD_MAS order by PRD_ID").Rows(0)
+        ClickCell(f, "dgv_NewPrdName", p(1))
+        Assert.Equal(1, Cnt("PRD_GROUP_DEF where PRD_CLASS = '" & id & "' and PRD_ID = '" & p(0) & "'"))
         Run(f, "btn_DelPrdClass_Click")
         Assert.Equal(0, Cnt("PRD_CLASS_DEF where PRD_CLASS = '" & id & "'"))
+        Dflt("Main_Form").fOraCon.UPDATE_SQL_Execute("update PRD_MAS set SHELF = 1 where PRD_ID = '" & p(0) & "'")
         f.Close()
     End Sub
     <Fact>

@@ -2,6 +2,7 @@ Imports System.Reflection
 
 ''' <summary>Reaches the program's default form instances, controls and private handlers from the tests; closes fm_Message dialogs.</summary>
 Public Class SysUi
+    Implements IDisposable
     Public Shared Msgs As New List(Of String)
     ''' <summary>What the closer types into an fm_InputMessage before pressing OK.</summary>
     Public Shared InputText As String = ""
@@ -52,6 +53,12 @@ Public Class SysUi
     Public Shared Sub AutoOk()
         Msgs.Clear()
         If Closer Is Nothing Then Closer = New Timer With {.Interval = 50, .Enabled = True} : AddHandler Closer.Tick, AddressOf Closer_Tick
+    End Sub
+
+    ''' <summary>After each test the closer stops, so other tests' dialogs are left to them.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Closer IsNot Nothing Then Closer.Dispose()
+        Closer = Nothing
     End Sub
 
     Private Shared Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs)
