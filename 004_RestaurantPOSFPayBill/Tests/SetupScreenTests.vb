@@ -156,7 +156,7 @@ Public Class SetupScreenTests
     End Sub
 
     <Fact>
-    Public Sub Flavour_groups_and_items_add_and_delete()
+    Public Sub Flavour_groups_and_items_add_edit_delete()
         Dim f As Form = Open("fm_12_001_PrescriptionDef")
         Run(f, "btn_GroupInsert_Click")
         SetText(f, "txt_NewGroupName", "測試辣度")
@@ -164,9 +164,20 @@ Public Class SetupScreenTests
         Dim cls As String = Sql("select FLAVOR_CLASS from FLAVOR_CLASS_DEF where DESCPT = '測試辣度'").Rows(0)(0)
         ClickCell(f, "dgv_FlavorGroup", "測試辣度")
         Run(f, "btn_ItemInsert_Click")
-        SetText(f, "txt_NewGroupName", "小辣")
+        SetText(f, "txt_NewGroupName", "測試小辣")
         Run(f, "btn_OK_Click")
-        Assert.Equal(1, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "' and DESCPT = '小辣'"))
+        Assert.Equal(1, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "' and DESCPT = '測試小辣'"))
+        ClickCell(f, "dgv_FlavorItem", "測試小辣")
+        SetText(f, "txt_ItemName", "測試微辣")
+        Ctl(f, "chk_DefaultedFlavor").Checked = True
+        Run(f, "btn_ItemEdit_Click")
+        Assert.Equal(1, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "' and DESCPT = '測試微辣' and DEFAULTED = '1'"))
+        ClickCell(f, "dgv_FlavorItem", "測試微辣")
+        Run(f, "btn_ItemDelete_Click")
+        Assert.Equal(0, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "'"))
+        Run(f, "btn_ItemInsert_Click")
+        SetText(f, "txt_NewGroupName", "測試小辣")
+        Run(f, "btn_OK_Click")
         Run(f, "btn_GroupDelete_Click")
         Assert.Equal(0, Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '" & cls & "'") + Cnt("FLAVOR_CLASS_DEF where FLAVOR_CLASS = '" & cls & "'"))
         f.Close()
