@@ -206,7 +206,7 @@ Public Class SetupScreenTests
         f.Close()
     End Sub
     <Fact>
-    Public Sub Products_add_and_edit()
+    Public Sub Products_add_edit_and_flavour_groups()
         Dim f As Form = Open("fm_10_001_PrdDef")
         ClickCell(f, "dgv_PrdClass", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS <> '00000' order by PRD_CLASS").Rows(0)(0))
         Run(f, "btn_AddPrd_Click")
@@ -221,6 +221,12 @@ Public Class SetupScreenTests
         SetText(f, "txt_Edit_Price", "260")
         Run(f, "btn_EditPrd_Click")
         Assert.Equal(260, CInt(Sql("select PRICE from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
+        ClickCell(f, "dgv_PrdName", "測試牛排" & id)
+        Run(f, "btn_FlavorClass_Click")
+        Run(f, "btn_SetFlavorClass_Click")
+        ClickCell(f, "dgv_FlavorGroup", "甜度")
+        Run(f, "btn_OK_Click")
+        Assert.Equal(Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '001'"), Cnt("PRD_FLAVOR_DEF where FLAVOR_CLASS = '001' and PRD_ID = '" & id & "'"))
         f.Close()
     End Sub
     <Fact>
