@@ -55,10 +55,12 @@ Public Class SysUi
         If Closer Is Nothing Then Closer = New Timer With {.Interval = 50, .Enabled = True} : AddHandler Closer.Tick, AddressOf Closer_Tick
     End Sub
 
-    ''' <summary>After each test the closer stops, so other tests' dialogs are left to them.</summary>
+    ''' <summary>After each test the closer stops, so other tests' dialogs are left to them, and the licence
+    ''' state is first-start again (a second Main_Form load with it set ends the process).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         If Closer IsNot Nothing Then Closer.Dispose()
         Closer = Nothing
+        GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.GlobalVB").GetField("gActiveCode").SetValue(Nothing, 0)
     End Sub
 
     Private Shared Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs)
