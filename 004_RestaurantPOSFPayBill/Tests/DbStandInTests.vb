@@ -2,11 +2,16 @@ Imports Restaurant_POS_F_PayBill.RES_POS_Module
 
 ''' <summary>The code's DBmodule helpers against the stand-in database (MariaDB + stubs/OleDb), on rows keyed DBPROV*.</summary>
 Public Class DbStandInTests
+    Implements IDisposable
     Private ReadOnly db As DBmodule
 
     Public Sub New()
         TestEnv.Start()
         db = New DBmodule(0)
+        Dispose()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
         db.DELETE_SQL_Execute("delete from TRAN_DET where SER_NO like 'DBPROV%'")
         db.DELETE_SQL_Execute("delete from TRAN_MAS where SER_NO like 'DBPROV%'")
         db.DELETE_SQL_Execute("delete from PRD_MAS where PRD_ID like 'DBP%'")
