@@ -20,7 +20,11 @@ sql() { mariadb --no-defaults -uroot --socket="$sock" --default-character-set=ut
 up() { mariadb-admin --no-defaults -uroot --socket="$sock" ping >/dev/null 2>&1; }
 
 load() {
-  sql -e "DROP DATABASE IF EXISTS RES_POS; CREATE DATABASE RES_POS;"
+  # A transaction left open (by a failed test, say) would hold the drop up: end its connection.
+  for id in $(sql -N -e "SELECT trx_mysql_thread_id FROM information_schema.INNODB_TRX"); do
+    sql -e "KILL $id" || true
+  done
+  sql -e "SET SESSION lock_wait_timeout = 20; DROP DATABASE IF EXISTS RES_POS; CREATE DATABASE RES_POS;"
   for f in "$here/stubs/mariadb/compat.sql" "$db/schema.sql" "$db/seed.sql"; do
     if [ -f "$f" ]; then sql RES_POS < "$f"; fi
   done
