@@ -1,0 +1,59 @@
+''' <summary>
+''' The launcher as installed: started in a run folder laid out by stubs/layout.sh, it waits for the
+''' database and starts c:\RES_POS\Restaurant_POS_F_PayBill.exe through CreateProcess.
+''' </summary>
+Public Class LauncherTests
+    Private Shared Function Root() As String
+        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(d, "RestaurantPOS.slnx"))
+            d = Path.GetDirectoryName(d.TrimEnd("/"c))
+        Loop
+        Return d
+    End Function
+
+    Private Shared Function Start(ByVal file As String, ByVal args As String, ByVal dir As String, Optional ByVal dbPort As String = Nothing) As Process
+        Dim psi As New ProcessStartInfo(file, args) With {.WorkingDirectory = dir, .UseShellExecute = False}
+        If dbPort IsNot Nothing Then psi.EnvironmentVariables("RES_POS_DB_PORT") = dbPort
+        Return Process.Start(psi)
+    End Function
+
+    Private Shared Function PosRunning() As Boolean
+        Using p As Process = Start("pgrep", "-f c:/+RES_POS/+Restaurant_POS_F_PayBill.exe", "/")
+            p.WaitForExit()
+            Return p.ExitCode = 0
+        End Using
+    End Function
+
+    Private Shared Function LaidOut(ByVal name As String) As String
+        Dim run As String = Path.Combine(Root(), "run", name)
+        Start("bash", "stubs/mariadb/start-db.sh", Root()).WaitForExit()
+        Start("bash", "stubs/layout.sh " & run, Root()).WaitForExit()
+        Return run
+    End Function
+
+    <Fact>
+    Public Sub Starts_the_POS_once_the_database_answers_and_ends()
+        Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", LaidOut("launcher"))
+        Try
+            Assert.True(launcher.WaitForExit(20000))
+            Threading.Thread.Sleep(1000)
+            Assert.True(PosRunning())
+        Finally
+            Start("pkill", "-f c:/+RES_POS/+Restaurant_POS_F_PayBill.exe", "/").WaitForExit()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Gives_up_with_its_message_after_three_minutes_without_a_database()
+        Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", LaidOut("launcher-nodb"), dbPort:="1")
+        Try
+            ' 36 ticks of 5 s: the message shows after 180 s and holds the launcher until it is answered.
+            Assert.False(launcher.WaitForExit(185000))
+            Assert.False(PosRunning())
+            Start("xdotool", "search --sync --onlyvisible --class CheckDBConnection windowactivate --sync key Return", "/").WaitForExit(10000)
+            Assert.True(launcher.WaitForExit(10000))
+        Finally
+            If Not launcher.HasExited Then launcher.Kill()
+        End Try
+    End Sub
+End Class
