@@ -12,11 +12,19 @@ dir=/tmp/res_pos_mariadb_$port
 sock=$dir/mysqld.sock
 db=$here/004_RestaurantPOSFPayBill/db
 
+# One caller at a time (test runs may start it together).
+exec 9>"$dir.lock"
+flock 9
+
 sql() { mariadb --no-defaults -uroot --socket="$sock" --default-character-set=utf8mb4 "$@"; }
 up() { mariadb-admin --no-defaults -uroot --socket="$sock" ping >/dev/null 2>&1; }
 
 load() {
-  sql -e "DROP DATABASE IF EXISTS RES_POS; CREATE DATABASE RES_POS;"
+  # A transaction left open (by a failed test, say) would hold the drop up: end its connection.
+  for id in $(sql -N -e "SELECT trx_mysql_thread_id FROM information_schema.INNODB_TRX"); do
+    sql -e "KILL $id" || true
+  done
+  sql -e "SET SESSION lock_wait_timeout = 20; DROP DATABASE IF EXISTS RES_POS; CREATE DATABASE RES_POS;"
   for f in "$here/stubs/mariadb/compat.sql" "$db/schema.sql" "$db/seed.sql"; do
     if [ -f "$f" ]; then sql RES_POS < "$f"; fi
   done
@@ -46,7 +54,7 @@ CNF
 fi
 
 if ! up; then
-  setsid mariadbd --defaults-file="$dir/my.cnf" --user="$(id -un)" </dev/null >/dev/null 2>&1 &
+  setsid mariadbd --defaults-file="$dir/my.cnf" --user="$(id -un)" </dev/null >/dev/null 2>&1 9>&- &
   pid=$!
   for _ in $(seq 1 300); do up && break; kill -0 $pid 2>/dev/null || break; sleep 0.1; done
   up || { echo "start-db.sh: MariaDB did not start, see $dir/error.log" >&2; exit 1; }
