@@ -88,6 +88,9 @@ Public Class BillPanelTests
         SetMem("GLOBAL", "MachineNO", New IniFile("c:\RES_POS\POS.conf").GetString("機器設定", "機器編號", ""))
         SetMem("GLOBAL", "pSerNo_AddMeal", "")
         SetMem("GLOBAL", "pFlag_AddMeal", False)
+        For Each kv In {"In_port=4B8", "Out_port=4B8", "P1_Open=06", "P1_Close=00", "P1_SBit=10"}
+            SetMem("GlobalVB", kv.Split("="c)(0), kv.Split("="c)(1))
+        Next
         For Each n In {"fm_04_006_OrderMeal2", "fm_SuperKeyBoard", "fm_Order"}
             Dim forms = Asm.GetType("Restaurant_POS_F_PayBill.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
             forms.GetType().GetProperty(n, Any).SetValue(forms, Nothing)
