@@ -249,7 +249,7 @@ Partial Class fm_04_006_OrderMeal2
         Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label1.Location = New System.Drawing.Point(3, 3)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(80, 30)
+        Me.Label1.Size = New System.Drawing.Size(72, 30)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "總價"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -258,9 +258,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_TOTAL_MON.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_TOTAL_MON.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_TOTAL_MON.Location = New System.Drawing.Point(83, 3)
+        Me.lbl_TOTAL_MON.Location = New System.Drawing.Point(75, 3)
         Me.lbl_TOTAL_MON.Name = "lbl_TOTAL_MON"
-        Me.lbl_TOTAL_MON.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_TOTAL_MON.Size = New System.Drawing.Size(86, 30)
         Me.lbl_TOTAL_MON.TabIndex = 2
         Me.lbl_TOTAL_MON.Text = "0"
         Me.lbl_TOTAL_MON.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -269,9 +269,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.Label2.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label2.Location = New System.Drawing.Point(172, 3)
+        Me.Label2.Location = New System.Drawing.Point(169, 3)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(80, 30)
+        Me.Label2.Size = New System.Drawing.Size(72, 30)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "應計金額"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -280,9 +280,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_MON1.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_MON1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_MON1.Location = New System.Drawing.Point(252, 3)
+        Me.lbl_MON1.Location = New System.Drawing.Point(241, 3)
         Me.lbl_MON1.Name = "lbl_MON1"
-        Me.lbl_MON1.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_MON1.Size = New System.Drawing.Size(86, 30)
         Me.lbl_MON1.TabIndex = 4
         Me.lbl_MON1.Text = "0"
         Me.lbl_MON1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -291,9 +291,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.Label3.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label3.Location = New System.Drawing.Point(341, 3)
+        Me.Label3.Location = New System.Drawing.Point(335, 3)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(80, 30)
+        Me.Label3.Size = New System.Drawing.Size(72, 30)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "服務費"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -302,9 +302,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_SERVICE_FEE.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_SERVICE_FEE.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_SERVICE_FEE.Location = New System.Drawing.Point(421, 3)
+        Me.lbl_SERVICE_FEE.Location = New System.Drawing.Point(407, 3)
         Me.lbl_SERVICE_FEE.Name = "lbl_SERVICE_FEE"
-        Me.lbl_SERVICE_FEE.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_SERVICE_FEE.Size = New System.Drawing.Size(86, 30)
         Me.lbl_SERVICE_FEE.TabIndex = 6
         Me.lbl_SERVICE_FEE.Text = "0"
         Me.lbl_SERVICE_FEE.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -315,7 +315,7 @@ Partial Class fm_04_006_OrderMeal2
         Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label4.Location = New System.Drawing.Point(3, 35)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(80, 30)
+        Me.Label4.Size = New System.Drawing.Size(72, 30)
         Me.Label4.TabIndex = 7
         Me.Label4.Text = "整單折扣"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -324,9 +324,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_BILL_DISC_MON.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_BILL_DISC_MON.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_BILL_DISC_MON.Location = New System.Drawing.Point(83, 35)
+        Me.lbl_BILL_DISC_MON.Location = New System.Drawing.Point(75, 35)
         Me.lbl_BILL_DISC_MON.Name = "lbl_BILL_DISC_MON"
-        Me.lbl_BILL_DISC_MON.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_BILL_DISC_MON.Size = New System.Drawing.Size(86, 30)
         Me.lbl_BILL_DISC_MON.TabIndex = 8
         Me.lbl_BILL_DISC_MON.Text = "0"
         Me.lbl_BILL_DISC_MON.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -335,9 +335,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.Label5.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label5.Location = New System.Drawing.Point(172, 35)
+        Me.Label5.Location = New System.Drawing.Point(169, 35)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(80, 30)
+        Me.Label5.Size = New System.Drawing.Size(72, 30)
         Me.Label5.TabIndex = 9
         Me.Label5.Text = "會員折扣"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -346,9 +346,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_DISC_MON.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_DISC_MON.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_DISC_MON.Location = New System.Drawing.Point(252, 35)
+        Me.lbl_DISC_MON.Location = New System.Drawing.Point(241, 35)
         Me.lbl_DISC_MON.Name = "lbl_DISC_MON"
-        Me.lbl_DISC_MON.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_DISC_MON.Size = New System.Drawing.Size(86, 30)
         Me.lbl_DISC_MON.TabIndex = 10
         Me.lbl_DISC_MON.Text = "0"
         Me.lbl_DISC_MON.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -357,9 +357,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.Label6.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label6.Location = New System.Drawing.Point(341, 35)
+        Me.Label6.Location = New System.Drawing.Point(335, 35)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(80, 30)
+        Me.Label6.Size = New System.Drawing.Size(72, 30)
         Me.Label6.TabIndex = 11
         Me.Label6.Text = "餐券"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -368,9 +368,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_TICKET_MON.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_TICKET_MON.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_TICKET_MON.Location = New System.Drawing.Point(421, 35)
+        Me.lbl_TICKET_MON.Location = New System.Drawing.Point(407, 35)
         Me.lbl_TICKET_MON.Name = "lbl_TICKET_MON"
-        Me.lbl_TICKET_MON.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_TICKET_MON.Size = New System.Drawing.Size(86, 30)
         Me.lbl_TICKET_MON.TabIndex = 12
         Me.lbl_TICKET_MON.Text = "0"
         Me.lbl_TICKET_MON.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -381,7 +381,7 @@ Partial Class fm_04_006_OrderMeal2
         Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label7.Location = New System.Drawing.Point(3, 67)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(80, 30)
+        Me.Label7.Size = New System.Drawing.Size(72, 30)
         Me.Label7.TabIndex = 13
         Me.Label7.Text = "實收"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -390,9 +390,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_ACTUAL_MON.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_ACTUAL_MON.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_ACTUAL_MON.Location = New System.Drawing.Point(83, 67)
+        Me.lbl_ACTUAL_MON.Location = New System.Drawing.Point(75, 67)
         Me.lbl_ACTUAL_MON.Name = "lbl_ACTUAL_MON"
-        Me.lbl_ACTUAL_MON.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_ACTUAL_MON.Size = New System.Drawing.Size(86, 30)
         Me.lbl_ACTUAL_MON.TabIndex = 14
         Me.lbl_ACTUAL_MON.Text = "0"
         Me.lbl_ACTUAL_MON.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -401,9 +401,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.Label8.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label8.Location = New System.Drawing.Point(172, 67)
+        Me.Label8.Location = New System.Drawing.Point(169, 67)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(80, 30)
+        Me.Label8.Size = New System.Drawing.Size(72, 30)
         Me.Label8.TabIndex = 15
         Me.Label8.Text = "找零"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -412,9 +412,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_REFUND_MON.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_REFUND_MON.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_REFUND_MON.Location = New System.Drawing.Point(252, 67)
+        Me.lbl_REFUND_MON.Location = New System.Drawing.Point(241, 67)
         Me.lbl_REFUND_MON.Name = "lbl_REFUND_MON"
-        Me.lbl_REFUND_MON.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_REFUND_MON.Size = New System.Drawing.Size(86, 30)
         Me.lbl_REFUND_MON.TabIndex = 16
         Me.lbl_REFUND_MON.Text = "0"
         Me.lbl_REFUND_MON.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -423,9 +423,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.Label9.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label9.Location = New System.Drawing.Point(341, 67)
+        Me.Label9.Location = New System.Drawing.Point(335, 67)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(80, 30)
+        Me.Label9.Size = New System.Drawing.Size(72, 30)
         Me.Label9.TabIndex = 17
         Me.Label9.Text = "未收"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -434,9 +434,9 @@ Partial Class fm_04_006_OrderMeal2
         '
         Me.lbl_NoReceive.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_NoReceive.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.lbl_NoReceive.Location = New System.Drawing.Point(421, 67)
+        Me.lbl_NoReceive.Location = New System.Drawing.Point(407, 67)
         Me.lbl_NoReceive.Name = "lbl_NoReceive"
-        Me.lbl_NoReceive.Size = New System.Drawing.Size(84, 30)
+        Me.lbl_NoReceive.Size = New System.Drawing.Size(86, 30)
         Me.lbl_NoReceive.TabIndex = 18
         Me.lbl_NoReceive.Text = "0"
         Me.lbl_NoReceive.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -460,6 +460,7 @@ Partial Class fm_04_006_OrderMeal2
         Me.Controls.Add(Me.pnl_Total)
         Me.Controls.Add(Me.pnl_KeyBoard)
         Me.Font = New System.Drawing.Font("微軟正黑體", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Margin = New System.Windows.Forms.Padding(5)
         Me.MaximizeBox = False
         Me.MinimizeBox = False

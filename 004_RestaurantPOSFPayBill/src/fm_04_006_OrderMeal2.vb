@@ -7,9 +7,12 @@ Public Class fm_04_006_OrderMeal2
     Private Sub fm_04_006_OrderMeal2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '鍵盤與功能表放在下方
         fm_SuperKeyBoard.TopLevel = False
+        fm_SuperKeyBoard.FormBorderStyle = FormBorderStyle.None
         fm_SuperKeyBoard.Parent = pnl_KeyBoard
         fm_SuperKeyBoard.Dock = DockStyle.Fill
         fm_SuperKeyBoard.Show()
+        '蓋在 Main_Form.Panel2 之上
+        Me.BringToFront()
     End Sub
 
     ''' <summary>
