@@ -11,7 +11,6 @@ Public Class BillPanelTests
     Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
     Shared ReadOnly Asm As Assembly = GetType(Main_Form).Assembly
     ReadOnly answer As New Timer With {.Interval = 200}
-    ReadOnly seen As New List(Of String)
     Dim held As String    ' the bill picked on fm_40_001_TempSave
 
     ''' <summary>Default instance (My.Forms) of a 004 form.</summary>
@@ -106,7 +105,6 @@ Public Class BillPanelTests
         AddHandler answer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If f.Modal AndAlso TypeOf f Is fm_Message Then
-                                            seen.Add(Mem(f, "lbl_Msg").Text)
                                             f.DialogResult = DialogResult.OK
                                         ElseIf f.Modal AndAlso TypeOf f Is fm_40_001_TempSave Then
                                             Click(f, Mem(f, "dgv_TrkMasList"), held, "dgv_TrkMasList_SelectionChanged")
