@@ -128,7 +128,8 @@ Public Class fm_36_002_ShiftRpt1
         Dim Query As String
         Dim tran As System.Data.OleDb.OleDbTransaction
         '當實補現金、票券時，自動計算餘額及各欄位總和
-        If e.ColumnIndex = 7 Or e.ColumnIndex = 8 Or e.ColumnIndex = 11 Then
+        ' The stored columns CREDIT_CD_MON, TICKET_MON and INCOME are grid columns 6, 7 and 13.
+        If e.ColumnIndex = 6 Or e.ColumnIndex = 7 Or e.ColumnIndex = 13 Then
             creditcard_mon = Int(Trim(grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_TOTAL_MON").Value))
             vip_disc_mon = Int(Trim(grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_VIP_DISC_MON").Value))
             ticket_mon = Int(Trim(grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_TICKET_MON").Value))
