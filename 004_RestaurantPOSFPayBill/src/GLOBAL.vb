@@ -1982,7 +1982,7 @@ Module [GLOBAL]
             mStr = "Select SUM(B.AMOUNT) AS CNT " & _
                     " From TRAN_MAS A, TRAN_DET B Where A.Shift = '" & strShift & "' " & _
                     " And A.LOGIN_TIME = B.LOGIN_TIME " & _
-                    " And A.SER_NO = B.SER_NO And A.MANUAL = 1 And A.INVALID = 0" & _
+                    " And A.SER_NO = B.SER_NO And A.MANUAL = 0 And A.INVALID = 0" & _
                     " And A.FINISHED = 1 And B.S_ITEM = 0 And B.FLAVOR_ITEM = 0 And B.INVALID = 0 " & _
                     " Group By B.PRD_ID, B.PRD_NAME, B.PRICE Order By B.PRD_ID"
 
@@ -1999,7 +1999,7 @@ Module [GLOBAL]
             mStr = "Select B.SER_NO " & _
                     " From TRAN_MAS A, TRAN_DET B Where A.Shift = '" & strShift & "' " & _
                     " And A.LOGIN_TIME = B.LOGIN_TIME " & _
-                    " And A.SER_NO = B.SER_NO And A.MANUAL = 1 And A.INVALID = 0" & _
+                    " And A.SER_NO = B.SER_NO And A.MANUAL = 0 And A.INVALID = 0" & _
                     " And A.FINISHED = 1 And B.S_ITEM = 0 And B.FLAVOR_ITEM = 0 And B.INVALID = 0 " & _
                     " And B.PRD_ID = '" & Trim(mDS.Tables(0).Rows(I).Item("PRD_ID")) & "' " & _
                     " And B.PRICE = " & mDS.Tables(0).Rows(I).Item("PRICE") & _
