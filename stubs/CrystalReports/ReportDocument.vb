@@ -42,7 +42,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 subs(i).Render(sb)
             Next
             Dim target As String = Path.ChangeExtension(fileName.Replace("rassdk://", "").Replace("\", "/"), ".txt")
-            File.WriteAllText(target, sb.ToString(), Encoding.UTF8)
+            File.WriteAllText(target, sb.ToString(), New UTF8Encoding(False))
         End Sub
 
         Private Sub Render(ByVal sb As StringBuilder)
