@@ -49,7 +49,7 @@ Partial Class FM_36_015_001_INPUINT_NUM
         Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label1.Location = New System.Drawing.Point(250, 150)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(142, 32)
+        Me.Label1.Size = New System.Drawing.Size(150, 40)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = " 年　　度："
         '
@@ -70,7 +70,7 @@ Partial Class FM_36_015_001_INPUINT_NUM
         Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label2.Location = New System.Drawing.Point(250, 210)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(142, 32)
+        Me.Label2.Size = New System.Drawing.Size(150, 40)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = " 月　　份："
         '
@@ -90,7 +90,7 @@ Partial Class FM_36_015_001_INPUINT_NUM
         Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label3.Location = New System.Drawing.Point(250, 270)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(142, 32)
+        Me.Label3.Size = New System.Drawing.Size(150, 40)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = " 發票種類："
         '
@@ -99,7 +99,7 @@ Partial Class FM_36_015_001_INPUINT_NUM
         Me.lbl_Type.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.lbl_Type.Location = New System.Drawing.Point(400, 270)
         Me.lbl_Type.Name = "lbl_Type"
-        Me.lbl_Type.Size = New System.Drawing.Size(150, 32)
+        Me.lbl_Type.Size = New System.Drawing.Size(150, 40)
         Me.lbl_Type.TabIndex = 6
         Me.lbl_Type.Text = "二聯式"
         '

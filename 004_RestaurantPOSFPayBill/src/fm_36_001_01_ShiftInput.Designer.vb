@@ -46,13 +46,15 @@ Partial Class fm_36_001_01_ShiftInput
         Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label1.Location = New System.Drawing.Point(250, 150)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(142, 32)
+        Me.Label1.Size = New System.Drawing.Size(150, 40)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = " 班別日期："
         '
         'dtp_ShiftDate
         '
+        Me.dtp_ShiftDate.CustomFormat = "yyyy/MM/dd"
         Me.dtp_ShiftDate.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.dtp_ShiftDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtp_ShiftDate.Location = New System.Drawing.Point(400, 146)
         Me.dtp_ShiftDate.Name = "dtp_ShiftDate"
         Me.dtp_ShiftDate.Size = New System.Drawing.Size(300, 39)
@@ -64,14 +66,14 @@ Partial Class fm_36_001_01_ShiftInput
         Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label2.Location = New System.Drawing.Point(250, 220)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(142, 32)
+        Me.Label2.Size = New System.Drawing.Size(150, 40)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = " 班　　別："
         '
         'cbo_Shift
         '
         Me.cbo_Shift.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cbo_Shift.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.cbo_Shift.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.cbo_Shift.Location = New System.Drawing.Point(400, 216)
         Me.cbo_Shift.Name = "cbo_Shift"
         Me.cbo_Shift.Size = New System.Drawing.Size(300, 39)
