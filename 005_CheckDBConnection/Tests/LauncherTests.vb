@@ -50,7 +50,11 @@ Public Class LauncherTests
             ' 36 ticks of 5 s: the message shows after 180 s and holds the launcher until it is answered.
             Assert.False(launcher.WaitForExit(185000))
             Assert.False(PosRunning())
-            Start("xdotool", "search --sync --onlyvisible --class CheckDBConnection windowactivate --sync key Return", "/").WaitForExit(10000)
+            Using msg As Process = Start("xdotool", "search --onlyvisible --name 資料庫未連線", "/")
+                msg.WaitForExit()
+                Assert.Equal(0, msg.ExitCode)
+            End Using
+            Start("xdotool", "search --onlyvisible --name ^確定$ mousemove --window %1 5 5 click 1", "/").WaitForExit(10000)
             Assert.True(launcher.WaitForExit(10000))
         Finally
             If Not launcher.HasExited Then launcher.Kill()
