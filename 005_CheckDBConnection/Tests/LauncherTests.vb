@@ -17,8 +17,10 @@ Public Class LauncherTests
         Return Process.Start(psi)
     End Function
 
-    Private Shared Function PosRunning() As Boolean
-        Using p As Process = Start("pgrep", "-f c:/+RES_POS/+Restaurant_POS_F_PayBill.exe", "/")
+    ''' <summary>Sends the signal (0: just ask) to the POS processes started in the run folder; True if there were any.</summary>
+    Private Shared Function SignalPos(ByVal run As String, ByVal signal As Integer) As Boolean
+        Dim script As String = "for p in $(pgrep -f Restaurant_POS_F_PayBill.exe); do [ ""$(readlink /proc/$p/cwd)"" = ""$1"" ] && kill -" & signal & " $p && f=1; done; [ -n ""$f"" ]"
+        Using p As Process = Start("bash", "-c '" & script & "' _ " & run, "/")
             p.WaitForExit()
             Return p.ExitCode = 0
         End Using
@@ -33,23 +35,25 @@ Public Class LauncherTests
 
     <Fact>
     Public Sub Starts_the_POS_once_the_database_answers_and_ends()
-        Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", LaidOut("launcher"))
+        Dim run As String = LaidOut("launcher")
+        Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", run)
         Try
             Assert.True(launcher.WaitForExit(20000))
             Threading.Thread.Sleep(1000)
-            Assert.True(PosRunning())
+            Assert.True(SignalPos(run, 0))
         Finally
-            Start("pkill", "-f c:/+RES_POS/+Restaurant_POS_F_PayBill.exe", "/").WaitForExit()
+            SignalPos(run, 9)
         End Try
     End Sub
 
     <Fact>
     Public Sub Gives_up_with_its_message_after_three_minutes_without_a_database()
-        Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", LaidOut("launcher-nodb"), dbPort:="1")
+        Dim run As String = LaidOut("launcher-nodb")
+        Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", run, dbPort:="1")
         Try
             ' 36 ticks of 5 s: the message shows after 180 s and holds the launcher until it is answered.
             Assert.False(launcher.WaitForExit(185000))
-            Assert.False(PosRunning())
+            Assert.False(SignalPos(run, 0))
             Using msg As Process = Start("xdotool", "search --onlyvisible --name 資料庫未連線", "/")
                 msg.WaitForExit()
                 Assert.Equal(0, msg.ExitCode)
