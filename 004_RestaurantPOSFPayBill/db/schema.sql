@@ -451,8 +451,9 @@ CREATE TABLE VIP_DATA (
   PRIMARY KEY (VIP_NO)
 );
 
+-- SER_NO: the bill's SER_NO, or for rows added by hand (MANUAL 1) the card's highest one + 1.
 CREATE TABLE VIP_TRANS (
-  SER_NO   VARCHAR2(20),
+  SER_NO   NUMBER,
   PUR_TIME DATE,
   VIP_NO   VARCHAR2(20),
   CREDIT   NUMBER DEFAULT 0,
