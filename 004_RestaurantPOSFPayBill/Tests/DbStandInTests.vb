@@ -28,7 +28,7 @@ Public Class DbStandInTests
     <Fact>
     Public Sub Select_insert_update_delete()
         db.INSERT_SQL_Execute("insert into TRAN_DET (LOGIN_TIME,SER_NO,M_ITEM,TAX_TYPE) values (to_date('20100801123456','yyyymmddhh24miss'),'DBPROV1',1,'')")
-        db.INSERT_SQL_Execute("insert into TRAN_DET (LOGIN_TIME,SER_NO,M_ITEM) values (to_date('2010/08/02 12:34:56','yyyy/mm/dd hh24:mi:ss'),'DBPROV2','2')")
+        db.INSERT_SQL_Execute("insert into TRAN_DET (LOGIN_TIME,SER_NO,M_ITEM) values (to_date('20100802123456','yyyy/mm/dd hh24:mi:ss'),'DBPROV2','2')")
         db.UPDATE_SQL_Execute("update　TRAN_DET　set STATUS = '1' where LOGIN_TIME = to_date('2010/08/01 12:34:56','yyyy/MM/dd hh24:mi:ss')")
         Dim r As DataRowCollection = Rows("select * from tran_det where ser_no = 'DBPROV1'")
         Assert.True(r(0)("status") = 1 AndAlso r(0)("STATUS") = "1" AndAlso IsDBNull(r(0)("TAX_TYPE")))
