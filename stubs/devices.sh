@@ -14,7 +14,7 @@ for name in $(q "SELECT MACHINE_NAME FROM PERIPHERAL_CONF WHERE PERIPHERAL_ID IN
   lpstat -d 2>/dev/null | grep -q ': ' || lpadmin -d "$name"
 done
 port=$(q "SELECT CONN_PORT_ID FROM PERIPHERAL_CONF WHERE PERIPHERAL_ID = 9")
-if [ -n "$port" ] && [ ! -e "$run/$port" ]; then
+if [ -n "$port" ] && ! pgrep -f "link=$run/$port " >/dev/null; then
   setsid socat -u pty,raw,echo=0,link="$run/$port" OPEN:"$run/display.log",creat,append </dev/null >/dev/null 2>&1 &
   for _ in $(seq 1 50); do [ -e "$run/$port" ] && break; sleep 0.1; done
 fi

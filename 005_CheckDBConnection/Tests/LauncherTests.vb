@@ -51,10 +51,11 @@ Public Class LauncherTests
         Dim run As String = LaidOut("launcher-nodb")
         Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", run, dbPort:="1")
         Try
-            ' 36 ticks of 5 s: the message shows after 180 s and holds the launcher until it is answered.
-            Assert.False(launcher.WaitForExit(185000))
+            ' 36 ticks of 5 s and the retries between them: the message shows after some 180 s and holds
+            ' the launcher until it is answered.
+            Assert.False(launcher.WaitForExit(175000))
             Assert.False(SignalPos(run, 0))
-            Using msg As Process = Start("xdotool", "search --onlyvisible --name 資料庫未連線", "/")
+            Using msg As Process = Start("timeout", "60 xdotool search --sync --onlyvisible --name 資料庫未連線", "/")
                 msg.WaitForExit()
                 Assert.Equal(0, msg.ExitCode)
             End Using
