@@ -333,12 +333,6 @@ Partial Public Class fm_39_002_RCPT_BackFill
     End Sub
 
     Private Sub btn_Recover_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Recover.Click
-        Dim grst2 As New DataSet
-        Dim SS As String
-        Dim IS_Fillbk As Boolean
-        Dim FillbkMsg As Boolean = False
-        Dim Do_Data As Integer = 0
-
         If grd_TranMas1.Rows.Count < 1 Then
             Dim fm_Message As New fm_Message(0, "目前尚無資料可供回填!!!", FontStyle.Regular)
             fm_Message.ShowDialog()
@@ -355,6 +349,16 @@ Partial Public Class fm_39_002_RCPT_BackFill
         fm_39_002_04_BackFill_SetNum.Dock = DockStyle.Fill
         fm_39_002_04_BackFill_SetNum.Show()
         fm_39_002_04_BackFill_SetNum.BringToFront()
+    End Sub
+
+    '回填 -- fm_39_002_04_BackFill_SetNum 設好 gFillBack_RcptNumber / gFillBack_Num 後呼叫
+    Public Sub FillBack_RcptNumber()
+        Dim grst2 As New DataSet
+        Dim SS As String
+        Dim IS_Fillbk As Boolean
+        Dim FillbkMsg As Boolean = False
+        Dim Do_Data As Integer = 0
+
         If gFillBack_RcptNumber = "" Or gFillBack_Num = "" Then
             Exit Sub
         End If
@@ -445,7 +449,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
     ''' so the values must be passed in the same order as the "?" marks in the SQL. The parameter
     ''' names are ignored.
     ''' </summary>
-    Private Sub ExecuteTranMasUpdate(ByVal sql As String, ByVal trans As OleDbTransaction, ByVal ParamArray values() As Object)
+    Friend Sub ExecuteTranMasUpdate(ByVal sql As String, ByVal trans As OleDbTransaction, ByVal ParamArray values() As Object)
         ' The transaction is passed in because OleDb refuses to run a command on a connection with
         ' an open transaction unless the command is enlisted in it.
         Using cmd As New OleDbCommand(sql, Main_Form.fOraCon.OraCon, trans)

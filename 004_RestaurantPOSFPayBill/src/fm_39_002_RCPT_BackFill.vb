@@ -61,7 +61,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
     Public mon_nType As String
 
     '%%排序次序 %%
-    Private Sel_SerNo As String
+    Public Sel_SerNo As String
     ''' <summary>
     ''' Booleans start False, so every permission below stays denied until something grants it
     ''' explicitly.
