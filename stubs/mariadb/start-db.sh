@@ -28,7 +28,7 @@ load() {
   for f in "$here/stubs/mariadb/compat.sql" "$db/schema.sql" "$db/seed.sql"; do
     if [ -f "$f" ]; then sql RES_POS < "$f"; fi
   done
-  touch "$dir/loaded"
+  echo "$files" > "$dir/loaded"
 }
 
 if [ ! -d "$dir/data" ]; then
@@ -60,11 +60,13 @@ if ! up; then
   up || { echo "start-db.sh: MariaDB did not start, see $dir/error.log" >&2; exit 1; }
 fi
 
+# What was loaded: a changed compat.sql, schema or seed (another checkout, say) is loaded anew.
+files=$(cat "$here/stubs/mariadb/compat.sql" "$db/schema.sql" "$db/seed.sql" 2>/dev/null | md5sum)
 if [ ! -f "$dir/loaded" ]; then
   sql -e "CREATE USER IF NOT EXISTS SA@'%' IDENTIFIED BY 'YOUR_PASSWORD';
           CREATE USER IF NOT EXISTS SA@localhost IDENTIFIED BY 'YOUR_PASSWORD';
           GRANT ALL ON *.* TO SA@'%'; GRANT ALL ON *.* TO SA@localhost;"
   load
-elif [ "${1:-}" = "--reset" ]; then
+elif [ "${1:-}" = "--reset" ] || [ "$(cat "$dir/loaded")" != "$files" ]; then
   load
 fi
