@@ -1,45 +1,25 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Invoice back-fill, jobs BF-1..BF-9: fm_39_001 → fm_39_002_RCPT_BackFill → its six sub-forms, on six bills of
 ''' counter 1 (二聯) this month inserted here: BF1 AB00000001, BF2 AB00000002, BF3 AB00000002 (repeat),
 ''' BF4 AB00000005 (jump), BF5 and BF6 without number; two a day from the 1st, at 10:00 and 11:00.
 ''' </summary>
 Public Class BackFillTests
-    <ThreadStatic> Private Shared Closer As Timer
+    Inherits SysUi
     Private Shared ReadOnly Day1 As Date = DateSerial(Year(Now), Month(Now), 1)
-
-    Private Shared Function Dflt(ByVal name As String) As Object
-        Dim myp As Type = GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.My.MyProject")
-        Dim forms As Object = myp.GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name).GetValue(forms)
-    End Function
-
-    Private Shared Function Ctl(ByVal f As Control, ByVal name As String) As Object
-        Return f.Controls.Find(name, True)(0)
-    End Function
 
     ''' <summary>Runs the form's private handler (a button press), then lets the docked forms load.</summary>
     Private Shared Sub Press(ByVal f As Object, ByVal handler As String)
-        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+        Run(f, handler)
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray v() As Object)
-        Dim con As Object = Dflt("Main_Form").fOraCon.OraCon
-        Dim cmd As Object = Activator.CreateInstance(con.GetType().Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, con)
-        For Each x As Object In v : cmd.Parameters.AddWithValue("?", x) : Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
-    ''' <summary>SER_NO → column value of the six bills, as the database holds them.</summary>
+    ''' <summary>SER_NO=value of the column for the six bills, as the database holds them.</summary>
     Private Shared Function Db(ByVal col As String) As String
-        Dim ds As New DataSet
-        Dflt("Main_Form").fOraCon.SELECT_SQL_Execute(ds, "select SER_NO, " & col & " from TRAN_MAS where SER_NO like 'BF%' order by SER_NO")
-        Return String.Join(",", ds.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r(0) & "=" & If(TypeOf r(1) Is Date, Format(r(1), "dd HH:mm"), r(1).ToString)))
+        Dim rows = Sql("select SER_NO, " & col & " from TRAN_MAS where SER_NO like 'BF%' order by SER_NO").Rows.Cast(Of DataRow)
+        Return String.Join(",", rows.Select(Function(r) r(0) & "=" & If(TypeOf r(1) Is Date, Format(r(1), "dd HH:mm"), r(1).ToString)))
     End Function
 
-    ''' <summary>The bills in the back-fill grid, as "SER_NO=RCPT_NUMBER" in grid order.</summary>
+    ''' <summary>The bills in the back-fill grid, as SER_NO=RCPT_NUMBER in grid order.</summary>
     Private Shared Function Grid(ByVal bf As Form) As String
         Dim g As DataGridView = Ctl(bf, "grd_TranMas1")
         Return String.Join(",", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("SER_NO").Value & "=" & r.Cells("RCPT_NUMBER").Value.ToString))
@@ -51,23 +31,17 @@ Public Class BackFillTests
         g.CurrentCell = r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
     End Sub
 
-    ''' <summary>Main_Form up, every fm_Message answered OK, the six bills inserted, fm_39_001 confirmed with its
-    ''' defaults (BF-1: 收銀機01, 二聯式, this month) and 全部 pressed (BF-3): the back-fill screen.</summary>
+    ''' <summary>Main_Form up, the six bills inserted, fm_39_001 confirmed with its defaults (BF-1: 收銀機01, 二聯式,
+    ''' this month) and 全部 pressed (BF-3): the back-fill screen.</summary>
     Private Shared Function Open() As Form
-        TestEnv.Start()
-        If Closer Is Nothing Then
-            Closer = New Timer With {.Interval = 50, .Enabled = True}
-            AddHandler Closer.Tick, Sub() Application.OpenForms.OfType(Of fm_Message)().ToList().ForEach(Sub(f) f.DialogResult = DialogResult.OK)
-        End If
-        Dim m As Form = Dflt("Main_Form")
-        If Not m.Visible Then m.Show()
-        Exec("delete from TRAN_MAS where SER_NO like 'BF%'")
+        Dim m As Form = MainUp()
+        For Each f As Form In m.Controls.OfType(Of Form)().Where(Function(x) x.Name.StartsWith("fm_39")).ToList() : f.Close() : Next
+        ReportTests.Sql("delete from TRAN_MAS where SER_NO like 'BF%'")
         Dim nums() As String = {"AB00000001", "AB00000002", "AB00000002", "AB00000005", Nothing, Nothing}
         For k As Integer = 0 To 5
             Dim t As Date = Day1.AddDays(k \ 2).AddHours(10 + k Mod 2)
-            Exec("insert into TRAN_MAS (SER_NO, LOGIN_TIME, END_TIME, RCPT_NUMBER, MACHINE_NO, COUNTER_NO, PRINT_RCPT, TAKEOUT, FINISHED, INVALID)" &
-                 " values (?, to_date(?,'yyyy/MM/dd hh24:mi:ss'), to_date(?,'yyyy/MM/dd hh24:mi:ss'), ?, '01', 1, 2, 0, 1, 0)",
-                 "BF" & (k + 1), Format(t.AddMinutes(-30), "yyyy/MM/dd HH:mm:ss"), Format(t, "yyyy/MM/dd HH:mm:ss"), If(nums(k), DBNull.Value))
+            ReportTests.Sql("insert into TRAN_MAS (SER_NO, LOGIN_TIME, END_TIME, RCPT_NUMBER, MACHINE_NO, COUNTER_NO, PRINT_RCPT, TAKEOUT, FINISHED, INVALID)" &
+                            " values (?, ?, ?, ?, '01', 1, 2, 0, 1, 0)", "BF" & (k + 1), t.AddMinutes(-30), t, If(nums(k), DBNull.Value))
         Next
         Dim sel As Form = Dflt("fm_39_001_RCPT_BackFill_SelCnt")
         sel.Show()
@@ -122,7 +96,7 @@ Public Class BackFillTests
                      End Function
         Assert.Equal("AB00000002 2", report("btnChkRepeat_Click"))
         Assert.Equal("AB00000003 AB00000004 2", report("BTN_JUMP_NUMBER_Click"))
-        Assert.Equal("03 10 BF5 ;03 11 BF6 ", report("btn_nonumber_Click"))
+        Assert.Equal("03 10 BF5 0;03 11 BF6 0", report("btn_nonumber_Click"))
     End Sub
 
     <Fact>
