@@ -10,6 +10,8 @@ Public Class HostsTests
     Public Sub Fresh_machine_shows_the_activation_screen_and_ignoring_it_lets_the_program_run()
         TestEnv.Start()
         AutoOk()
+        ' A new start: the main form made anew (the licence state is a new process's, see SysUi.Dispose).
+        CType(Dflt("Main_Form"), Form).Close()
         Dim m As Form = Dflt("Main_Form")
         m.Show()
         Application.DoEvents()

@@ -2,6 +2,7 @@ Imports System.Drawing
 Imports System.Linq
 
 Public Class LoadingAndMessageTests
+    Inherits SysUi
 
     Private Shared Function Find(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True)(0)
