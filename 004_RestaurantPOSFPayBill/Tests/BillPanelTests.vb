@@ -168,11 +168,28 @@ Public Class BillPanelTests
         Open()
         Order("牛肉麵")
         Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
+        Dim port As Long = New IO.FileInfo("COM4").Length, bills As Integer = Printed("COOKIP")
         Press("現金/結帳", "500")
         Assert.Equal("1", Q("select FINISHED from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
         Assert.Contains("找零：335元", Lbl("lbl_msg"))
         Assert.Equal(0, Grid().Rows.Count)
+        ' The invoice went to the invoice printer's port, the drawer got its open pulse, the bill to the bill printer.
+        Assert.Contains("AB12345000", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes("COM4")).Substring(port))
+        Assert.EndsWith("4B8 06" & vbLf & "4B8 00" & vbLf, IO.File.ReadAllText("WinIo.log"))
+        For i As Integer = 1 To 100
+            If Printed("COOKIP") > bills Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        Assert.True(Printed("COOKIP") > bills)
     End Sub
+
+    ''' <summary>Jobs the cups-pdf queue has finished (their PDFs are in ~/PDF).</summary>
+    Shared Function Printed(queue As String) As Integer
+        Dim p = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o " & queue) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim n As Integer = p.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        p.WaitForExit()
+        Return n
+    End Function
 
     <Fact>
     Public Sub Void_invalidates_the_bill_and_empties_the_panel()

@@ -5,7 +5,8 @@ Imports System.IO
 
 ''' <summary>
 ''' Set-up shared by the 004 tests: the stand-in database (stubs/mariadb/start-db.sh) and a run folder
-''' standing in for drive C: (stubs/layout.sh), made the working folder so c:\RES_POS\... paths resolve.
+''' standing in for drive C: (stubs/layout.sh), made the working folder so c:\RES_POS\... paths resolve, and
+''' the device stand-ins there (stubs/devices.sh: printer queues, the invoice printer's port file).
 ''' </summary>
 Public Module TestEnv
     Private started As Boolean
@@ -25,6 +26,7 @@ Public Module TestEnv
         Dim dir As String = Path.Combine(RepoRoot, "run", "tests")
         Bash("stubs/mariadb/start-db.sh")
         Bash("stubs/layout.sh """ & dir & """")
+        Bash("-c 'source stubs/devices.sh """ & dir & """'")
         Environment.CurrentDirectory = dir
         started = True
     End Sub
