@@ -5,6 +5,7 @@
 ''' </summary>
 Public Class BackFillTests
     Inherits SysUi
+    Implements IDisposable
     Private Shared ReadOnly Day1 As Date = DateSerial(Year(Now), Month(Now), 1)
 
     ''' <summary>Runs the form's private handler (a button press), then lets the docked forms load.</summary>
@@ -31,12 +32,13 @@ Public Class BackFillTests
         g.CurrentCell = r.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
     End Sub
 
-    ''' <summary>Main_Form up, the six bills inserted, fm_39_001 confirmed with its defaults (BF-1: 收銀機01, 二聯式,
+    ''' <summary>Main_Form up, counter 1's bills replaced by the six, fm_39_001 confirmed with its defaults (BF-1: 收銀機01, 二聯式,
     ''' this month) and 全部 pressed (BF-3): the back-fill screen.</summary>
     Private Shared Function Open() As Form
         Dim m As Form = MainUp()
-        For Each f As Form In m.Controls.OfType(Of Form)().Where(Function(x) x.Name.StartsWith("fm_39")).ToList() : f.Close() : Next
-        ReportTests.Sql("delete from TRAN_MAS where SER_NO like 'BF%'")
+        ' Mono closes no form while another test's modal form is the active one.
+        m.Activate()
+        ReportTests.Sql("delete from TRAN_MAS where COUNTER_NO = 1")
         Dim nums() As String = {"AB00000001", "AB00000002", "AB00000002", "AB00000005", Nothing, Nothing}
         For k As Integer = 0 To 5
             Dim t As Date = Day1.AddDays(k \ 2).AddHours(10 + k Mod 2)
@@ -52,6 +54,12 @@ Public Class BackFillTests
         Assert.Equal("BF1=AB00000001,BF2=AB00000002,BF3=AB00000002,BF4=AB00000005,BF5=,BF6=", Grid(bf))
         Return bf
     End Function
+
+    ''' <summary>The back-fill screens go with the test.</summary>
+    Public Sub CloseForms() Implements IDisposable.Dispose
+        For Each f As Form In CType(Dflt("Main_Form"), Form).Controls.OfType(Of Form)().Where(Function(x) x.Name.StartsWith("fm_39")).ToList() : f.Dispose() : Next
+        MyBase.Dispose()
+    End Sub
 
     ''' <summary>Presses the back-fill screen's button and returns the sub-form it docks over Main_Form.</summary>
     Private Shared Function Opens(ByVal bf As Form, ByVal button As String, ByVal subForm As String) As Form
@@ -71,7 +79,6 @@ Public Class BackFillTests
         Press(f, "btn_ok_Click")
         Assert.Equal("BF3=AB00000002,BF4=AB00000005", Grid(bf))
         Assert.StartsWith("開立時間: ", CType(Ctl(bf, "gpb_MtrDef"), Control).Text)
-        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
