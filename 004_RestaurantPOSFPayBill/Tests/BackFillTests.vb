@@ -8,10 +8,10 @@ Public Class BackFillTests
     Implements IDisposable
     Private Shared ReadOnly Day1 As Date = DateSerial(Year(Now), Month(Now), 1)
 
-    ''' <summary>Runs the form's private handler (a button press), then lets the docked forms load.</summary>
+    ''' <summary>Runs the form's private handler (a button press), lets the docked forms load, photographs the screen.</summary>
     Private Shared Sub Press(ByVal f As Object, ByVal handler As String)
         Run(f, handler)
-        Application.DoEvents()
+        Shot(f.Name & "." & handler)
     End Sub
 
     ''' <summary>SER_NO=value of the column for the six bills, as the database holds them.</summary>

@@ -109,7 +109,7 @@ Partial Class fm_39_002_01_RCPT_TimeSearch
         Me.Controls.Add(Me.dtp_Start)
         Me.Controls.Add(Me.lbl_Start)
         Me.Controls.Add(Me.lbl_Title)
-        Me.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Name = "fm_39_002_01_RCPT_TimeSearch"
         Me.ResumeLayout(False)
         Me.PerformLayout()

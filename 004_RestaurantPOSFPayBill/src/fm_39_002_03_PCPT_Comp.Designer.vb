@@ -79,7 +79,7 @@ Partial Class fm_39_002_03_PCPT_Comp
         Me.Controls.Add(Me.lblRecCnt)
         Me.Controls.Add(Me.grd_Comp)
         Me.Controls.Add(Me.lbl_Title)
-        Me.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Name = "fm_39_002_03_PCPT_Comp"
         CType(Me.grd_Comp, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

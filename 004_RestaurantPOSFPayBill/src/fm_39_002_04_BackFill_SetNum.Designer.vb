@@ -105,7 +105,7 @@ Partial Class fm_39_002_04_BackFill_SetNum
         Me.Controls.Add(Me.lbl_Num)
         Me.Controls.Add(Me.txt_Num)
         Me.Controls.Add(Me.lbl_Title)
-        Me.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.Font = New System.Drawing.Font("微軟正黑體", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Name = "fm_39_002_04_BackFill_SetNum"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -113,11 +113,16 @@ Partial Public Class fm_39_002_RCPT_BackFill
 
     Private Sub grd_TranMas1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles grd_TranMas1.RowPostPaint
         Dim row_num As Integer = 0
+        ' Mono's Columns.GetColumnsWidth always gives 0 (the grid would shrink away), so the shown columns are added up here.
+        Dim cols_width As Integer = 0
+        For Each col As DataGridViewColumn In grd_TranMas1.Columns
+            If col.Displayed Then cols_width += col.Width
+        Next
 
         If grd_TranMas1.Rows.Count * grd_TranMas1.Rows.GetRowsHeight(DataGridViewElementStates.Displayed) > grd_TranMas1.Height Then
-            grd_TranMas1.Width = grd_TranMas1.Columns.GetColumnsWidth(DataGridViewElementStates.Displayed) + 10
+            grd_TranMas1.Width = cols_width + 10
         Else
-            grd_TranMas1.Width = grd_TranMas1.Columns.GetColumnsWidth(DataGridViewElementStates.Displayed)
+            grd_TranMas1.Width = cols_width
         End If
     End Sub
 
