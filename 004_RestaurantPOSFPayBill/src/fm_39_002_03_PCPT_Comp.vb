@@ -14,10 +14,10 @@ Public Class fm_39_002_03_PCPT_Comp
         Select Case fm_39_002_RCPT_BackFill.FM_30002_InvChkType
             Case 1
                 lbl_Title.Text = "重 覆 發 票 號 碼"
-                strSQL = "Select RCPT_NUMBER, Count(*) As CNT" & strSQL & "And RCPT_NUMBER Is Not Null Group By RCPT_NUMBER Having Count(*) > 1 Order By RCPT_NUMBER"
+                strSQL = "Select RCPT_NUMBER As ""發票號碼"", Count(*) As ""張數""" & strSQL & "And RCPT_NUMBER Is Not Null Group By RCPT_NUMBER Having Count(*) > 1 Order By RCPT_NUMBER"
             Case 2
                 lbl_Title.Text = "無 發 票 號 碼"
-                strSQL = "Select END_TIME, SER_NO, TOTAL_MON" & strSQL & "And RCPT_NUMBER Is Null Order By END_TIME"
+                strSQL = "Select END_TIME As ""結帳時間"", SER_NO As ""流水號"", TOTAL_MON As ""總消費""" & strSQL & "And RCPT_NUMBER Is Null Order By END_TIME"
             Case Else
                 lbl_Title.Text = "跳 號 發 票 號 碼"
                 strSQL = "Select RCPT_NUMBER" & strSQL & "And RCPT_NUMBER Is Not Null Order By RCPT_NUMBER"
