@@ -99,6 +99,7 @@ Public Class BackFillTests
                          Dim rows = CType(CType(Ctl(f, "grd_Comp"), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)
                          Dim s As String = String.Join(";", rows.Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(x) If(TypeOf x Is Date, Format(x, "dd HH"), x.ToString)))))
                          Press(f, "btn_End_Click")
+                         WaitClosed(f)
                          Return s
                      End Function
         Assert.Equal("AB00000002 2", report("btnChkRepeat_Click"))

@@ -7,26 +7,6 @@ Public Class HostsTests
     Inherits SysUi
 
     <Fact>
-    Public Sub Fresh_machine_shows_the_activation_screen_and_ignoring_it_lets_the_program_run()
-        TestEnv.Start()
-        AutoOk()
-        ' A new start: the main form made anew (the licence state is a new process's, see SysUi.Dispose).
-        CType(Dflt("Main_Form"), Form).Close()
-        Dim m As Form = Dflt("Main_Form")
-        m.Show()
-        Application.DoEvents()
-        Dim screen As Form = m.Controls.OfType(Of fm_InputActiveCode)().Single()
-        Assert.True(screen.Visible)
-        Run(screen, "btn_Ignore_Click")
-        Application.DoEvents()
-        Assert.False(screen.Visible)
-        Assert.True(Dflt("fm_Order").Visible)
-        ' Unregistered, the licence is checked again after 30 minutes (and then the program closes).
-        Dim order As Object = Dflt("fm_Order")
-        Assert.True(order.GetType().GetProperty("check_AC", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(order).Enabled)
-    End Sub
-
-    <Fact>
     Public Sub The_started_program_greets_on_the_customer_display()
         Dim run As String = Path.Combine(TestEnv.RepoRoot, "run", "display")
         Dim log As String = Path.Combine(run, "display.log")

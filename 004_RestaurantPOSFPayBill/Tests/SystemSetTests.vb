@@ -97,6 +97,16 @@ Public Class SysUi
         Return m
     End Function
 
+    ''' <summary>Lets the message loop dispose of a closed form: Mono disposes it later than Close, and until then the
+    ''' program's default instance is still the old form.</summary>
+    Public Shared Sub WaitClosed(ByVal f As Form)
+        For i As Integer = 1 To 200
+            If f.IsDisposed Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
     ''' <summary>Screenshot of the X display into folder $SHOTS, when set.</summary>
     Public Shared Sub Shot(ByVal name As String)
         Application.DoEvents()
@@ -154,7 +164,7 @@ Public Class SystemSetTests
         Dim m As Form = MainUp()
         Dim menu As Form = OpenMenu()
         Run(Dflt("fm_SystemSet_r"), "btn_Back_Click")
-        Application.DoEvents()
+        WaitClosed(menu)
         Assert.True(menu.IsDisposed)
         Assert.True(Ctl(m, "SplitContainer1").Visible)
         Assert.Same(Ctl(m, "SplitContainer1").Panel2, Dflt("fm_Order").Parent)

@@ -1,7 +1,19 @@
 Imports System.IO
+Imports System.Linq
+Imports Xunit.Abstractions
 
 ' The tests share one database and the program's default form instances: run them one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("Restaurant_POS_F_PayBill.Tests.ByName", "RestaurantPOSFPayBill.Tests")>
+
+''' <summary>Runs the test classes in name order, so every run meets the program's shared forms in the same state.</summary>
+Public Class ByName
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(ByVal collections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return collections.OrderBy(Function(c) c.DisplayName)
+    End Function
+End Class
 
 ''' <summary>
 ''' Set-up shared by the 004 tests: the stand-in database (stubs/mariadb/start-db.sh) and a run folder
