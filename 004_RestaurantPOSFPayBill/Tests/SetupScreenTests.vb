@@ -230,6 +230,31 @@ Public Class SetupScreenTests
         f.Close()
     End Sub
     <Fact>
+    Public Sub A_flavour_group_on_the_second_grid_row_is_saved_for_a_product()
+        ' Four groups a grid row: the fifth group sits alone on row 2.
+        Dim db As Object = Dflt("Main_Form").fOraCon
+        For Each c As String In {"003", "004", "005"}
+            db.UPDATE_SQL_Execute("insert into FLAVOR_CLASS_DEF (FLAVOR_CLASS, DESCPT, COMPLEX, COLOR) values ('" & c & "', '測試" & c & "', 0, '-128')")
+            db.UPDATE_SQL_Execute("insert into FLAVOR_ID_DEF (FLAVOR_CLASS, FLAVOR_SID, FLAVOR_ID, DESCPT, DIF_MON, DEFAULTED) values ('" & c & "', 1, '" & c & "001', '測試項" & c & "', 0, 1)")
+        Next
+        Try
+            Dim f As Form = Open("fm_10_001_PrdDef")
+            Dim p As DataRow = Sql("select G.PRD_ID, M.PRD_NAME, C.CLASS_DESC from PRD_GROUP_DEF G join PRD_MAS M on M.PRD_ID = G.PRD_ID join PRD_CLASS_DEF C on C.PRD_CLASS = G.PRD_CLASS where G.PRD_CLASS <> '00000' order by G.PRD_CLASS, G.PRD_ID").Rows(0)
+            ClickCell(f, "dgv_PrdClass", p(2))
+            ClickCell(f, "dgv_PrdName", p(1))
+            Run(f, "btn_FlavorClass_Click")
+            Run(f, "btn_SetFlavorClass_Click")
+            ClickCell(f, "dgv_FlavorGroup", "測試005")
+            Run(f, "btn_OK_Click")
+            Assert.Equal(1, Cnt("PRD_FLAVOR_DEF where FLAVOR_CLASS = '005' and PRD_ID = '" & p(0) & "'"))
+            f.Close()
+        Finally
+            db.UPDATE_SQL_Execute("delete from PRD_FLAVOR_DEF where FLAVOR_CLASS > '002'")
+            db.UPDATE_SQL_Execute("delete from FLAVOR_ID_DEF where FLAVOR_CLASS > '002'")
+            db.UPDATE_SQL_Execute("delete from FLAVOR_CLASS_DEF where FLAVOR_CLASS > '002'")
+        End Try
+    End Sub
+    <Fact>
     Public Sub VIP_discount_rule_for_a_product()
         Dim f As Form = Open("fm_16_001_VIPDiscSet")
         CType(Ctl(f, "TabControl"), TabControl).SelectedIndex = 2
@@ -292,6 +317,10 @@ Public Class SetupScreenTests
     Public Sub Database_export_writes_the_dump_file()
         Dim f As Form = Open("fm_41_001_ExportDataBase")
         Environment.SetEnvironmentVariable("PATH", TestEnv.RepoRoot & "/stubs/oracle:" & Environ("PATH"))
+        ' The proposed name has minute precision: a run in the same minute would meet the file dialog's overwrite question.
+        For Each old As String In IO.Directory.GetFiles(".", "PosDataExport*.DMP")
+            IO.File.Delete(old)
+        Next
         Run(f, "btn_OK_Click")
         Assert.Contains("匯出資料完成，請確認!!!", Msgs)
         f.Close()

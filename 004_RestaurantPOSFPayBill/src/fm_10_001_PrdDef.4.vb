@@ -19,9 +19,10 @@ Partial Public Class fm_10_001_PrdDef
         Try
 
             ' Grid arithmetic, for example 10 flavor classes and 4 columns: quotient (10-1)\4 = 2,
-            ' I = 9 Mod 4 = 1, J = ((2\4)+1)*4 = 4. With no classes, -1\4 = 0 and I = -1, so the
-            ' loops below never run and only the DELETE takes effect. A FlavorGroupColCount of 0
-            ' throws DivideByZeroException, which the Catch turns into a rollback.
+            ' I = 9 Mod 4 = 1, J = ((2\4)+1)*4 = 4. Grid rows 0 to the quotient hold classes; with
+            ' no classes Q_Line4 has no rows, so the loops below never run and only the DELETE
+            ' takes effect. A FlavorGroupColCount of 0 throws DivideByZeroException, which the
+            ' Catch turns into a rollback.
             temp_flaovrgroup_quonum = (Q_Line.Tables(0).Rows.Count - 1) \ FlavorGroupColCount
             I = ((Q_Line.Tables(0).Rows.Count - 1) Mod FlavorGroupColCount)
             J = ((temp_flaovrgroup_quonum \ 4) + 1) * 4
@@ -33,7 +34,7 @@ Partial Public Class fm_10_001_PrdDef
             Main_Form.fOraCon.UPDATE_SQL_TExecute(tmp_str, MyOleDbT)
             Dim TEMP_FLAOVRGROUP_LINENO As Integer
             Dim TEMPLINENO As Integer
-            For TEMP_FLAOVRGROUP_LINENO = 0 To I
+            For TEMP_FLAOVRGROUP_LINENO = 0 To Math.Min(temp_flaovrgroup_quonum, Q_Line4.Rows.Count - 1)
                 For TEMPLINENO = 0 To FlavorGroupColCount - 1
                     ' A cell value of 1 in Q_Line4 marks a class as selected. Q_Line3 holds the
                     ' description at the same row and column.
