@@ -13,12 +13,6 @@ Public Class BillPanelTests
     ReadOnly answer As New Timer With {.Interval = 200}
     Dim held As String    ' the bill picked on fm_40_001_TempSave
 
-    ''' <summary>Default instance (My.Forms) of a 004 form.</summary>
-    Shared Function Frm(name As String) As Object
-        Dim forms = Asm.GetType("Restaurant_POS_F_PayBill.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name, Any).GetValue(forms)
-    End Function
-
     ''' <summary>Field or property of an object, or of a module given by name ("GLOBAL", "GlobalVB").</summary>
     Shared Function Mem(o As Object, name As String) As Object
         Dim t As Type = If(TypeOf o Is String, Asm.GetType("Restaurant_POS_F_PayBill." & o), o.GetType())
@@ -35,15 +29,9 @@ Public Class BillPanelTests
         Return o.GetType().GetMethod(name, Any).Invoke(o, args)
     End Function
 
-    Shared Function Q(sql As String) As DataTable
-        Dim ds As New DataSet
-        Frm("Main_Form").fOraCon.SELECT_SQL_Execute(ds, sql)
-        Return ds.Tables(0)
-    End Function
-
     Shared ReadOnly Property Bill As Object
         Get
-            Return Frm("fm_04_006_OrderMeal2")
+            Return SysUi.Dflt("fm_04_006_OrderMeal2")
         End Get
     End Property
 
@@ -71,12 +59,12 @@ Public Class BillPanelTests
 
     ''' <summary>A dish of the seed's class 主餐 (牛肉麵 150, 排骨飯 120); POS.conf adds a 10% service fee.</summary>
     Shared Sub Order(dish As String)
-        Click(Frm("fm_Order"), Mem(Frm("fm_Order"), "dgv_PrdClass"), "主餐", "dgv_PrdClass_CellClick")
-        Click(Frm("fm_Order"), Mem(Frm("fm_Order"), "dgv_PrdName"), dish, "dgv_PrdName_CellClick")
+        Click(SysUi.Dflt("fm_Order"), Mem(SysUi.Dflt("fm_Order"), "dgv_PrdClass"), "主餐", "dgv_PrdClass_CellClick")
+        Click(SysUi.Dflt("fm_Order"), Mem(SysUi.Dflt("fm_Order"), "dgv_PrdName"), dish, "dgv_PrdName_CellClick")
     End Sub
 
     Shared Sub Press(key As String, Optional typed As String = "")
-        Dim kb = Frm("fm_SuperKeyBoard")
+        Dim kb = SysUi.Dflt("fm_SuperKeyBoard")
         Mem(kb, "txt_Info").Text = typed
         Click(kb, Mem(kb, "dgv_MainFunction"), key, "dgv_MainFunction_CellClick")
     End Sub
@@ -95,13 +83,13 @@ Public Class BillPanelTests
             forms.GetType().GetProperty(n, Any).SetValue(forms, Nothing)
         Next
         Asm.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetMethod("CreatTable_Q_Line_User", Any).Invoke(Nothing, Nothing)
-        Frm("Main_Form").Login_Default()
-        Frm("Main_Form").Priv_Reload(Q("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0).ToString)
+        SysUi.Dflt("Main_Form").Login_Default()
+        SysUi.Dflt("Main_Form").Priv_Reload(SysUi.Sql("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0).ToString)
         SetMem("GLOBAL", "temp_old_form_l", Bill)
-        SetMem("GLOBAL", "temp_old_form_r", Frm("fm_Order"))
-        Frm("fm_Order").Show()
+        SetMem("GLOBAL", "temp_old_form_r", SysUi.Dflt("fm_Order"))
+        SysUi.Dflt("fm_Order").Show()
         Bill.Show()
-        Run(Frm("fm_SuperKeyBoard"), "Refresh_Default_Data")
+        Run(SysUi.Dflt("fm_SuperKeyBoard"), "Refresh_Default_Data")
         AddHandler answer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If f.Modal AndAlso TypeOf f Is fm_Message Then
@@ -170,7 +158,7 @@ Public Class BillPanelTests
         Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
         Dim port As Long = New IO.FileInfo("COM4").Length, bills As Integer = Printed("COOKIP")
         Press("現金/結帳", "500")
-        Assert.Equal("1", Q("select FINISHED from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
+        Assert.Equal("1", SysUi.Sql("select FINISHED from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
         Assert.Contains("找零：335元", Lbl("lbl_msg"))
         Assert.Equal(0, Grid().Rows.Count)
         ' The invoice went to the invoice printer's port, the drawer got its open pulse, the bill to the bill printer.
@@ -197,7 +185,7 @@ Public Class BillPanelTests
         Order("牛肉麵")
         Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
         Press("刪單")
-        Assert.Equal("1", Q("select INVALID from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
+        Assert.Equal("1", SysUi.Sql("select INVALID from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
         Assert.Equal(0, Grid().Rows.Count)
         Assert.Equal("0", Lbl("lbl_TOTAL_MON"))
     End Sub
@@ -209,7 +197,7 @@ Public Class BillPanelTests
         held = Mem("GLOBAL", "pSerNo_AddMeal")
         Press("暫存")
         Assert.Equal(0, Grid().Rows.Count)
-        Assert.Equal("1", Q("select TMP_SAVE from TRAN_MAS_TMP where SER_NO = '" & held & "'").Rows(0)(0).ToString)
+        Assert.Equal("1", SysUi.Sql("select TMP_SAVE from TRAN_MAS_TMP where SER_NO = '" & held & "'").Rows(0)(0).ToString)
         Press("檢視暫存")
         Assert.Equal(held, Mem("GLOBAL", "pSerNo_AddMeal"))
         Assert.Equal(1, Grid().Rows.Count)

@@ -1978,7 +1978,7 @@ Module [GLOBAL]
             iDIF_MON = 0
             iPRD_NAME = ""
 
-            '--先取得手工數量
+            '--先取得數量（與上列商品同為非手工單）
             mStr = "Select SUM(B.AMOUNT) AS CNT " & _
                     " From TRAN_MAS A, TRAN_DET B Where A.Shift = '" & strShift & "' " & _
                     " And A.LOGIN_TIME = B.LOGIN_TIME " & _
