@@ -13,14 +13,19 @@ Public Class FM_36_015_001_INPUINT_NUM
         cbo_Month.SelectedIndex = Month(Now) - 1
     End Sub
 
-    Private Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
-        Dim fm As Form
+    ''' <summary>Sets the GlobalVB period values from the chosen year and month.</summary>
+    Protected Sub Set_Period()
         strTmp_YEAR = Format(nud_Year.Value, "0000")
         strTmp_MONTH = cbo_Month.Text
         ' MONTH_TAG is written as strTmp_YEAR/strTmp_MONTH and the viewers filter it by strTmp_DATA.
         strTmp_DATA = strTmp_YEAR & "/" & strTmp_MONTH
         ' TRAN_MAS.PRINT_RCPT is 2 for a bill with an invoice (二聯式), the CRPT_TYPE NUMBER.vb writes.
         mon_nType = "2"
+    End Sub
+
+    Protected Overridable Sub btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ok.Click
+        Dim fm As Form
+        Set_Period()
 
         Select Case NUMGLOBAL
             Case 1
@@ -48,7 +53,7 @@ Public Class FM_36_015_001_INPUINT_NUM
     End Sub
 
     ''' <summary>The NUMBER.vb generators only insert, so the month's earlier rows go first.</summary>
-    Private Sub Delete_Month_Rpt(ByVal strTable As String)
+    Protected Sub Delete_Month_Rpt(ByVal strTable As String)
         Using cmd As New OleDbCommand("Delete From " & strTable & " Where MONTH_TAG = ?", Main_Form.fOraCon.OraCon)
             cmd.Parameters.AddWithValue("?", strTmp_DATA)
             cmd.ExecuteNonQuery()
