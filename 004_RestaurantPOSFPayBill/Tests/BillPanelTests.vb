@@ -82,9 +82,7 @@ Public Class BillPanelTests
             Dim forms = Asm.GetType("Restaurant_POS_F_PayBill.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
             forms.GetType().GetProperty(n, Any).SetValue(forms, Nothing)
         Next
-        Asm.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetMethod("CreatTable_Q_Line_User", Any).Invoke(Nothing, Nothing)
-        SysUi.Dflt("Main_Form").Login_Default()
-        SysUi.Dflt("Main_Form").Priv_Reload(SysUi.Sql("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0).ToString)
+        SysUi.SignInDefaultUser()
         SetMem("GLOBAL", "temp_old_form_l", Bill)
         SetMem("GLOBAL", "temp_old_form_r", SysUi.Dflt("fm_Order"))
         SysUi.Dflt("fm_Order").Show()

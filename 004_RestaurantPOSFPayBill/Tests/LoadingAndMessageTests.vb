@@ -4,20 +4,16 @@ Imports System.Linq
 Public Class LoadingAndMessageTests
     Inherits SysUi
 
-    Private Shared Function Find(ByVal f As Form, ByVal name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     ' GLOBAL is a Friend module: its Process(dPercent) is called by reflection.
     Private Shared Sub Process(ByVal dPercent As Double)
-        GetType(Main_Form).Assembly.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetMethod("Process").Invoke(Nothing, {dPercent})
+        Glob("Process", dPercent)
     End Sub
 
     <Fact>
     Public Sub Process_drives_the_loading_bar_and_closes_it_at_100()
         Process(0)
         Process(40)
-        Dim bar As WindowsControlLibrary1.MyProgBar = Find(Application.OpenForms.OfType(Of fm_Loading)().Single(), "MPB_Progress")
+        Dim bar As WindowsControlLibrary1.MyProgBar = Ctl(Application.OpenForms.OfType(Of fm_Loading)().Single(), "MPB_Progress")
         Assert.Equal(40, bar.Value)
         Using bmp As New Bitmap(bar.Width, bar.Height)
             bar.DrawToBitmap(bmp, New Rectangle(0, 0, bar.Width, bar.Height))
@@ -37,7 +33,7 @@ Public Class LoadingAndMessageTests
     ' The icons and buttons a message form shows, shown modeless so nothing blocks.
     Private Shared Function Showing(ByVal f As Form) As String
         f.Show()
-        Dim names = From n In {"pb_n1", "pb_n2", "pb_n3", "pb_n4", "btn_Ok", "btn_Cancel"} Where Find(f, n).Visible
+        Dim names = From n In {"pb_n1", "pb_n2", "pb_n3", "pb_n4", "btn_Ok", "btn_Cancel"} Where Ctl(f, n).Visible
         Dim s As String = String.Join(" ", names)
         f.Close()
         Return s

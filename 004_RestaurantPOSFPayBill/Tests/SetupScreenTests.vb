@@ -6,10 +6,7 @@ Public Class SetupScreenTests
     Private Function Open(ByVal name As String) As Form
         TestEnv.Start()
         AutoOk()
-        Dim m As Object = Dflt("Main_Form")
-        Glob("CreatTable_Q_Line_User")
-        m.Login_Default()
-        m.Priv_Reload(Sql("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0))
+        SignInDefaultUser()
         Dim f As Form = Dflt(name)
         f.Show()
         Application.DoEvents()

@@ -97,6 +97,14 @@ Public Class SysUi
         Return m
     End Function
 
+    ''' <summary>The default user DUser signed in with its role's rights, as Main_Form's start signs it in.</summary>
+    Public Shared Sub SignInDefaultUser()
+        Glob("CreatTable_Q_Line_User")
+        Dim m As Object = Dflt("Main_Form")
+        m.Login_Default()
+        m.Priv_Reload(Sql("select UCODE from POS_ACCOUNT where UNAME = 'DUser'").Rows(0)(0))
+    End Sub
+
     ''' <summary>Lets the message loop dispose of a closed form: Mono disposes it later than Close, and until then the
     ''' program's default instance is still the old form.</summary>
     Public Shared Sub WaitClosed(ByVal f As Form)
