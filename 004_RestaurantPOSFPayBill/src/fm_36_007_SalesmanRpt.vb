@@ -164,6 +164,8 @@ Public Class fm_36_007_SalesmanRpt
 
         ' Setting DataSource raises SelectionChanged, so this can run before any row exists.
         If grd_SalesmanRpt.Rows.Count = 0 Then Exit Sub
+        ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+        If grd_SalesmanRpt.CurrentCell Is Nothing Then grd_SalesmanRpt.CurrentCell = grd_SalesmanRpt(0, 0)
         If IsDBNull(grd_SalesmanRpt.CurrentRow) = False Then
             ' StartTime, EndTime and Settle_ID come from the last search, not from the pickers as
             ' they are now.

@@ -88,6 +88,8 @@ Public Class fm_36_009_SelesDet_DayRpt
         If grd_TranMas.Rows.Count = 0 Then
             Exit Sub
         End If
+        ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+        If grd_TranMas.CurrentCell Is Nothing Then grd_TranMas.CurrentCell = grd_TranMas(0, 0)
 
 
         If Not IsDBNull(grd_TranMas.CurrentRow) Then

@@ -107,6 +107,8 @@ Public Class fm_36_010_Business_DayRpt
         ' keeps CurrentRow from being read on an empty grid.
         If grd_DayRpt1_1.Rows.Count = 0 Then Exit Sub
         If grd_DayRpt1_2.Rows.Count = 0 Then Exit Sub
+        ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+        If grd_DayRpt1_2.CurrentCell Is Nothing Then grd_DayRpt1_2.CurrentCell = grd_DayRpt1_2(0, 0)
 
         strSQL = "Select COUNTER_NO,SER_NO,MON1,TOTAL_DISC_MON,TOTAL_DIF_MON,VIP_DISC_MON,BILL_DISC_MON,SERVICE_FEE" _
                  & ",TOTAL_MON,TICKET_MON,CREDIT_CD_MON,EXCEED_TICKET,RCPT_NUMBER,LOGIN_TIME " _
