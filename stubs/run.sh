@@ -13,7 +13,7 @@ bash "$root/stubs/layout.sh" "$run"
 source "$root/stubs/devices.sh" "$run"
 cd "$run"
 case "${1:-pos}" in
-  pos) exec mono c:/RES_POS/Restaurant_POS_F_PayBill.exe ;;
+  pos) exec c:/RES_POS/Restaurant_POS_F_PayBill c:/RES_POS/Restaurant_POS_F_PayBill.exe ;;  # the runtime named as the POS (layout.sh)
   launcher) exec mono c:/RES_POS/CheckDBConnection.exe ;;
   autodump) exec mono c:/RES_POS/AutoDumpDB.exe "${2:-7}" ;;
 esac

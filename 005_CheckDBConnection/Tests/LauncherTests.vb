@@ -50,6 +50,7 @@ Public Class LauncherTests
         Dim launcher As Process = Start("mono", "c:/RES_POS/CheckDBConnection.exe", run)
         Try
             Assert.True(launcher.WaitForExit(20000))
+            Assert.Equal(0, launcher.ExitCode)
             Threading.Thread.Sleep(1000)
             Assert.True(SignalPos(run, 0))
         Finally

@@ -6,13 +6,13 @@ Module CreateProcess
     ''' </summary>
     Public Declare Function CreateProcess Lib "kernel32.dll" Alias "CreateProcess" ( _
      ByVal lpApplicationName As String, _
-     ByVal lpCommandLine As String, _
+     <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpCommandLine As String, _
      ByVal lpProcessAttributes As IntPtr, _
      ByVal lpThreadAttributes As IntPtr, _
      ByVal bInheritHandles As Boolean, _
      ByVal dwCreationFlags As UInt32, _
      ByVal lpEnvironment As IntPtr, _
-     ByVal lpCurrentDirectory As String, _
+     <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpCurrentDirectory As String, _
      ByRef lpStartupInfo As STARTUPINFO, _
      ByRef lpProcessInformation As PROCESS_INFORMATION) As Boolean
 

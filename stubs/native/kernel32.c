@@ -1,7 +1,8 @@
 /* Stand-in for the kernel32.dll calls the programs make outside Windows (mapped by a dllmap in each
  * exe's .config):
  *  - CreateProcess (005 starts the POS): starts the named program, backslashes read as '/', relative
- *    to the working folder; a .exe runs through mono. Fills PROCESS_INFORMATION with the pid.
+ *    to the working folder; a .exe runs through the runtime named as it beside it if there is one, else
+ *    through mono. Fills PROCESS_INFORMATION with the pid.
  *  - CreateFile / WriteFile / CloseHandle and the comm-state calls (the invoice printer on COMn):
  *    the port name is opened as a file of that name in the working folder (the start script links
  *    it to a pseudo-terminal or leaves a plain file whose bytes can be read back); the serial
@@ -35,9 +36,12 @@ int CreateProcess(const char *app, const char *cmdline, void *pa, void *ta, int 
     if (pid == 0) {
         setsid();
         if (dir && *dir && chdir(unix_path(dir)) != 0) _exit(127);
-        if (n > 4 && strcasecmp(path + n - 4, ".exe") == 0)
+        if (n > 4 && strcasecmp(path + n - 4, ".exe") == 0) {
+            /* A runtime named as the program beside it (stubs/layout.sh) gives the process that name. */
+            char *runtime = strndup(path, n - 4);
+            if (access(runtime, X_OK) == 0) execl(runtime, runtime, path, (char *)NULL);
             execlp("mono", "mono", path, (char *)NULL);
-        else
+        } else
             execl(path, path, (char *)NULL);
         _exit(127);
     }
