@@ -116,6 +116,18 @@ Public Class BillPanelTests
         Assert.Equal("297", Lbl("lbl_NoReceive"))
     End Sub
 
+    ''' <summary>A product whose key shows a short name other than its name goes on an open bill under its name.</summary>
+    <Fact>
+    Public Sub A_product_keyed_by_its_short_name_adds_to_an_open_bill()
+        Open()
+        ReportTests.Sql("insert into PRD_MAS (PRD_ID, PRD_NAME, PRD_CH_NAME, PRICE, SHELF, FREE_FLAG, ORDER_ALONE, PRT_PROMPT, COMBO_FLAG, FORCE_FLAVOR, SELL_OUT, CHK_CUR_QTY, CUR_QTY, SAFE_QTY) values ('19001', ?, ?, 180, 1, 0, 1, 0, 0, 0, 0, 1, 10, 1)", "紅燒牛肉麵", "牛肉麵2")
+        ReportTests.Sql("insert into PRD_GROUP_DEF (PRD_CLASS, PRD_ID, FREE_FLAG) select PRD_CLASS, '19001', '0' from PRD_CLASS_DEF where CLASS_DESC = ?", "主餐")
+        Order("牛肉麵")
+        Order("牛肉麵2")
+        Assert.Equal(2, Grid().Rows.Count)
+        Assert.Equal("紅燒牛肉麵", Grid().CurrentRow.Cells("PRD_NAME").Value)
+    End Sub
+
     <Fact>
     Public Sub Delete_removes_the_clicked_line()
         Open()

@@ -209,11 +209,12 @@ Public Class SetupScreenTests
         Run(f, "btn_AddPrd_Click")
         Dim id As String = Ctl(f, "txt_Add_PrdID").Text
         SetText(f, "txt_Add_PrdName", "測試牛排" & id, "txt_Add_PrdChName", "牛排", "txt_Add_Price", "250")
-        For Each r As String In {"Shelf", "OrderAloneEnable", "NonSELL_OUT", "FreeFlagDisable", "NonCHK_CUR_QTY", "NonFORCE_FLAVOR", "NonPrtPrompt"}
+        For Each r As String In {"Shelf", "OrderAloneEnable", "NonSELL_OUT", "FreeFlagEnable", "NonCHK_CUR_QTY", "NonFORCE_FLAVOR", "NonPrtPrompt"}
             Ctl(f, "rdi_Add_" & r).Checked = True
         Next
         Run(f, "btn_Add_OK_Click")
         Assert.Equal(250, CInt(Sql("select PRICE from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
+        Assert.Equal(1, CInt(Sql("select FREE_FLAG from PRD_MAS where PRD_ID = '" & id & "'").Rows(0)(0)))
         ClickCell(f, "dgv_PrdName", "測試牛排" & id)
         SetText(f, "txt_Edit_Price", "260")
         Run(f, "btn_EditPrd_Click")

@@ -177,6 +177,8 @@ Public Class SystemSetTests
         Assert.True(Ctl(m, "SplitContainer1").Visible)
         Assert.Same(Ctl(m, "SplitContainer1").Panel2, Dflt("fm_Order").Parent)
         Assert.True(Dflt("fm_Order").Visible)
+        ' The licence's 30-minute check runs on the rebuilt ordering screen as on the first.
+        Assert.True(CType(GetType(fm_Order).GetProperty("check_AC", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dflt("fm_Order")), Timer).Enabled)
     End Sub
 
     ''' <summary>Every listed screen opens from the menu (and is photographed when SHOTS names a folder).</summary>

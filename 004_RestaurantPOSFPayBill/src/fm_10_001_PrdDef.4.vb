@@ -253,7 +253,7 @@ Partial Public Class fm_10_001_PrdDef
             fm_msg.ShowDialog()
             Exit Sub
         Else
-            If rdi_Add_FreeEnable.Checked = True Then
+            If rdi_Add_FreeFlagEnable.Checked = True Then
                 iFreeFlag = 1
             Else
                 iFreeFlag = 0

@@ -201,7 +201,7 @@ Partial Public Class fm_Order
         ' The stock check runs only when a bill serial number is present. Returning False cancels
         ' the add.
         If pSerNo_AddMeal <> "" Then
-            If Not Chk_CUR_Qty(pSerNo_AddMeal, PrdName, "", 0) Then
+            If Not Chk_CUR_Qty(pSerNo_AddMeal, Get_Dsc("PRD_NAME", "PRD_MAS", "PRD_CH_NAME", PrdName), "", 0) Then
                 Exit Sub
             End If
         End If

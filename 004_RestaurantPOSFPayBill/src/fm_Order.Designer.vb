@@ -1094,6 +1094,7 @@ Partial Class fm_Order
         '
         'check_AC
         '
+        Me.check_AC.Enabled = True
         Me.check_AC.Interval = 1800000
         '
         'fm_Order
