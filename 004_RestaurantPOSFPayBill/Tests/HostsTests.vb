@@ -13,18 +13,6 @@ Public Class HostsTests
         Return Process.Start(psi)
     End Function
 
-    ''' <summary>Id of the visible X window named name (Mono names a control's window by its text), waiting up to 60 s.</summary>
-    Private Shared Function XWindow(ByVal name As String) As String
-        Dim script As String = "for i in $(seq 60); do for w in $(xdotool search --onlyvisible --name .); do [ ""$(xdotool getwindowname $w)"" = ""$1"" ] && echo $w && exit 0; done; sleep 1; done; exit 1"
-        Dim psi As New ProcessStartInfo("bash", "-c '" & script & "' _ '" & name & "'") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Using p As Process = Process.Start(psi)
-            Dim id As String = p.StandardOutput.ReadToEnd().Trim()
-            p.WaitForExit()
-            Assert.True(p.ExitCode = 0, name & " not shown")
-            Return id
-        End Using
-    End Function
-
     <Fact>
     Public Sub The_started_program_greets_on_the_customer_display()
         Dim log As String = Path.Combine(TestEnv.RepoRoot, "run", "display", "display.log")
@@ -48,9 +36,9 @@ Public Class HostsTests
     Public Sub A_second_start_is_refused_while_the_first_runs()
         Using first As Process = StartPos("twice")
             Try
-                XWindow("請輸入啟用碼：")
+                Assert.NotNull(XWindow("請輸入啟用碼："))
                 Using second As Process = StartPos("twice")
-                    XWindow("系統已開啟!!!")
+                    Assert.NotNull(XWindow("系統已開啟!!!"))
                     Process.Start("xdotool", "mousemove --window " & XWindow("確定") & " 5 5 click 1").WaitForExit()
                     Assert.True(second.WaitForExit(20000))
                 End Using
