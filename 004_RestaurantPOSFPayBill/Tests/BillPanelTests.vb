@@ -12,6 +12,7 @@ Public Class BillPanelTests
     Shared ReadOnly Asm As Assembly = GetType(Main_Form).Assembly
     ReadOnly answer As New Timer With {.Interval = 200}
     Dim held As String    ' the bill picked on fm_40_001_TempSave
+    Dim seen As String    ' the dishes fm_40_001_TempSave showed as it opened
 
     ''' <summary>Field or property of an object, or of a module given by name ("GLOBAL", "GlobalVB").</summary>
     Shared Function Mem(o As Object, name As String) As Object
@@ -93,6 +94,7 @@ Public Class BillPanelTests
                                         If f.Modal AndAlso TypeOf f Is fm_Message Then
                                             f.DialogResult = DialogResult.OK
                                         ElseIf f.Modal AndAlso TypeOf f Is fm_40_001_TempSave Then
+                                            seen = String.Join(",", CType(Mem(f, "dgv_TrkDetList"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("PRD_NAME").Value))
                                             Click(f, Mem(f, "dgv_TrkMasList"), held, "dgv_TrkMasList_SelectionChanged")
                                             Run(f, "btn_OK_Click", Nothing, EventArgs.Empty)
                                         End If
@@ -212,5 +214,35 @@ Public Class BillPanelTests
         Assert.Equal(held, Mem("GLOBAL", "pSerNo_AddMeal"))
         Assert.Equal(1, Grid().Rows.Count)
         Assert.Equal("165", Lbl("lbl_TOTAL_MON"))
+        ' Opened again, with another bill on hold, the screen shows that bill's dishes as it opens.
+        Press("刪單")
+        Order("排骨飯")
+        held = Mem("GLOBAL", "pSerNo_AddMeal")
+        Press("暫存")
+        Press("檢視暫存")
+        Assert.Equal("排骨飯", seen)
+        Assert.Equal(held, Mem("GLOBAL", "pSerNo_AddMeal"))
+    End Sub
+
+    ''' <summary>補印資料 (fm_42_001_PrintBillData): with the period shortened, the dishes shown are those of a bill still listed.</summary>
+    <Fact>
+    Public Sub Reprint_shows_a_listed_bills_dishes_after_the_period_changes()
+        TestEnv.ResetDb()
+        For Each d As Integer In {0, 3}
+            Dim t As Date = Now.AddDays(-d).AddHours(-1)
+            ReportTests.Sql("insert into TRAN_MAS (LOGIN_TIME,END_TIME,SER_NO,TAKEOUT,MON1,SERVICE_FEE,TOTAL_MON,FINISHED,INVALID,MANUAL) values (?,?,?,0,100,0,100,1,0,0)", t, t, "RP" & d)
+            ReportTests.Sql("insert into TRAN_DET (LOGIN_TIME,SER_NO,PRD_ID,PRD_NAME,M_ITEM,S_ITEM,FLAVOR_ITEM,INVALID) values (?,?,'10001',?,1,0,0,0)", t, "RP" & d, "菜" & d)
+        Next
+        Dim f As Form = SysUi.Dflt("fm_42_001_PrintBillData")
+        f.Show()
+        Dim period As ComboBox = SysUi.Ctl(f, "cmbx_TimeIntv")
+        Dim bills As DataGridView = SysUi.Ctl(f, "dgv_TrkMasList"), dishes As DataGridView = SysUi.Ctl(f, "dgv_TrkDetList")
+        period.SelectedIndex = 4
+        bills.CurrentCell = bills.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("SER_NO").Value = "RP3").Cells("SER_NO")
+        Assert.Equal("菜3", dishes.Rows(0).Cells("PRD_NAME").Value)
+        period.SelectedIndex = 0
+        Assert.Equal("RP0", bills.Rows.Cast(Of DataGridViewRow).Single().Cells("SER_NO").Value)
+        Assert.Equal("菜0", dishes.Rows.Cast(Of DataGridViewRow).Single().Cells("PRD_NAME").Value)
+        f.Close()
     End Sub
 End Class

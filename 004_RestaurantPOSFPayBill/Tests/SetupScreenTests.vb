@@ -223,8 +223,11 @@ Public Class SetupScreenTests
         Run(f, "btn_FlavorClass_Click")
         Run(f, "btn_SetFlavorClass_Click")
         ClickCell(f, "dgv_FlavorGroup", "甜度")
+        ' The group's items, listed anew, with the first current: 設為預設 marks it.
+        Run(f, "btn_SetDefault_Click")
         Run(f, "btn_OK_Click")
         Assert.Equal(Cnt("FLAVOR_ID_DEF where FLAVOR_CLASS = '001'"), Cnt("PRD_FLAVOR_DEF where FLAVOR_CLASS = '001' and PRD_ID = '" & id & "'"))
+        Assert.Equal(1, Cnt("PRD_FLAVOR_DEF where FLAVOR_CLASS = '001' and PRD_ID = '" & id & "' and FLAVOR_ID = '001001' and DEFAULTED = '1'"))
         f.Close()
     End Sub
     <Fact>
@@ -277,6 +280,11 @@ Public Class SetupScreenTests
         ClickCell(f, "dgv_PrdName", p(1))
         Run(f, "btn_OK_Click")
         Assert.Equal(1, Cnt("PRD_DISC_DEF where TIME_UNIT = '3' and START_TIME = '1' and DISC_MON = 10 and PRD_ID = '" & p(2) & "'"))
+        ' The product's rules listed again, and the first deleted.
+        ClickCell(f, "dgv_PrdClass", p(0))
+        ClickCell(f, "dgv_PrdName", p(1))
+        Run(f, "btn_DiscDiff_Click")
+        Assert.Equal(0, Cnt("PRD_DISC_DEF where PRD_ID = '" & p(2) & "'"))
         Dflt("Main_Form").fOraCon.DELETE_SQL_Execute("delete from PRD_DISC_DEF where PRD_ID = '" & p(2) & "'")
         f.Close()
     End Sub

@@ -325,6 +325,8 @@ Partial Public Class fm_30_001_Prd_DISC
         Dim trans As System.Data.OleDb.OleDbTransaction
         Dim Ex As Exception
         If Q_Line4.Rows.Count < 1 Then Exit Sub
+        ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+        If dgv_Disc.CurrentCell Is Nothing Then dgv_Disc.CurrentCell = dgv_Disc(0, 0)
         sPrd_ID01 = Q_Line4.Rows(dgv_Disc.CurrentRow.Index)("PRD_ID").ToString.Trim
         sTime_Unit01 = Q_Line4.Rows(dgv_Disc.CurrentRow.Index)("TIME_UNIT").ToString.Trim
         sStart_Time01 = Q_Line4.Rows(dgv_Disc.CurrentRow.Index)("START_TIME").ToString.Trim

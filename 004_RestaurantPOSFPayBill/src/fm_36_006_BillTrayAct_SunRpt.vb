@@ -105,6 +105,8 @@ Public Class fm_36_006_BillTrayAct_SunRpt
             grd_BillTrayAct2.DataSource = vRecordSet.Tables(0)
             Exit Sub
         End If
+        ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+        If grd_BillTrayAct1.CurrentCell Is Nothing Then grd_BillTrayAct1.CurrentCell = grd_BillTrayAct1(0, 0)
 
         If grd_BillTrayAct1.CurrentRow IsNot Nothing Then
             ' The range is rebuilt from the current pickers, so details follow any picker change

@@ -129,6 +129,8 @@ Public Class fm_40_001_TempSave
                 row.Item("USER_ID") = tbl_select.Tables(0).Rows(i).Item("EMPLOYEE_TITLE").ToString.Trim
                 Q_Line1.Rows.Add(row)
             Next
+            ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+            If dgv_TrkMasList.CurrentCell Is Nothing Then dgv_TrkMasList.CurrentCell = dgv_TrkMasList(0, 0)
         End If
         ' The row count is the limit for the page-down step.
         temp_MasList_quonum = tbl_select.Tables(0).Rows.Count

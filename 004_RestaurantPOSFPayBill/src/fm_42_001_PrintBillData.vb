@@ -221,6 +221,8 @@ Public Class fm_42_001_PrintBillData
                 row.Item("SHIFT") = tempDS.Tables(0).Rows(I).Item("SHIFT").ToString.Trim
                 Q_Line1.Rows.Add(row)
             Next
+            ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
+            If dgv_TrkMasList.CurrentCell Is Nothing Then dgv_TrkMasList.CurrentCell = dgv_TrkMasList(0, 0)
         End If
 
         ' Row count used by btn_Down_Click to find the last page.
