@@ -2,7 +2,8 @@ Module CreateProcess
 
     ''' <summary>
     ''' A Declare with no Ansi or Unicode keyword marshals strings as ANSI. The ByRef structures are
-    ''' passed to the API as pointers it fills in.
+    ''' passed to the API as pointers it fills in. The two strings passed as vbNullString go as plain
+    ''' ANSI pointers, not copied back: Mono fails copying a null string back after the call.
     ''' </summary>
     Public Declare Function CreateProcess Lib "kernel32.dll" Alias "CreateProcess" ( _
      ByVal lpApplicationName As String, _
