@@ -3,7 +3,7 @@
 #   stubs/run.sh pos | launcher | autodump DAYS
 # Builds the solution if it is not built, brings the stand-in database up, lays out the run folder
 # (RES_POS_RUN, default run/pos: drive C:, see layout.sh), sets up the devices (devices.sh) and
-# starts the program there under the current display.
+# starts the program there under the current display, with the font stand-ins of fonts.conf.
 set -eu
 root=$(cd "$(dirname "$0")/.." && pwd)
 run=${RES_POS_RUN:-$root/run/pos}
@@ -11,6 +11,7 @@ run=${RES_POS_RUN:-$root/run/pos}
 bash "$root/stubs/mariadb/start-db.sh"
 bash "$root/stubs/layout.sh" "$run"
 source "$root/stubs/devices.sh" "$run"
+export FONTCONFIG_FILE="$root/stubs/fonts.conf"
 cd "$run"
 case "${1:-pos}" in
   pos) exec c:/RES_POS/Restaurant_POS_F_PayBill c:/RES_POS/Restaurant_POS_F_PayBill.exe ;;  # the runtime named as the POS (layout.sh)

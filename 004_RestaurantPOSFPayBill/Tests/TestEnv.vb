@@ -16,9 +16,10 @@ Public Class ByName
 End Class
 
 ''' <summary>
-''' Set-up shared by the 004 tests: the stand-in database (stubs/mariadb/start-db.sh) and a run folder
-''' standing in for drive C: (stubs/layout.sh), made the working folder so c:\RES_POS\... paths resolve, and
-''' the device stand-ins there (stubs/devices.sh: printer queues, the invoice printer's port file).
+''' Set-up shared by the 004 tests: the font stand-ins (stubs/fonts.conf), the stand-in database
+''' (stubs/mariadb/start-db.sh) and a run folder standing in for drive C: (stubs/layout.sh), made the working
+''' folder so c:\RES_POS\... paths resolve, and the device stand-ins there (stubs/devices.sh: printer queues,
+''' the invoice printer's port file).
 ''' </summary>
 Public Module TestEnv
     Private started As Boolean
@@ -35,6 +36,8 @@ Public Module TestEnv
 
     Public Sub Start()
         If started Then Return
+        ' The stand-ins for the fonts the forms name; fontconfig reads this once, when the first Font is made.
+        Environment.SetEnvironmentVariable("FONTCONFIG_FILE", Path.Combine(RepoRoot, "stubs", "fonts.conf"))
         Dim dir As String = Path.Combine(RepoRoot, "run", "tests")
         Bash("stubs/mariadb/start-db.sh")
         Bash("stubs/layout.sh """ & dir & """")
