@@ -47,6 +47,8 @@ public class MarqueeTests
         Assert.Equal(255, ((Color)Field(m, "m_startCurrentColor")).A);
         m.TextOpasity = 150;
         Assert.Equal(100f, m.TextOpasity);
+        m.TextOpasity = 0;
+        Assert.Equal(0, ((Color)Field(m, "m_startCurrentColor")).A);
     }
 
     [Fact]

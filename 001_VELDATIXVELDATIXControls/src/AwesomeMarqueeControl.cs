@@ -66,9 +66,9 @@ namespace VELDATIX.VELDATIXControls {
 		private void InitColor() {
 
 			// Alpha is 255-(101-opacity)*2.55, so opacity 100 gives 252 and 0 gives about -2;
-			// FromArgb throws for alpha below 0, which happens for opacity under about 0.8.
-			m_startCurrentColor = Color.FromArgb((int)(255-(101-TextOpasity)*2.55f), m_startColor);
-			m_endCurrentColor = Color.FromArgb((int)(255-(101-TextOpasity)*2.55f), m_endColor); 
+			// values below 0 are raised to 0, since FromArgb throws for them.
+			m_startCurrentColor = Color.FromArgb(Math.Max(0, (int)(255-(101-TextOpasity)*2.55f)), m_startColor);
+			m_endCurrentColor = Color.FromArgb(Math.Max(0, (int)(255-(101-TextOpasity)*2.55f)), m_endColor); 
 		}
 
 		private void InitStyles() {
@@ -435,8 +435,8 @@ namespace VELDATIX.VELDATIXControls {
 
 			if(_isblinking)
 			{
-				m_startCurrentColor = Color.FromArgb((int)(255-(101-TextOpasity)*2.55f), m_startColor);
-				m_endCurrentColor = Color.FromArgb((int)(255-(101-TextOpasity)*2.55f), m_endColor);
+				m_startCurrentColor = Color.FromArgb(Math.Max(0, (int)(255-(101-TextOpasity)*2.55f)), m_startColor);
+				m_endCurrentColor = Color.FromArgb(Math.Max(0, (int)(255-(101-TextOpasity)*2.55f)), m_endColor);
 			}
 			else 
 			{
