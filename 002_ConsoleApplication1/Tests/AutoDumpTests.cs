@@ -20,7 +20,7 @@ public class AutoDumpTests
     }
 
     [Fact]
-    public void Writes_todays_dump_and_deletes_those_older_than_the_retention_days()
+    public void Writes_todays_dump_and_deletes_those_older_than_the_retention_days_unless_the_export_fails()
     {
         string root = Root(), run = Path.Combine(root, "run", "autodump");
         Run("bash", "stubs/mariadb/start-db.sh", root);
@@ -34,7 +34,20 @@ public class AutoDumpTests
         string today = Path.Combine(backup, "PosDataAutoExport" + DateTime.Now.ToString("yyyyMMdd") + ".DMP");
         File.Delete(today);
 
-        Run("mono", "c:/RES_POS/AutoDumpDB.exe 7", run, Path.Combine(root, "stubs", "oracle") + ":" + Environment.GetEnvironmentVariable("PATH"));
+        string path = Path.Combine(root, "stubs", "oracle") + ":" + Environment.GetEnvironmentVariable("PATH");
+
+        // With the database unreachable the export fails: its error box shows and no backup is deleted.
+        var psi = new ProcessStartInfo("mono", "c:/RES_POS/AutoDumpDB.exe 7") { WorkingDirectory = run, UseShellExecute = false };
+        psi.EnvironmentVariables["PATH"] = path;
+        psi.EnvironmentVariables["RES_POS_DB_PORT"] = "1";
+        using (var p = Process.Start(psi))
+        {
+            Run("timeout", "60 xdotool search --sync --onlyvisible --name AutoDumpDB", run);
+            p.Kill();
+        }
+        Assert.True(File.Exists(old));
+
+        Run("mono", "c:/RES_POS/AutoDumpDB.exe 7", run, path);
 
         Assert.Contains("CREATE TABLE", File.ReadAllText(today), StringComparison.OrdinalIgnoreCase);
         Assert.False(File.Exists(old));

@@ -30,8 +30,20 @@ namespace ConsoleApplication1 {
             {
                 string[] files;
                
-                subq = "exp " + uid + "/" + pwd + "@" + DatabaseName + " file=" + C + " owner=(" + uid + ") ";
-                Microsoft.VisualBasic.Interaction.Shell(subq, Microsoft.VisualBasic.AppWinStyle.Hide, true, -1);
+                // The file token is quoted so that its backslashes reach exp as they stand where the
+                // arguments are split shell-style (Mono); Windows strips the quotes.
+                subq = uid + "/" + pwd + "@" + DatabaseName + " \"file=" + C + "\" owner=(" + uid + ") ";
+                System.Diagnostics.ProcessStartInfo psi = new System.Diagnostics.ProcessStartInfo("exp", subq);
+                psi.UseShellExecute = false;
+                psi.CreateNoWindow = true;
+                using (System.Diagnostics.Process p = System.Diagnostics.Process.Start(psi))
+                {
+                    p.WaitForExit();
+                    if (p.ExitCode != 0)
+                    {
+                        throw new Exception("Export failed with exit code " + p.ExitCode);
+                    }
+                }
          
                 files = System.IO.Directory.GetFileSystemEntries(DumpPath, "PosDataAutoExport*.DMP");
 
