@@ -5,7 +5,7 @@ DELIMITER //
 
 -- TO_DATE(text, mask): the masks the code passes, in any case: 'yyyy/mm/dd hh24:mi:ss',
 -- 'yyyymmddhh24miss', 'yyyymmdd', 'yyyy/mm/dd'. As in Oracle, text that gives every digit may leave
--- out the mask's punctuation (fm_Order.4.vb passes '20261214231000' with 'yyyy/mm/dd hh24:mi:ss').
+-- out the mask's punctuation (fm_Order.AddMeal.vb passes '20261214231000' with 'yyyy/mm/dd hh24:mi:ss').
 CREATE OR REPLACE FUNCTION TO_DATE(s VARCHAR2, f VARCHAR2) RETURN DATE DETERMINISTIC AS
   m VARCHAR2(64) := LOWER(f);
 BEGIN
