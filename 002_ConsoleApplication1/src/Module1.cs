@@ -7,12 +7,11 @@ namespace ConsoleApplication1 {
         
         [STAThread]
         public static void Main() {
-            string C = string.Empty;
-            string[] o = null;
-            string DumpMySqlFile = string.Empty;
+            string DumpFile = string.Empty;
+            string[] args = null;
             string DumpPath = string.Empty;
             string STime = string.Empty;
-            string subq = string.Empty;
+            string ExpArgs = string.Empty;
             
             const string DatabaseName = "RES_POS";
             const string uid = "SA";
@@ -20,11 +19,11 @@ namespace ConsoleApplication1 {
             
     
             DumpPath = "C:\\RES_POS\\DB_BACKUP";
-            o = System.Environment.GetCommandLineArgs();
+            args = System.Environment.GetCommandLineArgs();
     
             STime = Microsoft.VisualBasic.Strings.Format(Microsoft.VisualBasic.DateAndTime.Now, "yyyyMMdd");
             
-            C = DumpPath + "\\PosDataAutoExport" + STime + ".DMP";
+            DumpFile = DumpPath + "\\PosDataAutoExport" + STime + ".DMP";
             
             try
             {
@@ -32,8 +31,8 @@ namespace ConsoleApplication1 {
                
                 // The file token is quoted so that its backslashes reach exp as they stand where the
                 // arguments are split shell-style (Mono); Windows strips the quotes.
-                subq = uid + "/" + pwd + "@" + DatabaseName + " \"file=" + C + "\" owner=(" + uid + ") ";
-                System.Diagnostics.ProcessStartInfo psi = new System.Diagnostics.ProcessStartInfo("exp", subq);
+                ExpArgs = uid + "/" + pwd + "@" + DatabaseName + " \"file=" + DumpFile + "\" owner=(" + uid + ") ";
+                System.Diagnostics.ProcessStartInfo psi = new System.Diagnostics.ProcessStartInfo("exp", ExpArgs);
                 psi.UseShellExecute = false;
                 psi.CreateNoWindow = true;
                 using (System.Diagnostics.Process p = System.Diagnostics.Process.Start(psi))
@@ -51,7 +50,7 @@ namespace ConsoleApplication1 {
                 {
                     if (System.DateTime.Compare(Microsoft.VisualBasic.FileSystem.FileDateTime(S_F),
                             Microsoft.VisualBasic.DateAndTime.DateAdd(Microsoft.VisualBasic.DateInterval.Day,
-                                (-Conversions.ToDouble(o[1])),
+                                (-Conversions.ToDouble(args[1])),
                                 Microsoft.VisualBasic.DateAndTime.Now)) < 0)
                             if ((System.IO.File.Exists(S_F)))
                             {
@@ -63,8 +62,7 @@ namespace ConsoleApplication1 {
             catch (Exception ex)
             {
                 ProjectData.SetProjectError(ex);
-                Exception ex2 = ex;
-                Microsoft.VisualBasic.Interaction.MsgBox(ex2.ToString(), Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
+                Microsoft.VisualBasic.Interaction.MsgBox(ex.ToString(), Microsoft.VisualBasic.MsgBoxStyle.OkOnly);
                 ProjectData.ClearProjectError();
             }
        
