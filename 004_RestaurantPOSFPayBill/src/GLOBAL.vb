@@ -721,8 +721,8 @@ Module [GLOBAL]
         calculate_sum = Val(formatClearDOT(pval1)) + Val(formatClearDOT(pval2)) + Val(formatClearDOT(pval3)) + Val(formatClearDOT(pval4)) + Val(formatClearDOT(pval5))
     End Function
 
-    Function calculate_alk(ByVal pval1 As String, ByVal pval2 As String) As String
-        calculate_alk = Val(formatClearDOT(pval1)) - Val(formatClearDOT(pval2))
+    Function calculate_sub(ByVal pval1 As String, ByVal pval2 As String) As String
+        calculate_sub = Val(formatClearDOT(pval1)) - Val(formatClearDOT(pval2))
     End Function
 
     Function format0(ByVal pval As String) As String

@@ -62,15 +62,13 @@ Public Class fm_09_001_ShiftDef
     ''' </summary>
     Private Sub gdv_ShiftDef_Refresh()
         ' ★【顯示／更新DataGrid】
-        Dim P_Heat As New DataSet
-        Dim WSSQL As New DataSet
+        Dim ShiftDef_Ds As New DataSet
         Dim StrSQL As String
 
         StrSQL = "Select * From SHIFT_DEF Order By SHIFT_NO"
-        Main_Form.fOraCon.SELECT_SQL_Execute(P_Heat, StrSQL)
-        grd_ShiftDef.DataSource = P_Heat.Tables(0)
-        P_Heat = Nothing
-        WSSQL = Nothing
+        Main_Form.fOraCon.SELECT_SQL_Execute(ShiftDef_Ds, StrSQL)
+        grd_ShiftDef.DataSource = ShiftDef_Ds.Tables(0)
+        ShiftDef_Ds = Nothing
 
         gpb_AddShift.Visible = False
         gpb_EditShift.Visible = False

@@ -501,7 +501,7 @@ Partial Public Class fm_10_004_PrdClass_Def
         Dim str_PrdClass As String
         Dim str_ClassDesc As String
         Dim qtr As DataSet = New DataSet
-        Dim qbw As Boolean
+        Dim DelConfirm As Boolean
         Dim fm_delclass As fm_Message
 
         If Trim(txt_Edit_PrdClass.Text) = "" Then
@@ -531,11 +531,11 @@ Partial Public Class fm_10_004_PrdClass_Def
 
         ' Nothing is changed unless the user confirms with OK.
         If fm_delclass.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            qbw = True
+            DelConfirm = True
         Else
-            qbw = False
+            DelConfirm = False
         End If
-        If qbw = True Then
+        If DelConfirm = True Then
             Dim Otr As OleDb.OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
 
             Try

@@ -103,23 +103,23 @@ Public Class fm_34_001_StoreControl
     End Sub
 
     Private Sub Show_MainBtn()
-        Dim Z2008881_rst As New DataSet
+        Dim FuncMap_rst As New DataSet
         Dim my_Query As String = ""
 
         my_Query = "select FUNCTION_ID " & _
               "from POS_FUNCTION_MAP " & _
               "where FIX_TYPE=2 " & _
               "order by BB,LL"
-        Main_Form.fOraCon.SELECT_SQL_Execute(Z2008881_rst, my_Query)
+        Main_Form.fOraCon.SELECT_SQL_Execute(FuncMap_rst, my_Query)
 
         Q_Line1.Clear()
 
-        If Z2008881_rst.Tables(0).Rows.Count <> 0 Then
+        If FuncMap_rst.Tables(0).Rows.Count <> 0 Then
             ' Functions are laid out temp_count per row. temp_MainFunction_quonum is the index of
             ' the last filled row and rem_Count is the column of the last function in it. With 10
             ' functions and 3 per row, these are 9 \ 3 = 3 and 9 Mod 3 = 0.
-            temp_MainFunction_quonum = (Z2008881_rst.Tables(0).Rows.Count - 1) \ temp_count
-            Dim rem_Count As Integer = (Z2008881_rst.Tables(0).Rows.Count - 1) Mod temp_count
+            temp_MainFunction_quonum = (FuncMap_rst.Tables(0).Rows.Count - 1) \ temp_count
+            Dim rem_Count As Integer = (FuncMap_rst.Tables(0).Rows.Count - 1) Mod temp_count
             ' The row count is rounded up to a multiple of 5. With 10 functions that gives (3 \ 5
             ' + 1) * 5 = 5 rows, indexes 0 to 4.
             For i As Integer = 0 To ((temp_MainFunction_quonum \ 5 + 1) * 5 - 1)
@@ -127,13 +127,13 @@ Public Class fm_34_001_StoreControl
                 For j As Integer = 0 To temp_count - 1
                     ' Cells past the last function get "". The click handlers fall through to Case
                     ' Else on these and do nothing.
-                    If i * temp_count + j >= Z2008881_rst.Tables(0).Rows.Count Then
+                    If i * temp_count + j >= FuncMap_rst.Tables(0).Rows.Count Then
                         row(Format(j, "00")) = ""
                     Else
 
                         ' The names returned here are what the click handlers compare against.
                         ' Only "0" to "9", "BS" and "." have an effect.
-                        row(Format(j, "00")) = Get_Dsc("FUNCTION_NAME", "POS_FUNCTION_LIST", "FUNCTION_ID", Z2008881_rst.Tables(0).Rows(i * temp_count + j).Item("FUNCTION_ID"))
+                        row(Format(j, "00")) = Get_Dsc("FUNCTION_NAME", "POS_FUNCTION_LIST", "FUNCTION_ID", FuncMap_rst.Tables(0).Rows(i * temp_count + j).Item("FUNCTION_ID"))
 
                     End If
                     ' On the last padded row the loop stops after column rem_Count. The columns
@@ -146,7 +146,7 @@ Public Class fm_34_001_StoreControl
             Next
         End If
 
-        Z2008881_rst = Nothing
+        FuncMap_rst = Nothing
     End Sub
 
     ''' <summary>
@@ -409,7 +409,6 @@ Public Class fm_34_001_StoreControl
 
     '庫存表點下任一列時帶資料到編輯區
     Private Sub Fun_ClickPrdStoreList()
-        Dim Z2005402_mySQL As String = ""
 
         ' On an empty result the edit area keeps the previous product's values.
         If grd_View1.RowCount > 0 Then

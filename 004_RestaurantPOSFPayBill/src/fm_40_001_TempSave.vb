@@ -152,7 +152,7 @@ Public Class fm_40_001_TempSave
         End If
 
         Temp_Sernum = dgv_TrkMasList.Rows.Item(dgv_TrkMasList.CurrentCell.RowIndex).Cells("SER_NO").Value
-        Dim tWas As OleDb.OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
+        Dim sOraTran As OleDb.OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
 
         Try
             ' An empty number means no bill is open, so there is nothing to put on hold.
@@ -164,7 +164,7 @@ Public Class fm_40_001_TempSave
                 ' The amount already paid on the open bill is kept in TMP_MON while the bill is on
                 ' hold. Doubling each quote keeps the number inside the SQL string literal.
                 sql = "update TRAN_MAS_TMP set TMP_SAVE='1',TMP_MON= " & GlobalVB.fm09001_ACTUAL_MON & " where SER_NO = '" & Replace([GLOBAL].pSerNo_AddMeal, "'", "''") & "' "
-                Main_Form.fOraCon.UPDATE_SQL_TExecute(sql, tWas)
+                Main_Form.fOraCon.UPDATE_SQL_TExecute(sql, sOraTran)
             End If
             [GLOBAL].pFlag_AddMeal = True
             [GLOBAL].pSerNo_AddMeal = Temp_Sernum
@@ -172,11 +172,11 @@ Public Class fm_40_001_TempSave
             ' statement can set its TMP_MON back to 0.
             GlobalVB.fm09001_ACTUAL_MON = Int(txt_TmpMon.Text.Trim)
             sql = "update TRAN_MAS_TMP set TMP_SAVE='0',TMP_MON= '0' where SER_NO = '" & Replace(Temp_Sernum, "'", "''") & "' "
-            Main_Form.fOraCon.UPDATE_SQL_TExecute(sql, tWas)
+            Main_Form.fOraCon.UPDATE_SQL_TExecute(sql, sOraTran)
 
-            tWas.Commit()
+            sOraTran.Commit()
         Catch ex As Exception
-            tWas.Rollback()
+            sOraTran.Rollback()
             Dim fm_mess = New fm_Message(2, "暫存失敗" & ex.Message, 0)
             fm_mess.ShowDialog()
 

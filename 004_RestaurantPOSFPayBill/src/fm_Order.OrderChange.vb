@@ -28,9 +28,9 @@ Partial Public Class fm_Order
                     ' 套餐 changes only the wording. The difference is worked out the same way for
                     ' both.
                     If (dgv_PrdClass_OC.CurrentRow.Cells(dgv_PrdClass_OC.CurrentCell.ColumnIndex).Value <> "套餐") Then
-                        lbl_OrderMsg_OC.Text = "<" & dgv_PrdClass_OC.CurrentRow.Cells(dgv_PrdClass_OC.CurrentCell.ColumnIndex).Value & ">" & "   餐點為   (差額:" & calculate_alk(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value), Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", fm_04_006_OrderMeal2.grd_view1.Rows(fm_04_006_OrderMeal2.grd_view1.CurrentCell.RowIndex).Cells("PRD_NAME").Value)) & ")" & CRLF & "<" & dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value & ">" & " 單價: " & format0(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value))
+                        lbl_OrderMsg_OC.Text = "<" & dgv_PrdClass_OC.CurrentRow.Cells(dgv_PrdClass_OC.CurrentCell.ColumnIndex).Value & ">" & "   餐點為   (差額:" & calculate_sub(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value), Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", fm_04_006_OrderMeal2.grd_view1.Rows(fm_04_006_OrderMeal2.grd_view1.CurrentCell.RowIndex).Cells("PRD_NAME").Value)) & ")" & CRLF & "<" & dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value & ">" & " 單價: " & format0(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value))
                     Else
-                        lbl_OrderMsg_OC.Text = "<" & dgv_PrdClass_OC.CurrentRow.Cells(dgv_PrdClass_OC.CurrentCell.ColumnIndex).Value & ">" & "   套餐為   (差額:" & calculate_alk(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value), Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", fm_04_006_OrderMeal2.grd_view1.Rows(fm_04_006_OrderMeal2.grd_view1.CurrentCell.RowIndex).Cells("PRD_NAME").Value)) & ")" & CRLF & "<" & dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value & ">" & " 單價: " & format0(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value))
+                        lbl_OrderMsg_OC.Text = "<" & dgv_PrdClass_OC.CurrentRow.Cells(dgv_PrdClass_OC.CurrentCell.ColumnIndex).Value & ">" & "   套餐為   (差額:" & calculate_sub(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value), Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", fm_04_006_OrderMeal2.grd_view1.Rows(fm_04_006_OrderMeal2.grd_view1.CurrentCell.RowIndex).Cells("PRD_NAME").Value)) & ")" & CRLF & "<" & dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value & ">" & " 單價: " & format0(Get_Dsc("PRICE", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value))
                     End If
                 Else
                     lbl_OrderMsg_OC.Text = "您尚未點選任何餐點"
@@ -199,10 +199,10 @@ Partial Public Class fm_Order
                     End If
 
                     If temp_old_form_r.Name = "fm_04_006_OrderMeal2" Then
-                        ' The side item's stored difference is combined with calculate_alk of the
+                        ' The side item's stored difference is combined with calculate_sub of the
                         ' new and old dish prices, so repeated swaps add up on one row rather than
                         ' restarting from the base dish.
-                        VAR_DIF_MON = calculate_sum(VAR_DIF_MON, calculate_alk(Get_Dsc_Trans("PRICE", "PRD_MAS", "PRD_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value, tran), Get_Dsc_Trans("PRICE", "PRD_MAS", "PRD_NAME", fm_04_006_OrderMeal2.grd_view1.Rows(fm_04_006_OrderMeal2.grd_view1.CurrentCell.RowIndex).Cells("PRD_NAME").Value, tran)), 0, 0, 0)
+                        VAR_DIF_MON = calculate_sum(VAR_DIF_MON, calculate_sub(Get_Dsc_Trans("PRICE", "PRD_MAS", "PRD_NAME", dgv_PrdName_OC.CurrentRow.Cells(dgv_PrdName_OC.CurrentCell.ColumnIndex).Value, tran), Get_Dsc_Trans("PRICE", "PRD_MAS", "PRD_NAME", fm_04_006_OrderMeal2.grd_view1.Rows(fm_04_006_OrderMeal2.grd_view1.CurrentCell.RowIndex).Cells("PRD_NAME").Value, tran)), 0, 0, 0)
                     End If
 
                     '假如換成預設變成0
