@@ -6,12 +6,12 @@ Imports System.Runtime.InteropServices
 Module CreateProcess
 
     Public Sub Main()
-        StartupNotepad()
+        StartupSelbefenSC()
         ' Keeps Main from returning until a line is entered.
         Console.ReadLine()
     End Sub
 
-    Sub StartupNotepad()
+    Sub StartupSelbefenSC()
         Dim pi As New PROCESS_INFORMATION()
         Dim si As New STARTUPINFO()
         ' lpCommandLine is Nothing and the flags are 0, so the program starts with no arguments

@@ -197,9 +197,9 @@ Partial Public Class fm_10_001_PrdDef
         Dim j As Integer
 
         Dim TempDS As New DataSet
-        Dim legal_tw_sql As String = "Select * From PRD_CLASS_DEF order by PRD_CLASS"
+        Dim StrSQL As String = "Select * From PRD_CLASS_DEF order by PRD_CLASS"
 
-        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS, legal_tw_sql)
+        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS, StrSQL)
 
         ''=== 設定總頁數
         Q_Line1.Clear()
@@ -270,9 +270,9 @@ Partial Public Class fm_10_001_PrdDef
         Dim j As Integer
 
         Dim TempDS As New DataSet
-        Dim legal_tw_sql As String = "select * from PRD_MAS where PRD_ID IN (SELECT PRD_ID FROM PRD_GROUP_DEF WHERE PRD_CLASS = '" + Replace(pPrd_Class, "'", "''") + "')  order by PRD_ID"
+        Dim StrSQL As String = "select * from PRD_MAS where PRD_ID IN (SELECT PRD_ID FROM PRD_GROUP_DEF WHERE PRD_CLASS = '" + Replace(pPrd_Class, "'", "''") + "')  order by PRD_ID"
 
-        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS, legal_tw_sql)
+        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS, StrSQL)
 
         ''=== 設定總頁數
         Q_Line2.Clear()
@@ -330,9 +330,9 @@ Partial Public Class fm_10_001_PrdDef
         Dim TempDS_FLAVOR As New DataSet
         Dim TempDS_PRD_FLAVOR As New DataSet
 
-        Dim legal_tw_sql1 As String = "Select * From FLAVOR_CLASS_DEF order by FLAVOR_CLASS"
+        Dim StrSQL1 As String = "Select * From FLAVOR_CLASS_DEF order by FLAVOR_CLASS"
 
-        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS_FLAVOR, legal_tw_sql1)
+        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS_FLAVOR, StrSQL1)
 
         ''=== 設定總頁數
         Q_Line3.Clear()
@@ -434,9 +434,9 @@ Partial Public Class fm_10_001_PrdDef
         Dim TempDS As New DataSet
         ' pPrd_Class receives the flavor class code from Fun_ClickFlavorGroupList. Quotes are
         ' doubled to keep the value inside the SQL literal.
-        Dim legal_tw_sql As String = "select * from FLAVOR_ID_DEF where FLAVOR_CLASS = '" + Replace(pPrd_Class, "'", "''") + "'  order by FLAVOR_CLASS,FLAVOR_SID"
+        Dim StrSQL As String = "select * from FLAVOR_ID_DEF where FLAVOR_CLASS = '" + Replace(pPrd_Class, "'", "''") + "'  order by FLAVOR_CLASS,FLAVOR_SID"
 
-        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS, legal_tw_sql)
+        Main_Form.fOraCon.SELECT_SQL_Execute(TempDS, StrSQL)
 
         ''=== 設定總頁數
         Q_Line5.Clear()

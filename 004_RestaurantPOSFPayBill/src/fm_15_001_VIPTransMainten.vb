@@ -30,12 +30,12 @@ Public Class fm_15_001_VIPTransMainten
 
     '會員交易明細維護清單刷新
     Private Sub gdv_ShiftDef_Refresh()
-        Dim oRerserDs As DataSet
-        Dim oRerserSumDs As DataSet
+        Dim oVipDataDs As DataSet
+        Dim oVipTransDs As DataSet
         Dim strSQL As String
 
-        oRerserDs = New DataSet
-        oRerserSumDs = New DataSet
+        oVipDataDs = New DataSet
+        oVipTransDs = New DataSet
 
         If Trim(txt_VipNo.Text) = "" Then
             Dim fm As New fm_Message(0, "請輸入卡號!!!", 0)
@@ -49,8 +49,8 @@ Public Class fm_15_001_VIPTransMainten
         ' This query returns no rows but gives the grid its columns, so a failed lookup leaves an
         ' empty grid instead of the previous card's history.
         strSQL = "Select SER_NO,PUR_TIME,VIP_NO,CREDIT,MON,BALANCE,MANUAL As MANUAL From VIP_TRANS Where 1=0 "
-        Main_Form.fOraCon.SELECT_SQL_Execute(oRerserSumDs, strSQL)
-        grd_vipmbr.DataSource = oRerserSumDs.Tables(0)
+        Main_Form.fOraCon.SELECT_SQL_Execute(oVipTransDs, strSQL)
+        grd_vipmbr.DataSource = oVipTransDs.Tables(0)
 
         ' The trimmed card number is kept here; adding a transaction uses this value, not whatever
         ' txt_VipNo holds later.
@@ -58,8 +58,8 @@ Public Class fm_15_001_VIPTransMainten
 
         ' Single quotes are doubled so the card number stays inside the SQL string literal.
         strSQL = "Select * From VIP_DATA Where VIP_NO = '" & Replace(Qry_VipNo, "'", "''") & "'"
-        Main_Form.fOraCon.SELECT_SQL_Execute(oRerserDs, strSQL)
-        If oRerserDs.Tables(0).Rows.Count = 0 Then
+        Main_Form.fOraCon.SELECT_SQL_Execute(oVipDataDs, strSQL)
+        If oVipDataDs.Tables(0).Rows.Count = 0 Then
             btn_Add.Enabled = False
             btn_Print.Enabled = False
             txt_Name.Text = ""
@@ -69,8 +69,8 @@ Public Class fm_15_001_VIPTransMainten
             Exit Sub
         End If
 
-        txt_Name.Text = oRerserDs.Tables(0).Rows(0)("VIP_NAME")
-        txt_VipStart.Text = oRerserDs.Tables(0).Rows(0)("BALANCE")
+        txt_Name.Text = oVipDataDs.Tables(0).Rows(0)("VIP_NAME")
+        txt_VipStart.Text = oVipDataDs.Tables(0).Rows(0)("BALANCE")
 
         If pbInsert Then
             btn_Add.Enabled = True
@@ -84,12 +84,12 @@ Public Class fm_15_001_VIPTransMainten
             btn_Print.Enabled = False
         End If
 
-        oRerserDs.Clear()
+        oVipDataDs.Clear()
 
         strSQL = "Select SER_NO,TO_CHAR(PUR_TIME,'YYYY/MM/DD HH24:MI:SS') AS PUR_TIME,VIP_NO,CREDIT,MON,BALANCE,MANUAL As MANUAL From VIP_TRANS Where " & _
                  "VIP_NO = '" & Replace(Qry_VipNo, "'", "''") & "' Order By PUR_TIME"
-        Main_Form.fOraCon.SELECT_SQL_Execute(oRerserSumDs, strSQL)
-        grd_vipmbr.DataSource = oRerserSumDs.Tables(0)
+        Main_Form.fOraCon.SELECT_SQL_Execute(oVipTransDs, strSQL)
+        grd_vipmbr.DataSource = oVipTransDs.Tables(0)
 
         ' The history query is stored for printing only after a card is found, so the report shows
         ' the last successful lookup.
@@ -98,8 +98,8 @@ Public Class fm_15_001_VIPTransMainten
         '列印參數輸入 - 查詢條件
         temp_QueryStr = "卡號: " & txt_VipNo.Text
 
-        oRerserDs = Nothing
-        oRerserSumDs = Nothing
+        oVipDataDs = Nothing
+        oVipTransDs = Nothing
     End Sub
 
     Private Sub btn_End_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_End.Click
@@ -210,7 +210,7 @@ Public Class fm_15_001_VIPTransMainten
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim oTransDs As DataSet
-        Dim oRerserSumDs As DataSet
+        Dim oVipTransDs As DataSet
         Dim strSQL As String
         Dim iCredit As Int64
         Dim iVipMon As Int64
@@ -220,7 +220,7 @@ Public Class fm_15_001_VIPTransMainten
         Dim iVip_Balance As Int64
 
         oTransDs = New DataSet
-        oRerserSumDs = New DataSet
+        oVipTransDs = New DataSet
 
         If Not IsNumeric(Trim(txt_Add_Credit.Text)) Then
             fm = New fm_Message(0, "補登點數請輸入數字!!!", 0)
@@ -267,13 +267,13 @@ Public Class fm_15_001_VIPTransMainten
                 End If
 
                 strSQL = "Select BALANCE From VIP_DATA Where VIP_NO = '" & Replace(Qry_VipNo, "'", "''") & "'"
-                Main_Form.fOraCon.SELECT_SQL_TExecute(oRerserSumDs, strSQL, tran)
-                If oRerserSumDs.Tables(0).Rows.Count > 0 Then
-                    If Not IsDBNull(oRerserSumDs.Tables(0).Rows(0)("BALANCE")) Then
+                Main_Form.fOraCon.SELECT_SQL_TExecute(oVipTransDs, strSQL, tran)
+                If oVipTransDs.Tables(0).Rows.Count > 0 Then
+                    If Not IsDBNull(oVipTransDs.Tables(0).Rows(0)("BALANCE")) Then
                         ' The row stores the balance after this credit, e.g. 120 + 30 = 150, which
                         ' is what the update below leaves in VIP_DATA. A missing member row or
                         ' null balance stores the credit alone.
-                        iVip_Balance = Val(oRerserSumDs.Tables(0).Rows(0)("BALANCE")) + iCredit
+                        iVip_Balance = Val(oVipTransDs.Tables(0).Rows(0)("BALANCE")) + iCredit
                     Else
                         iVip_Balance = iCredit
                     End If

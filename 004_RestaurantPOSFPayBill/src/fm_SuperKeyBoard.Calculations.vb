@@ -218,7 +218,7 @@ Partial Public Class fm_SuperKeyBoard
             temp_pp(i).Location = New Point(1024 - temp_pp(i).Width, 768 - temp_pp(i).Height * (PopupMessage_Count - i + 1))
         Next
     End Sub
-    Private Sub test()
+    Private Sub Preload_PopupMessages()
         Dim i As Integer
         For i = 1 To 10
             temp_pp(i) = New fm_PopupMessage

@@ -118,7 +118,7 @@ Partial Public Class fm_SuperKeyBoard
         print_hot_name = "COOKIP"
         print_hot_name2 = "COOK"
 
-        Call test()
+        Call Preload_PopupMessages()
 
         ' One more than the count returned by Get_FunctionListCount.
         temp_FunctionListCount = Get_FunctionListCount() + 1

@@ -154,29 +154,29 @@ Public Class frm_PRIV_RoleData
     Private Sub B_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_OK.Click
         Dim I, j, tmp_num As Integer
         Dim sql, role_id As String
-        Dim open_wait, query_wait As New DataSet
+        Dim RoleName_Ds, Role_Ds As New DataSet
         role_id = ""
 
         Dim sql_T As String
-        Dim My_Oracle As OleDbTransaction
+        Dim sOraTran As OleDbTransaction
 
         ' The transaction starts outside Try, so a failure here is not caught or rolled back by
-        ' the handler below. Every query after this point runs on My_Oracle.
-        My_Oracle = Main_Form.fOraCon.OraCon.BeginTransaction
+        ' the handler below. Every query after this point runs on sOraTran.
+        sOraTran = Main_Form.fOraCon.OraCon.BeginTransaction
 
         Try
             sql_T = "Select * From ROLE_DEF Where Role_Name = '" + Replace(Trim(Me.lbl_role.Text), "'", "''") + "'"
-            Main_Form.fOraCon.SELECT_SQL_TExecute(open_wait, sql_T, My_Oracle)
+            Main_Form.fOraCon.SELECT_SQL_TExecute(RoleName_Ds, sql_T, sOraTran)
             ' Zero rows means the role name is new, so a ROLE_DEF row is created with the next
             ' free ID.
-            If open_wait.Tables(0).Rows.Count = 0 Then
+            If RoleName_Ds.Tables(0).Rows.Count = 0 Then
                 '如果系統不存在該角色
                 sql_T = "Select * From ROLE_DEF Order By ROLE_ID "
-                Main_Form.fOraCon.SELECT_SQL_TExecute(query_wait, sql_T, My_Oracle)
+                Main_Form.fOraCon.SELECT_SQL_TExecute(Role_Ds, sql_T, sOraTran)
                 '取最小的ROLE_ID
                 tmp_num = 1
-                For I = 0 To query_wait.Tables(0).Rows.Count - 1
-                    role_id = query_wait.Tables(0).Rows(I).Item("ROLE_ID").ToString
+                For I = 0 To Role_Ds.Tables(0).Rows.Count - 1
+                    role_id = Role_Ds.Tables(0).Rows(I).Item("ROLE_ID").ToString
                     ' ROLE_DEF rows come back ordered by ROLE_ID, and tmp_num counts up from 1
                     ' until it hits the first gap. For example, IDs 00001, 00002 and 00004 stop
                     ' the loop at 3, and the new role gets 00003. If there are no rows, the new
@@ -192,7 +192,7 @@ Public Class frm_PRIV_RoleData
                 role_id = Format(tmp_num, "00000")  '將ROLE_ID更新
 
                 sql_T = "insert into ROLE_DEF (ROLE_ID,ROLE_NAME) " + "values ( '" + role_id + "', '" + Replace(Trim(Me.lbl_role.Text), "'", "''") + "' )"
-                Main_Form.fOraCon.INSERT_SQL_TExecute(sql_T, My_Oracle)
+                Main_Form.fOraCon.INSERT_SQL_TExecute(sql_T, sOraTran)
                 ' The column indexes follow the designer order: 0 is PCODE and 2 to 9 are P_QUERY
                 ' to P_EMAIL. Index 1, PNAME, is not stored. Reordering the grid columns would
                 ' write the wrong values.
@@ -201,11 +201,11 @@ Public Class frm_PRIV_RoleData
                             "values ( " & "'" & Sql_Text(Me.DGV1.Item(0, I).Value) & "', " & "'" & Sql_Text(role_id) & "', " & "'" & Sql_Text(Me.DGV1.Item(2, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(3, I).Value) & "', " & _
                                     "'" & Sql_Text(Me.DGV1.Item(4, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(5, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(6, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(7, I).Value) & "', " & _
                                     "'" & Sql_Text(Me.DGV1.Item(8, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(9, I).Value) & "' )"
-                    Main_Form.fOraCon.INSERT_SQL_TExecute(sql_T, My_Oracle)
+                    Main_Form.fOraCon.INSERT_SQL_TExecute(sql_T, sOraTran)
                 Next I
             Else
                 '如果存在該角色
-                role_id = Trim(open_wait.Tables(0).Rows(0).Item("ROLE_ID").ToString())
+                role_id = Trim(RoleName_Ds.Tables(0).Rows(0).Item("ROLE_ID").ToString())
                 ' Rewrites the stored ID in the same five-digit form used for new roles, so 7
                 ' becomes "00007" before it is used in the DELETE and INSERT filters.
                 role_id = Format(Int(role_id), "00000")
@@ -214,7 +214,7 @@ Public Class frm_PRIV_RoleData
                 ' function missing from DGV1 loses its rights. An empty grid leaves the role with
                 ' no rights at all.
                 sql_T = "delete FROM " + [GLOBAL].T_PRIV + " WHERE ROLE_ID = '" + role_id + "'"
-                Main_Form.fOraCon.DELETE_SQL_TExecute(sql_T, My_Oracle)
+                Main_Form.fOraCon.DELETE_SQL_TExecute(sql_T, sOraTran)
 
                 'insert POS Priv
                 For I = 0 To DGV1.Rows.Count - 1
@@ -222,24 +222,24 @@ Public Class frm_PRIV_RoleData
                             "values ( " & "'" & Sql_Text(Me.DGV1.Item(0, I).Value) & "', " & "'" & Sql_Text(role_id) & "', " & "'" & Sql_Text(Me.DGV1.Item(2, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(3, I).Value) & "', " & _
                                     "'" & Sql_Text(Me.DGV1.Item(4, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(5, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(6, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(7, I).Value) & "', " & _
                                     "'" & Sql_Text(Me.DGV1.Item(8, I).Value) & "', " & "'" & Sql_Text(Me.DGV1.Item(9, I).Value) & "' )"
-                    Main_Form.fOraCon.INSERT_SQL_TExecute(sql_T, My_Oracle)
+                    Main_Form.fOraCon.INSERT_SQL_TExecute(sql_T, sOraTran)
                 Next I
 
             End If
 
-            My_Oracle.Commit()
+            sOraTran.Commit()
 
             ' This runs only after Commit, so the current user's rights reload from the saved
             ' data.
             Main_Form.Priv_Reload(CStr(Get_Dsc("UCODE", T_ACCOUNT, "UNAME", username)))
             My.Forms.fm_SuperKeyBoard.Fun_PopupMessage("設定完畢")
-            open_wait = Nothing
+            RoleName_Ds = Nothing
             Me.Close()
         Catch ex As Exception
 
             ' The rollback also undoes a ROLE_DEF insert made above. The form stays open so the
             ' user can try again.
-            My_Oracle.Rollback()        ' 如錯誤則取消存檔內容
+            sOraTran.Rollback()        ' 如錯誤則取消存檔內容
             Dim frm As New fm_Message(2, "請連絡系統人員" + ex.Message, 0)
             frm.ShowDialog()
         End Try
@@ -251,7 +251,7 @@ Public Class frm_PRIV_RoleData
         Dim I As Integer
         Dim sql As String
         sql = ""
-        Dim open_wait As New DataSet
+        Dim RoleName_Ds As New DataSet
         '<-----------------------------------------------------------
         If Me.ListBox2.Items.Count <= 0 Then
             My.Forms.fm_SuperKeyBoard.Fun_PopupMessage("請指定至少一項系統功能後，再執行指定權限")
@@ -265,9 +265,9 @@ Public Class frm_PRIV_RoleData
             ' This looks up the role's existing rights for this one function. A match keeps them,
             ' and no match falls back to the checkboxes.
             sql = "select a.ROLE_ID,a.ROLE_NAME,b.* from ROLE_DEF a, " & T_PRIV & " b WHERE a.ROLE_ID=b.ROLE_ID and  b.PCODE = '" + Replace(Trim(Me.Return_Space(Me.ListBox2.Items(I))), "'", "''") + "' and a.ROLE_NAME = '" + Replace(Trim(Me.lbl_role.Text), "'", "''") + "'"
-            Main_Form.fOraCon.SELECT_SQL_Execute(open_wait, sql)
+            Main_Form.fOraCon.SELECT_SQL_Execute(RoleName_Ds, sql)
             ' Zero rows means the role does not have this function yet.
-            If open_wait.Tables(0).Rows.Count = 0 Then
+            If RoleName_Ds.Tables(0).Rows.Count = 0 Then
                 If Me.CB1.Checked Then
                     Me.row("P_QUERY") = "Y"
                 Else
@@ -311,14 +311,14 @@ Public Class frm_PRIV_RoleData
             Else
                 ' ToString turns a DBNull flag into an empty string, which the grid shows as
                 ' neither Y nor N.
-                Me.row("P_QUERY") = open_wait.Tables(0).Rows(0).Item("P_QUERY").ToString
-                Me.row("P_INSERT") = open_wait.Tables(0).Rows(0).Item("P_INSERT").ToString
-                Me.row("P_EDIT") = open_wait.Tables(0).Rows(0).Item("P_EDIT").ToString
-                Me.row("P_DELETE") = open_wait.Tables(0).Rows(0).Item("P_DELETE").ToString
-                Me.row("P_EXEC") = open_wait.Tables(0).Rows(0).Item("P_EXEC").ToString
-                Me.row("P_PRINT") = open_wait.Tables(0).Rows(0).Item("P_PRINT").ToString
-                Me.row("P_TRANS") = open_wait.Tables(0).Rows(0).Item("P_TRANS").ToString
-                Me.row("P_EMAIL") = open_wait.Tables(0).Rows(0).Item("P_EMAIL").ToString
+                Me.row("P_QUERY") = RoleName_Ds.Tables(0).Rows(0).Item("P_QUERY").ToString
+                Me.row("P_INSERT") = RoleName_Ds.Tables(0).Rows(0).Item("P_INSERT").ToString
+                Me.row("P_EDIT") = RoleName_Ds.Tables(0).Rows(0).Item("P_EDIT").ToString
+                Me.row("P_DELETE") = RoleName_Ds.Tables(0).Rows(0).Item("P_DELETE").ToString
+                Me.row("P_EXEC") = RoleName_Ds.Tables(0).Rows(0).Item("P_EXEC").ToString
+                Me.row("P_PRINT") = RoleName_Ds.Tables(0).Rows(0).Item("P_PRINT").ToString
+                Me.row("P_TRANS") = RoleName_Ds.Tables(0).Rows(0).Item("P_TRANS").ToString
+                Me.row("P_EMAIL") = RoleName_Ds.Tables(0).Rows(0).Item("P_EMAIL").ToString
             End If
             Q_Line.Rows.Add(row)
         Next
@@ -448,14 +448,14 @@ Public Class frm_PRIV_RoleData
 
     Private Sub GridRefresh(ByVal UCODE As String)
         Dim _tempData As New DataSet
-        Dim open_wait As New DataSet
+        Dim RoleName_Ds As New DataSet
         Dim index, sql, P_QUERY, P_INSERT, P_EDIT, P_DELETE, P_EXEC, P_PRINT, P_TRANS, P_EMAIL As String
         sql = "SELECT * FROM ROLE_DEF WHERE  ROLE_NAME='" + Replace(Trim(UCODE), "'", "''") + "' "
-        Main_Form.fOraCon.SELECT_SQL_Execute(open_wait, sql)
-        If open_wait.Tables(0).Rows.Count <> 0 Then
+        Main_Form.fOraCon.SELECT_SQL_Execute(RoleName_Ds, sql)
+        If RoleName_Ds.Tables(0).Rows.Count <> 0 Then
             ' The parameter holds the role name and is swapped for its ROLE_ID when found. If no
             ' role matches, the name is used as-is in the ROLE_ID filter below.
-            UCODE = open_wait.Tables(0).Rows(0).Item("ROLE_ID")
+            UCODE = RoleName_Ds.Tables(0).Rows(0).Item("ROLE_ID")
         End If
 
 

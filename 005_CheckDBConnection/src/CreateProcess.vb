@@ -62,13 +62,13 @@ Module CreateProcess
     ''' </summary>
     Public Sub Main()
 
-        StartupNotepad()
+        StartupPOS()
 
         Console.ReadLine()
 
     End Sub
 
-    Public Sub StartupNotepad()
+    Public Sub StartupPOS()
 
         Dim ProcessInfo As New PROCESS_INFORMATION
 

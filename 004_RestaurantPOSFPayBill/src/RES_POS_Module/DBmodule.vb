@@ -76,7 +76,7 @@ Public Class DBmodule
 	''' <summary>
 	''' Closes the connection only if it is open, and any error raised by Close is swallowed.
 	''' </summary>
-	Public Function Connection_Oraclec() As Integer
+	Public Function Disconnect_Oracle() As Integer
 
 		If fOraCon.State = ConnectionState.Open Then
 			Try

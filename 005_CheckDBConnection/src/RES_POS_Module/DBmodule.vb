@@ -58,7 +58,7 @@ Public Class DBmodule
     ''' 主機斷開資料庫(唯讀、無交易機制)
     ''' </summary>
     ''' <remarks></remarks>
-    Public Function Connection_Oraclec() As Integer   '' 結束win用戶控制項執行時連結資料庫斷開..
+    Public Function Disconnect_Oracle() As Integer   '' 結束win用戶控制項執行時連結資料庫斷開..
         ' Close errors are ignored, so this call never throws.
         If fOraCon.State = ConnectionState.Open Then
             Try
