@@ -14,7 +14,7 @@ Public Class fm_14_001_VIPDef
         Me.Top = 10
 
 
-        gdv_ShiftDef_Refresh()
+        gdv_VipData_Refresh()
         Me.BackColor = ALL_BALCK_COLOCK
         Me.grd_vipmbr.BackColor = ALL_gpb_COLOCK
         Me.gpb_1.BackColor = ALL_gpb_COLOCK
@@ -29,7 +29,7 @@ Public Class fm_14_001_VIPDef
 
 
     End Sub
-    Private Sub gdv_ShiftDef_Refresh()
+    Private Sub gdv_VipData_Refresh()
         Dim myds As New DataSet
         Dim my2ds As New DataSet
         Dim strSql As String
@@ -185,7 +185,7 @@ Public Class fm_14_001_VIPDef
                 ' The list is reloaded and the edit panel closed whether the save succeeded or
                 ' failed.
                 my2ds.Clear()
-                gdv_ShiftDef_Refresh()
+                gdv_VipData_Refresh()
                 gpb_3.Visible = False
                 gpb_1.Enabled = True
 
@@ -221,7 +221,7 @@ Public Class fm_14_001_VIPDef
 
 
             my2ds.Clear()
-            gdv_ShiftDef_Refresh()
+            gdv_VipData_Refresh()
             gpb_3.Visible = False
             gpb_1.Enabled = True
 
@@ -243,7 +243,7 @@ Public Class fm_14_001_VIPDef
     End Sub
 
 
-    Private Sub gdv_ShiftDef_Refresh2()
+    Private Sub gdv_VipData_Refresh2()
         Dim myds As New DataSet
         Dim my2ds As New DataSet
         Dim strCriteria, strSql As String
@@ -302,7 +302,7 @@ Public Class fm_14_001_VIPDef
 
     Private Sub btn_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Search.Click
 
-        gdv_ShiftDef_Refresh2()
+        gdv_VipData_Refresh2()
 
     End Sub
 

@@ -29,7 +29,7 @@ Public Class fm_15_001_VIPTransMainten
     End Sub
 
     '會員交易明細維護清單刷新
-    Private Sub gdv_ShiftDef_Refresh()
+    Private Sub gdv_VipTrans_Refresh()
         Dim oVipDataDs As DataSet
         Dim oVipTransDs As DataSet
         Dim strSQL As String
@@ -159,7 +159,7 @@ Public Class fm_15_001_VIPTransMainten
 
     Private Sub btn_Qry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Qry.Click
         fm_TrueKeyboard.Close()
-        Call gdv_ShiftDef_Refresh()
+        Call gdv_VipTrans_Refresh()
     End Sub
 
     Private Sub btn_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Add.Click
@@ -308,7 +308,7 @@ Public Class fm_15_001_VIPTransMainten
                 fm.ShowDialog()
                 ' The refresh reads the card number from txt_VipNo again, so it shows whatever
                 ' card that box holds now.
-                Call gdv_ShiftDef_Refresh()
+                Call gdv_VipTrans_Refresh()
 
             Catch ex As Exception
                 ' The insert and the update are both undone, leaving the panel open with the

@@ -10,9 +10,9 @@ Partial Public Class fm_16_001_VIPDiscSet
         Me.Left = 10
         Me.Top = 10
 
-        Call gdv_ShiftDef_Refresh()
-        Call ShiftDef_Refresh2()
-        Call ShiftDef_Refresh3()
+        Call gdv_VipDisc_Refresh()
+        Call StepMon_Refresh()
+        Call BalanceMon_Refresh()
         ' These rights checks run after the three refresh calls, so they override the visibility
         ' that the refreshes set for btn_Insert, btn_Insert2, btn_OK2 and btn_OK3. If the order
         ' were swapped, the data-driven visibility would win over the user's rights.
@@ -29,9 +29,9 @@ Partial Public Class fm_16_001_VIPDiscSet
 
 #End Region
 
-#Region "Shift List"
+#Region "Disc List"
 
-    Private Sub gdv_ShiftDef_Refresh()
+    Private Sub gdv_VipDisc_Refresh()
         Dim tempds1, tempds2 As New DataSet
         Dim da As DataSet
 
@@ -89,7 +89,7 @@ Partial Public Class fm_16_001_VIPDiscSet
     End Sub
 
 #Region "Step Mon"
-    Private Sub ShiftDef_Refresh2()
+    Private Sub StepMon_Refresh()
         Dim temp_i As Integer
         Dim tempds As New DataSet
         Dim sqlstring As String
@@ -140,7 +140,7 @@ Partial Public Class fm_16_001_VIPDiscSet
 #End Region
 
 #Region "Balance Mon"
-    Private Sub ShiftDef_Refresh3()
+    Private Sub BalanceMon_Refresh()
         Dim temp_i As Integer
         Dim tempds As New DataSet
         Dim sqlstring As String

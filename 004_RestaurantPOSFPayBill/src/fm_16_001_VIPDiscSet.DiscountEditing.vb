@@ -308,7 +308,7 @@ Partial Public Class fm_16_001_VIPDiscSet
         ' This reset runs after a commit and also after a rolled-back failure. Only a validation
         ' failure exits before it, which leaves the panel open with the entered values.
         temp_dst.Clear()
-        gdv_ShiftDef_Refresh()
+        gdv_VipDisc_Refresh()
         gpb_3.Visible = False
         txt_Prd_ID.Text = ""
         txt_PrdName.Text = ""
@@ -326,7 +326,7 @@ Partial Public Class fm_16_001_VIPDiscSet
             gpb_3.Visible = False
             btn_Edit.Enabled = False
             ' Coming back to the tier tab reloads its data each time.
-            ShiftDef_Refresh2()
+            StepMon_Refresh()
         ElseIf TabControl.SelectedIndex = 1 Then  '餐別
             gDiscType = 1
             gpb_3.Visible = False
@@ -494,7 +494,7 @@ Partial Public Class fm_16_001_VIPDiscSet
             obj.ShowDialog()
         End Try
         ' The tier list is reloaded whether the insert was committed or rolled back.
-        ShiftDef_Refresh2()
+        StepMon_Refresh()
     End Sub
 
     Private Sub pbx_Keyboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbx_Keyboard.Click

@@ -39,7 +39,7 @@ Partial Public Class fm_16_001_VIPDiscSet
             fm_Msg.ShowDialog()
         End Try
         ' Runs whether the insert committed or was rolled back.
-        ShiftDef_Refresh3()
+        BalanceMon_Refresh()
     End Sub
 
 
@@ -193,7 +193,7 @@ Partial Public Class fm_16_001_VIPDiscSet
         ds.Dispose()
 
         ' Runs after both commit and rollback.
-        ShiftDef_Refresh2()
+        StepMon_Refresh()
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Public Class fm_30_001_Prd_DISC
         Me.Dispose()
     End Sub
 
-    Private Sub fm_05_008_Prd_DISC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fm_30_001_Prd_DISC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Maximized
 
         Dim i As Integer

@@ -24,11 +24,11 @@ Public Class fm_36_010_Business_DayRpt
         Me.Close()
     End Sub
 
-    Private Sub fm36_008_DayRpt1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub fm_36_010_Business_DayRpt_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
-    Private Sub fm36_008_DayRpt1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fm_36_010_Business_DayRpt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dtp_ShiftDate.Value = Now()
         Call Get_Priv("P1-21-01", pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail)
         ' Of all the flags Get_Priv returns, only pbPrint is used here.

@@ -13,11 +13,11 @@ Public Class fm_38_001_RCPT_Intvl_Set
     Dim pbPrint As Boolean
     Dim pbTrans As Boolean
     Dim pbEmail As Boolean
-    Private Sub fm_38_001_RCPT_Manage_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub fm_38_001_RCPT_Intvl_Set_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
-    Private Sub fm_38_001_RCPT_Manage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub fm_38_001_RCPT_Intvl_Set_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         cmbx_Year.Items.Clear()
         ' The year list runs from three years back to one year ahead. Index 3 is the current year.
         cmbx_Year.Items.Add(Format(DateAdd("yyyy", -3, Now), "yyyy").ToString)

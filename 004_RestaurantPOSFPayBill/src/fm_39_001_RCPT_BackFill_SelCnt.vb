@@ -20,7 +20,7 @@ Public Class fm_39_001_RCPT_BackFill_SelCnt
         Me.Dispose()
 
     End Sub
-    Private Sub fm_39_002_Select_Counter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub fm_39_001_RCPT_BackFill_SelCnt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         With cmbx_Year
             .Items.Clear()
             ' Only the current and previous year are offered.

@@ -33,11 +33,11 @@ Public Class fm_Flavor
 
     Dim pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail As Boolean
 
-    Private Sub fm_Test_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub fm_Flavor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
-    Private Sub fm_Test_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fm_Flavor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This sets how many tiles fit per row. With a Width of 1016 and Panel1 at 70, (1016 - 70)
         ' \ 140 = 6 columns. Every table and grid column count follows this value.
         temp_count = (Me.Width - Panel1.Width) \ 140 '計算出資料格顯示的個數.Panel1 Width = $ gpb_PrdClass.Width
