@@ -4,15 +4,15 @@ Imports System.Linq
 Public Class LoadingAndMessageTests
     Inherits SysUi
 
-    ' GLOBAL is a Friend module: its Process(dPercent) is called by reflection.
-    Private Shared Sub Process(ByVal dPercent As Double)
-        Glob("Process", dPercent)
+    ' GLOBAL is a Friend module: its Loading_Progress(dPercent) is called by reflection.
+    Private Shared Sub Loading_Progress(ByVal dPercent As Double)
+        Glob("Loading_Progress", dPercent)
     End Sub
 
     <Fact>
-    Public Sub Process_drives_the_loading_bar_and_closes_it_at_100()
-        Process(0)
-        Process(40)
+    Public Sub Loading_Progress_drives_the_loading_bar_and_closes_it_at_100()
+        Loading_Progress(0)
+        Loading_Progress(40)
         Dim bar As WindowsControlLibrary1.MyProgBar = Ctl(Application.OpenForms.OfType(Of fm_Loading)().Single(), "MPB_Progress")
         Assert.Equal(40, bar.Value)
         Using bmp As New Bitmap(bar.Width, bar.Height)
@@ -20,7 +20,7 @@ Public Class LoadingAndMessageTests
             Assert.Equal(Color.Lime.ToArgb(), bmp.GetPixel(bar.Width \ 10, 2).ToArgb())
             Assert.Equal(Color.White.ToArgb(), bmp.GetPixel(bar.Width * 9 \ 10, 2).ToArgb())
         End Using
-        Process(100)
+        Loading_Progress(100)
         Assert.Empty(Application.OpenForms.OfType(Of fm_Loading)())
     End Sub
 

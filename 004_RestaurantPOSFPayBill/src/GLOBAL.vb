@@ -1087,7 +1087,7 @@ Module [GLOBAL]
 
     End Function
 
-    Sub Process(ByVal dPercent As Double)
+    Sub Loading_Progress(ByVal dPercent As Double)
 
         If dPercent = 0 Then fm_Loading.Show()
         fm_Loading.lbl_msg.Text = "系統載入中..請稍候"
@@ -1099,7 +1099,7 @@ Module [GLOBAL]
         End If
     End Sub
 
-    Sub Process2(ByVal dPercent As Double)
+    Sub Export_Progress(ByVal dPercent As Double)
 
         If dPercent = 0 Then fm_Loading.Show()
         fm_Loading.lbl_msg.Text = "資料匯出中..請稍候"

@@ -33,7 +33,7 @@ Public Class Main_Form
 
 
       ' Only processes under this executable name are counted, so a renamed copy is not detected.
-      myProcesses = System.Diagnostics.Process.GetProcessesByName("Restaurant_POS_F_PayBill")
+      myProcesses = Process.GetProcessesByName("Restaurant_POS_F_PayBill")
 
 
       ' GetProcessesByName includes this copy, so two or more means another copy is running; End
@@ -95,7 +95,7 @@ Public Class Main_Form
 
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(0)
+      [GLOBAL].Loading_Progress(0)
       '-----------------------------------------------------
 
       Dim pScreen As String
@@ -105,7 +105,7 @@ Public Class Main_Form
       [GLOBAL].CreatTable_Q_Line_User() '匯入使用者權限到QTable
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(10)
+      [GLOBAL].Loading_Progress(10)
       '-----------------------------------------------------
       SplitContainer1.Visible = True
       ' Half the width; for 1014 pixels the splitter sits at 507.
@@ -118,7 +118,7 @@ Public Class Main_Form
 
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(20)
+      [GLOBAL].Loading_Progress(20)
       '-----------------------------------------------------
 
       [GLOBAL].temp_old_form_l = fm_04_006_OrderMeal2
@@ -138,7 +138,7 @@ Public Class Main_Form
       fm_Order.gpb_OrderChange.Dock = DockStyle.None
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(50)
+      [GLOBAL].Loading_Progress(50)
       '-----------------------------------------------------
       fm_04_006_OrderMeal2.TopLevel = False
       fm_04_006_OrderMeal2.Parent = SplitContainer1.Panel1
@@ -148,15 +148,15 @@ Public Class Main_Form
 
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(70)
+      [GLOBAL].Loading_Progress(70)
       '-----------------------------------------------------
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(90)
+      [GLOBAL].Loading_Progress(90)
       '-----------------------------------------------------
       '-----------------------------------------------------
       '-------------------Line_loading ----------------------
-      [GLOBAL].Process(100)
+      [GLOBAL].Loading_Progress(100)
       '-----------------------------------------------------
       Priv_Reload([GLOBAL].Get_Dsc("UCODE", T_ACCOUNT, "UNAME", username))
 

@@ -215,14 +215,14 @@ Public Class fm_41_001_ExportDataBase
         End If
 
         Try
-            Process2(0)
+            Export_Progress(0)
 
             If rob_AllData.Checked = True Then
                 Strtemp = "exp " & OOwner & "/" & OPassword & "@" & ODatabase & " file=" & SavePath & " owner=(" & OOwner & ") "
                 ' Shell waits for exp to exit (Wait = True) with its window hidden, so the
                 ' existence check below runs only after the export has finished.
                 Shell(Strtemp, AppWinStyle.Hide, True)
-                Process2(50)
+                Export_Progress(50)
             ElseIf rob_ChoiceTable.Checked = True Then
                 strTable = ""
                 ' Ticked rows are joined with commas in grid order, e.g. ORDERS and MENU ticked
@@ -244,7 +244,7 @@ Public Class fm_41_001_ExportDataBase
             End If
             '有真正匯出檔案才會有100%
             If IO.File.Exists(SavePath) = True Then
-                Process2(100)
+                Export_Progress(100)
                 Dim msg As New fm_Message(0, "匯出資料完成，請確認!!!", 0)
                 msg.ShowDialog()
             Else

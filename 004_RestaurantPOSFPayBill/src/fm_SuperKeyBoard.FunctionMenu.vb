@@ -369,14 +369,14 @@ Partial Public Class fm_SuperKeyBoard
     End Sub
 
     Private Sub Fun_SystemSet()
-        Process(0)
+        Loading_Progress(0)
         ' The split panel is hidden and both old forms closed before the settings form fills
         ' Main_Form.
         Main_Form.SplitContainer1.Visible = False
         temp_old_form_l.Close()
         temp_old_form_r.Close()
-        Process(15)
-        Process(35)
+        Loading_Progress(15)
+        Loading_Progress(35)
         '移除視窗的外匡 形成假的IN
         fm_SystemSet.TopLevel = False
         fm_SystemSet.Parent = Main_Form
@@ -384,8 +384,8 @@ Partial Public Class fm_SuperKeyBoard
         fm_SystemSet.Dock = DockStyle.Fill '充滿
         Call fm_SystemSet.Show()
         Call fm_SystemSet.BringToFront() '把視窗放在最前方
-        Process(70)
-        Process(100)
+        Loading_Progress(70)
+        Loading_Progress(100)
     End Sub
 
     Private Sub Fun_FlavorSet()
