@@ -33,8 +33,8 @@ Module [GLOBAL]
 
     Public pScreen_w As String
     Public pScreen_h As String
-    Public pTimeOut As Integer = CInt(15)      '登入逾時時間
-    Public pTimeOut_Hour As Integer = CInt(4)      '登入逾時時間
+    Public pTimeOut As Integer = 15      '登入逾時時間
+    Public pTimeOut_Hour As Integer = 4      '登入逾時時間
     Public pChoiceTableTemp As String   '單號
     Public pMsg As String
     Public pFlag_AddMeal As Boolean = False '用來紀錄是不是加點後離開
@@ -497,9 +497,9 @@ Module [GLOBAL]
         mLine = ""
         For X = 0 To DST.Tables(0).Columns.Count - 1
             If mLine = "" Then
-                mLine = mLine & "" & DST.Tables(0).Columns(X).ColumnName.ToString & ""
+                mLine = mLine & "" & DST.Tables(0).Columns(X).ColumnName & ""
             Else
-                mLine = mLine & "," & DST.Tables(0).Columns(X).ColumnName.ToString & ""
+                mLine = mLine & "," & DST.Tables(0).Columns(X).ColumnName & ""
             End If
         Next
         aStreamWriter.WriteLine("" & mLine & "")

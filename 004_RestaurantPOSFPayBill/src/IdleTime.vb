@@ -17,7 +17,7 @@ Public Class IdleTime
 	Public Shared Function GetIdle() As UInt32
 		Dim lastInputInfo As LASTINPUTINFO = New LASTINPUTINFO()
 		' cbSize must hold the structure size (8 bytes) or GetLastInputInfo fails.
-		lastInputInfo.cbSize = CType(Convert.ToUInt32(Marshal.SizeOf(lastInputInfo)), Integer)
+		lastInputInfo.cbSize = Marshal.SizeOf(lastInputInfo)
 
 		GetLastInputInfo(lastInputInfo)
 

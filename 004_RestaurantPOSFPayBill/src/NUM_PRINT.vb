@@ -192,7 +192,7 @@ Module NUM_PRINT
             ' Share mode 0 opens the port exclusively. If another handle holds it, CreateFile
             ' returns -1.
             Com1 = CreateFile(printnumbet_comm, _
-                      CInt(GENERIC_READ Or GENERIC_WRITE), 0, _
+                      GENERIC_READ Or GENERIC_WRITE, 0, _
                       IntPtr.Zero, OPEN_EXISTING, _
                       FILE_ATTRIBUTE_NORMAL, IntPtr.Zero)
             ' A setup failure only clears numbercom, and the steps after it still run on the same

@@ -50,7 +50,7 @@ Partial Public Class fm_10_001_PrdDef
             ' grid asked for except those two (content, border, focus and so on), so the text
             ' stays on top of the blue frame. Handled = True then stops the grid from painting the
             ' cell again over the frame.
-            Dim paintPart As DataGridViewPaintParts = CType(e.PaintParts And Not paintParts, DataGridViewPaintParts)
+            Dim paintPart As DataGridViewPaintParts = e.PaintParts And Not paintParts
             e.Paint(e.ClipBounds, paintPart)
             e.Handled = True
 
@@ -93,7 +93,7 @@ Partial Public Class fm_10_001_PrdDef
 
             ' Same layering as the class grid: background first, frame next, then the remaining
             ' parts, and Handled stops the default paint from covering the frame.
-            Dim paintPart As DataGridViewPaintParts = CType(e.PaintParts And Not paintParts, DataGridViewPaintParts)
+            Dim paintPart As DataGridViewPaintParts = e.PaintParts And Not paintParts
             e.Paint(e.ClipBounds, paintPart)
             e.Handled = True
 
@@ -128,7 +128,7 @@ Partial Public Class fm_10_001_PrdDef
                         Dim y As Integer = e.CellBounds.Y + 2
                         e.Graphics.DrawImage(cellBackImage1, x, y)
 
-                        Dim paintPart As DataGridViewPaintParts = CType(e.PaintParts And Not paintParts, DataGridViewPaintParts)
+                        Dim paintPart As DataGridViewPaintParts = e.PaintParts And Not paintParts
                         e.Paint(e.ClipBounds, paintPart)
 
                         e.Handled = True

@@ -245,8 +245,8 @@ Partial Public Class fm_10_004_PrdClass_Def
             ' temp_prdname_quonum is the index of the last grid row holding a dish, and TmpColl is
             ' that dish's column. With 4 columns and 10 dishes, the last dish is at row 2, column
             ' 1, and TmpRow = 3.
-            temp_prdname_quonum = (CInt(qtr.Tables(0).Rows.Count) - 1) \ PrdNameColCount
-            TmpColl = (CInt(qtr.Tables(0).Rows.Count) - 1) Mod PrdNameColCount
+            temp_prdname_quonum = (qtr.Tables(0).Rows.Count - 1) \ PrdNameColCount
+            TmpColl = (qtr.Tables(0).Rows.Count - 1) Mod PrdNameColCount
             TmpRow = ((temp_prdname_quonum \ 3) + 1) * 3
 
             For row_seq = 0 To (TmpRow - 1)
@@ -327,8 +327,8 @@ Partial Public Class fm_10_004_PrdClass_Def
         Q_Line3.Clear()
 
         If qtr.Tables(0).Rows.Count <> 0 Then
-            temp_newprdname_quonum = (CInt(qtr.Tables(0).Rows.Count) - 1) \ NewPrdNameColCount
-            TmpColl = (CInt(qtr.Tables(0).Rows.Count) - 1) Mod NewPrdNameColCount
+            temp_newprdname_quonum = (qtr.Tables(0).Rows.Count - 1) \ NewPrdNameColCount
+            TmpColl = (qtr.Tables(0).Rows.Count - 1) Mod NewPrdNameColCount
             ' With 4 columns and 21 dishes, temp_newprdname_quonum = 5, and TmpRow rounds up to 8
             ' rows, which is two pages.
             TmpRow = ((temp_newprdname_quonum \ 4) + 1) * 4

@@ -16,9 +16,9 @@ Partial Public Class fm_10_004_PrdClass_Def
         ' Each tile column gets an equal share of the panel width left after the pager strip,
         ' using integer division. For example, a panel 800 wide with a pager 60 wide and 5 columns
         ' gives (800 - 60) \ 5 = 148.
-        temp_AutoW = CInt(pnl_PrdClass.Width - pnl_Page1.Width) \ PrdClassColCount
-        temp_AutoW2 = CInt(pnl_PrdName.Width - pnl_Page2.Width) \ PrdNameColCount
-        temp_AutoW3 = CInt(pnl_PrdName.Width - pnl_Page3.Width) \ NewPrdNameColCount
+        temp_AutoW = (pnl_PrdClass.Width - pnl_Page1.Width) \ PrdClassColCount
+        temp_AutoW2 = (pnl_PrdName.Width - pnl_Page2.Width) \ PrdNameColCount
+        temp_AutoW3 = (pnl_PrdName.Width - pnl_Page3.Width) \ NewPrdNameColCount
 
         '==SetDataGrid Def DataGridView
         SetDataGrid01()
@@ -100,8 +100,8 @@ Partial Public Class fm_10_004_PrdClass_Def
         Call Show_PrdClassInfo(FPRD_CLASS)
         Call Show_PrdName(FPRD_CLASS)
 
-        Dim rind As Integer = CInt(dgv_PrdClass.CurrentCell.RowIndex + 1)
-        Dim cind As Integer = CInt(dgv_PrdClass.CurrentCell.ColumnIndex + 1)
+        Dim rind As Integer = dgv_PrdClass.CurrentCell.RowIndex + 1
+        Dim cind As Integer = dgv_PrdClass.CurrentCell.ColumnIndex + 1
 
         ' Row and column are 1-based and each is padded to two digits, so row 3, column 12 gives
         ' "0312".
@@ -330,7 +330,7 @@ Partial Public Class fm_10_004_PrdClass_Def
             Dim Y_pos As Integer
 
             X_pos = CInt(e.CellBounds.X + e.CellBounds.Width / 2 - 9)
-            Y_pos = CInt(e.CellBounds.Y + 2)
+            Y_pos = e.CellBounds.Y + 2
 
             Dim rectBorder As New Rectangle(e.CellBounds.X + 1, e.CellBounds.Y + 1, e.CellBounds.Width - 5, e.CellBounds.Height - 5)
 
@@ -380,8 +380,8 @@ Partial Public Class fm_10_004_PrdClass_Def
                 Call Show_PrdClassInfo(FPRD_CLASS)
                 Call Show_PrdName(FPRD_CLASS)
 
-                Dim rind As Integer = CInt(e.RowIndex + 1)
-                Dim cind As Integer = CInt(e.ColumnIndex + 1)
+                Dim rind As Integer = e.RowIndex + 1
+                Dim cind As Integer = e.ColumnIndex + 1
 
                 Dim Map_No As String = Format(rind, "00") & Format(cind, "00")
 

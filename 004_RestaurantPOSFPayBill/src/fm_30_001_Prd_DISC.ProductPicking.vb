@@ -40,7 +40,7 @@ And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackgr
 
             ' Paints whatever parts are still left, such as text and border, so the value stays
             ' readable on top of the drawn marks.
-            Dim paintPart2 As DataGridViewPaintParts = CType(e.PaintParts And Not paintParts, DataGridViewPaintParts)
+            Dim paintPart2 As DataGridViewPaintParts = e.PaintParts And Not paintParts
 
             e.Paint(e.ClipBounds, paintPart2)
             ' Without Handled the grid would paint the cell again over the custom marks.
@@ -83,7 +83,7 @@ And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackgr
                 back_color.Dispose()
             End Try
 
-            Dim paintPart2 As DataGridViewPaintParts = CType(e.PaintParts And Not paintParts, DataGridViewPaintParts)
+            Dim paintPart2 As DataGridViewPaintParts = e.PaintParts And Not paintParts
 
             e.Paint(e.ClipBounds, paintPart2)
             e.Handled = True

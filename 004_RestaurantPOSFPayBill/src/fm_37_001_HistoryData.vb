@@ -226,7 +226,7 @@ Public Class fm_37_001_HistoryData
 
     Private Sub dgv_TableList_CellPainting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs)
         If e.RowIndex < 0 Then Exit Sub
-        If dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "1" And dgv_TableList.Columns(e.ColumnIndex).Name.ToString().Trim() = "Check" Then
+        If dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "1" And dgv_TableList.Columns(e.ColumnIndex).Name.Trim() = "Check" Then
             Dim paintPart As DataGridViewPaintParts = e.PaintParts And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackground)
             e.Paint(e.ClipBounds, paintPart)
             Dim imgX As Integer = e.CellBounds.X
@@ -235,7 +235,7 @@ Public Class fm_37_001_HistoryData
             Dim paintPartExcludingBg As DataGridViewPaintParts = e.PaintParts And Not paintPart
             e.Paint(e.ClipBounds, paintPartExcludingBg)
             e.Handled = True
-        ElseIf dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "0" And dgv_TableList.Columns(e.ColumnIndex).Name.ToString().Trim() = "Check" Then
+        ElseIf dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "0" And dgv_TableList.Columns(e.ColumnIndex).Name.Trim() = "Check" Then
             Dim paintPart As DataGridViewPaintParts = e.PaintParts And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackground)
             e.Paint(e.ClipBounds, paintPart)
             Dim imgX As Integer = e.CellBounds.X
@@ -288,7 +288,7 @@ Public Class fm_37_001_HistoryData
     ''' </summary>
     Private Sub dgv_TableList_CellPainting_1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgv_TableList.CellPainting
         If e.RowIndex < 0 Then Exit Sub
-        If dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "1" And dgv_TableList.Columns(e.ColumnIndex).Name.ToString().Trim() = "Check" Then
+        If dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "1" And dgv_TableList.Columns(e.ColumnIndex).Name.Trim() = "Check" Then
             Dim paintPart As DataGridViewPaintParts = e.PaintParts And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackground)
             e.Paint(e.ClipBounds, paintPart)
             Dim imgX As Integer = e.CellBounds.X
@@ -297,7 +297,7 @@ Public Class fm_37_001_HistoryData
             Dim paintPartExcludingBg As DataGridViewPaintParts = e.PaintParts And Not paintPart
             e.Paint(e.ClipBounds, paintPartExcludingBg)
             e.Handled = True
-        ElseIf dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "0" And dgv_TableList.Columns(e.ColumnIndex).Name.ToString().Trim() = "Check" Then
+        ElseIf dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString().Trim = "0" And dgv_TableList.Columns(e.ColumnIndex).Name.Trim() = "Check" Then
             Dim paintPart As DataGridViewPaintParts = e.PaintParts And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackground)
             e.Paint(e.ClipBounds, paintPart)
             Dim imgX As Integer = e.CellBounds.X

@@ -23,7 +23,7 @@ Public Class fm_38_001_RCPT_Intvl_Set
         cmbx_Year.Items.Add(Format(DateAdd("yyyy", -3, Now), "yyyy").ToString)
         cmbx_Year.Items.Add(Format(DateAdd("yyyy", -2, Now), "yyyy").ToString)
         cmbx_Year.Items.Add(Format(DateAdd("yyyy", -1, Now), "yyyy").ToString)
-        cmbx_Year.Items.Add(Format(Now, "yyyy").ToString)
+        cmbx_Year.Items.Add(Format(Now, "yyyy"))
         cmbx_Year.Items.Add(Format(DateAdd("yyyy", 1, Now), "yyyy").ToString)
         cmbx_Year.SelectedIndex = 3
         cmbCode.SelectedIndex = 0

@@ -158,7 +158,7 @@ Public Class fm_41_001_ExportDataBase
         ' Background is painted first, then the icon, then the remaining parts, and Handled stops
         ' the default painting from covering the icon. Ticked rows get image 3 and unticked rows
         ' image 2.
-        If dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString.Trim.Equals("1") And dgv_TableList.Columns(e.ColumnIndex).Name.ToString.Trim.Equals("Check") Then
+        If dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString.Trim.Equals("1") And dgv_TableList.Columns(e.ColumnIndex).Name.Trim.Equals("Check") Then
             Dim selectBackgroundPaintParts As DataGridViewPaintParts = e.PaintParts And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackground)
             e.Paint(e.ClipBounds, selectBackgroundPaintParts)
             Dim imageX As Integer = e.CellBounds.X
@@ -167,7 +167,7 @@ Public Class fm_41_001_ExportDataBase
             Dim otherPaintParts As DataGridViewPaintParts = e.PaintParts And Not selectBackgroundPaintParts
             e.Paint(e.ClipBounds, otherPaintParts)
             e.Handled = True
-        ElseIf dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString.Trim.Equals("0") And dgv_TableList.Columns(e.ColumnIndex).Name.ToString.Trim.Equals("Check") Then
+        ElseIf dgv_TableList.Rows(e.RowIndex).Cells("CHECK_FLAG").Value.ToString.Trim.Equals("0") And dgv_TableList.Columns(e.ColumnIndex).Name.Trim.Equals("Check") Then
             Dim selectBackgroundPaintParts As DataGridViewPaintParts = e.PaintParts And (DataGridViewPaintParts.Background Or DataGridViewPaintParts.SelectionBackground)
             e.Paint(e.ClipBounds, selectBackgroundPaintParts)
             Dim imageX As Integer = e.CellBounds.X

@@ -150,7 +150,7 @@ Public Class fm_43_001_PrintRCPT
 
             ' This opens for read and write, with no sharing, as an existing device, with normal
             ' attributes. The port stays exclusive until CloseHandle.
-            iHandle = NUM_PRINT.CreateFile(printnumbet_comm, &HC0000000, 0, IntPtr.Zero, 3, 128, IntPtr.Zero)
+            iHandle = NUM_PRINT.CreateFile(printnumbet_comm, NUM_PRINT.GENERIC_READ Or NUM_PRINT.GENERIC_WRITE, 0, IntPtr.Zero, NUM_PRINT.OPEN_EXISTING, NUM_PRINT.FILE_ATTRIBUTE_NORMAL, IntPtr.Zero)
 
             ' -1 is INVALID_HANDLE_VALUE. A failed open or setup only clears numbercom, and the
             ' writes below still run.
@@ -166,8 +166,8 @@ Public Class fm_43_001_PrintRCPT
             ' The port is set to 9600 baud, 8 data bits, no parity and one stop bit (StopBits 0).
             comDcb.BaudRate = 9600
             comDcb.ByteSize = 8
-            comDcb.Parity = 0
-            comDcb.StopBits = 0
+            comDcb.Parity = NUM_PRINT.NOPARITY
+            comDcb.StopBits = NUM_PRINT.ONESTOPBIT
             commapi32res = NUM_PRINT.SetCommState(iHandle, comDcb)
             If commapi32res = False Then
                 numbercom = False

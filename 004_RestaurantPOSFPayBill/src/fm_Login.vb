@@ -307,7 +307,7 @@ Public Class fm_Login
             Dim stringX, stringY As Integer
 
             stringX = CInt(e.CellBounds.X + e.CellBounds.Width / 2 - 9)
-            stringY = CInt(e.CellBounds.Y + 2)
+            stringY = e.CellBounds.Y + 2
 
             Dim rectColor As New Rectangle(e.CellBounds.X + 1, e.CellBounds.Y + 1, _
             e.CellBounds.Width - 5, e.CellBounds.Height - 5)
