@@ -286,19 +286,15 @@ Public Class Button
     ''' with pType 1 or 2, they hold the default Color value.
     ''' </summary>
     Private Sub Type2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Type2.Paint
-        Dim gDrawing1 As Graphics
-        gDrawing1 = e.Graphics
         ' Change_Type does not repaint the strip itself. New hatch colours appear only when the
         ' label next paints.
         Dim hbrush1 As Drawing2D.HatchBrush = New Drawing2D.HatchBrush(Drawing2D.HatchStyle.DiagonalCross, pPaintFont_Color, pPaintBack_Color)
-        gDrawing1.FillRectangle(hbrush1, 0, 0, Type2.Width, Type2.Height)
+        e.Graphics.FillRectangle(hbrush1, 0, 0, Type2.Width, Type2.Height)
     End Sub
     Private Sub Type3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Type3.Paint
 
-        Dim gDrawing As Graphics
-        gDrawing = e.Graphics
         Dim hbrush As Drawing2D.HatchBrush = New Drawing2D.HatchBrush(Drawing2D.HatchStyle.DiagonalCross, pPaintFont_Color, pPaintBack_Color)
-        gDrawing.FillRectangle(hbrush, 0, 0, Type3.Width, Type3.Height)
+        e.Graphics.FillRectangle(hbrush, 0, 0, Type3.Width, Type3.Height)
     End Sub
 
 End Class

@@ -374,10 +374,8 @@ Public Class fm_09_001_ShiftDef
     End Sub
 
     Private Sub pbx_Keyboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbx_Keyboard.Click
-        Dim fm_K_b As Form
         ' Shows the shared keyboard form. The text box that last got focus receives its input.
-        fm_K_b = fm_TrueKeyboard
-        fm_K_b.Show()
+        fm_TrueKeyboard.Show()
     End Sub
 
     '*** 小鍵盤應用init ***

@@ -12,8 +12,7 @@ Partial Public Class fm_10_004_PrdClass_Def
     End Sub
 
     Private Sub pbx_Keyboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbx_Keyboard.Click
-        Dim f As Form = fm_TrueKeyboard
-        f.Show()
+        fm_TrueKeyboard.Show()
     End Sub
 
     Private Sub txt_Add_ClassDesc_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_Add_ClassDesc.GotFocus
@@ -96,8 +95,7 @@ Partial Public Class fm_10_004_PrdClass_Def
             ' Paint specified parts of the cell except 
             ' "Background" and "SelectionBackground".
             Dim Parts As DataGridViewPaintParts = _
-            CType(e.PaintParts And Not PaintParts, _
-            DataGridViewPaintParts)
+            e.PaintParts And Not PaintParts
             e.Paint(e.ClipBounds, Parts)
             ' Without Handled, the grid would repaint the cell over the custom highlight.
             e.Handled = True
@@ -142,8 +140,7 @@ Partial Public Class fm_10_004_PrdClass_Def
             ' Paint specified parts of the cell except 
             ' "Background" and "SelectionBackground".
             Dim Parts As DataGridViewPaintParts = _
-            CType(e.PaintParts And Not PaintParts, _
-            DataGridViewPaintParts)
+            e.PaintParts And Not PaintParts
             e.Paint(e.ClipBounds, Parts)
             e.Handled = True
 

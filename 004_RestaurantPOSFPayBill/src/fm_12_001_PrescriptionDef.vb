@@ -1055,8 +1055,7 @@ Public Class fm_12_001_PrescriptionDef
     Private Sub lbl_FlavorGroupColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_FlavorGroupColor.Click
     End Sub
     Private Sub pbx_Keyboard_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbx_Keyboard.Click
-        Dim oForm As Form = fm_TrueKeyboard
-        oForm.Show()
+        fm_TrueKeyboard.Show()
     End Sub
     Private Sub txt_NewGroupName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_NewGroupName.GotFocus
         ' Points the on-screen keyboard at this box in text mode; only the new-price box uses

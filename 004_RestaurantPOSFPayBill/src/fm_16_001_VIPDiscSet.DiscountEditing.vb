@@ -500,8 +500,7 @@ Partial Public Class fm_16_001_VIPDiscSet
     Private Sub pbx_Keyboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbx_Keyboard.Click
         ' Show is non-modal, so focus can move between this form's text boxes while the keyboard
         ' stays open.
-        Dim fm As Form = fm_TrueKeyboard
-        fm.Show()
+        fm_TrueKeyboard.Show()
     End Sub
 
 

@@ -6,7 +6,7 @@ Module Module1
         Path0 = System.Environment.GetEnvironmentVariable("Path", EnvironmentVariableTarget.Machine)
         ' 50 is the folder's length, so only a matching last entry counts as already present.
         Path1 = Right(Path0, 50)
-        If Path1.ToString().Equals("C:\RES_POS\db\app\oracle\product\10.2.0\server\bin") Then 
+        If Path1.Equals("C:\RES_POS\db\app\oracle\product\10.2.0\server\bin") Then 
             Exit Sub
         End If
 
