@@ -8,14 +8,14 @@ Partial Public Class fm_39_002_RCPT_BackFill
         ' CurrentCell is Nothing on an empty grid, so the row count is checked before CurrentCell
         ' is used.
         If grd_TranMas1.Rows.Count < 1 Then
-            Dim fm_Message As New fm_Message(0, "目前尚無資料可供作廢!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "目前尚無資料可供作廢!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
 
         If grd_TranMas1.CurrentCell.RowIndex < 0 Then
             '沒刷到任何資料
-            Dim fm_Message As New fm_Message(0, "請先點選要作廢的發票紀錄!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "請先點選要作廢的發票紀錄!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
@@ -23,7 +23,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
         ' A value of 1 in INVALID means voided, and 0 means not voided.
         If grd_TranMas1.Rows(grd_TranMas1.CurrentCell.RowIndex).Cells("INVALID").Value = 1 Then
             '這筆資料已經作廢過了
-            Dim fm_Message As New fm_Message(0, "此筆發票紀錄已經是作廢狀態!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "此筆發票紀錄已經是作廢狀態!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
@@ -32,13 +32,13 @@ Partial Public Class fm_39_002_RCPT_BackFill
         ' not asked about.
         If DatePart("m", grd_TranMas1.Rows(grd_TranMas1.CurrentCell.RowIndex).Cells("END_TIME").Value) <> DatePart("m", Now) Then
             '要作廢的資料，表示登入時間不是本月
-            Dim fm_Message As New fm_Message(1, "您要作廢的發票開立時間不屬於本月份，確定要作廢?", FontStyle.Bold)
+            Dim fm_Message As New fm_Message(1, "您要作廢的發票開立時間不屬於本月份，確定要作廢?", 1)
             Dim msg_open As Boolean = False
             If fm_Message.ShowDialog() = DialogResult.OK Then : msg_open = True : Else : msg_open = False : End If
             If msg_open = False Then Exit Sub
         End If
 
-        Dim fm_Message1 As New fm_Message(1, "確定作廢該筆發票紀錄?", FontStyle.Bold)
+        Dim fm_Message1 As New fm_Message(1, "確定作廢該筆發票紀錄?", 1)
         Dim fmessage_open As Boolean = False
         If fm_Message1.ShowDialog() = DialogResult.OK Then : fmessage_open = True : Else : fmessage_open = False : End If
         If fmessage_open = False Then Exit Sub
@@ -59,12 +59,12 @@ Partial Public Class fm_39_002_RCPT_BackFill
 
             OleDbT.Commit()
 
-            Dim fm_Message As New fm_Message(0, "作廢發票紀錄成功!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "作廢發票紀錄成功!!!", 0)
             fm_Message.ShowDialog()
 
         Catch myException As Exception
             OleDbT.Rollback()
-            Dim fm_Message As New fm_Message(2, "請連絡系統人員" + myException.Message, FontStyle.Regular)
+            Dim fm_Message As New fm_Message(2, "請連絡系統人員" + myException.Message, 0)
             fm_Message.ShowDialog()
         End Try
 
@@ -75,21 +75,21 @@ Partial Public Class fm_39_002_RCPT_BackFill
     Private Sub btnNOVoid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNOVoid.Click
         Dim SS As String
         If grd_TranMas2.Rows.Count < 1 Then
-            Dim fm_Message As New fm_Message(0, "目前尚無資料可供取消作廢!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "目前尚無資料可供取消作廢!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
 
         If grd_TranMas2.CurrentCell.RowIndex < 0 Then
             '沒刷到任何資料
-            Dim fm_Message As New fm_Message(0, "請先點選要取消作廢的發票紀錄!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "請先點選要取消作廢的發票紀錄!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
 
         If grd_TranMas1.Rows(grd_TranMas1.CurrentCell.RowIndex).Cells("INVALID").Value = 0 Then
             '這筆資料尚未作廢
-            Dim fm_Message As New fm_Message(0, "此筆發票紀錄已經是沒作廢狀態!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "此筆發票紀錄已經是沒作廢狀態!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
@@ -97,13 +97,13 @@ Partial Public Class fm_39_002_RCPT_BackFill
         ' The restore asks the same month question as the void, using the same wording.
         If DatePart("m", grd_TranMas1.Rows(grd_TranMas1.CurrentCell.RowIndex).Cells("END_TIME").Value) <> DatePart("m", Now) Then
             '要作廢的資料，表示登入時間不是本月
-            Dim fm_Message As New fm_Message(1, "您要作廢的發票開立時間不屬於本月份，確定要作廢?", FontStyle.Bold)
+            Dim fm_Message As New fm_Message(1, "您要作廢的發票開立時間不屬於本月份，確定要作廢?", 1)
             Dim msg_open As Boolean = False
             If fm_Message.ShowDialog() = DialogResult.OK Then : msg_open = True : Else : msg_open = False : End If
             If msg_open = False Then Exit Sub
         End If
 
-        Dim fm_Message1 As New fm_Message(1, "確定取消作廢該筆發票紀錄?", FontStyle.Bold)
+        Dim fm_Message1 As New fm_Message(1, "確定取消作廢該筆發票紀錄?", 1)
         Dim fmessage_open As Boolean = False
         If fm_Message1.ShowDialog() = DialogResult.OK Then : fmessage_open = True : Else : fmessage_open = False : End If
         If fmessage_open = False Then Exit Sub
@@ -125,12 +125,12 @@ Partial Public Class fm_39_002_RCPT_BackFill
             OleDbT.Commit()
 
 
-            Dim fm_Message As New fm_Message(0, "取消作廢發票紀錄成功!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "取消作廢發票紀錄成功!!!", 0)
             fm_Message.ShowDialog()
 
         Catch myException As Exception
             OleDbT.Rollback()
-            Dim fm_Message As New fm_Message(2, "請連絡系統人員" + myException.Message, FontStyle.Regular)
+            Dim fm_Message As New fm_Message(2, "請連絡系統人員" + myException.Message, 0)
             fm_Message.ShowDialog()
         End Try
 
@@ -281,7 +281,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
                 ' because after the sort blanks come first.
                 inseq = Trim(grd_TranMas1.Rows(I).DataBoundItem("RCPT_NUMBER").ToString)
                 If inseq = "" Then
-                    Dim fm_Message As New fm_Message(0, "發票號碼空白!!!", FontStyle.Regular)
+                    Dim fm_Message As New fm_Message(0, "發票號碼空白!!!", 0)
                     fm_Message.ShowDialog()
                     Exit Sub
                 End If
@@ -295,7 +295,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
                     '跳號2  00000249 to 00000250
                 Else
                     If Val(Mid(qry_seq, 3, 8)) = Val(Mid(inseq, 3, 8)) Then
-                        Dim fm_Message As New fm_Message(0, "重覆號碼!!!", FontStyle.Regular)
+                        Dim fm_Message As New fm_Message(0, "重覆號碼!!!", 0)
                         fm_Message.ShowDialog()
                         inseq = "" '2007/6/1 add
                         Exit Sub
@@ -305,7 +305,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
                         If Val(Mid(qry_seq, 3, 8)) > Val(Mid(inseq, 3, 8)) Then
                             '先看有無跳號  跳號後判斷  本號不是00000000或000000250  前號不是完結號如00000249 or 00000999 為跳號'code 2009/5/22
                             If Not (Val(Mid(qry_seq, 8, 3)) = "249" Or Val(Mid(qry_seq, 8, 3)) = "499" Or Val(Mid(qry_seq, 8, 3)) = "749" Or Val(Mid(qry_seq, 8, 3)) = "999") And Not (Val(Mid(inseq, 8, 3)) = "000" Or Val(Mid(inseq, 8, 3)) = "250" Or Val(Mid(inseq, 8, 3)) = "500" Or Val(Mid(inseq, 8, 3)) = "750") Then
-                                Dim fm_Message As New fm_Message(0, qry_seq + " 跳號！", FontStyle.Regular)
+                                Dim fm_Message As New fm_Message(0, qry_seq + " 跳號！", 0)
                                 fm_Message.ShowDialog()
                                 inseq = "" '2007/6/1 add
                                 Exit Sub
@@ -313,7 +313,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
 
                         ElseIf Val(Mid(qry_seq, 3, 8)) < Val(Mid(inseq, 3, 8)) Then
                             '次號小於前號(未排序)   還是要重新以發票號碼排序
-                            Dim fm_Message As New fm_Message(0, qry_seq + "重覆號碼!!!", FontStyle.Regular)
+                            Dim fm_Message As New fm_Message(0, qry_seq + "重覆號碼!!!", 0)
                             fm_Message.ShowDialog()
                             inseq = "" '2007/6/1 add
                             Exit Sub
@@ -334,7 +334,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
 
     Private Sub btn_Recover_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Recover.Click
         If grd_TranMas1.Rows.Count < 1 Then
-            Dim fm_Message As New fm_Message(0, "目前尚無資料可供回填!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "目前尚無資料可供回填!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
@@ -376,7 +376,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
 
                     '發票號碼F5後 應為最後一筆無值得(上下交換導致)
                     If Not (IsDBNull(grd_TranMas1.Rows(grd_TranMas1.CurrentCell.RowIndex + 1 - I).Cells("RCPT_NUMBER").Value)) AndAlso (grd_TranMas1.Rows(grd_TranMas1.CurrentCell.RowIndex + 1 - I).Cells("RCPT_NUMBER").Value <> "" And IS_Fillbk = False) Then
-                        Dim fm_Message1 As New fm_Message(1, "該筆資料已有發票號碼, 要覆蓋過去嗎?", FontStyle.Bold)
+                        Dim fm_Message1 As New fm_Message(1, "該筆資料已有發票號碼, 要覆蓋過去嗎?", 1)
                         Dim msg_open As Boolean = False
                         If fm_Message1.ShowDialog() = DialogResult.OK Then : msg_open = True : Else : msg_open = False : End If
                         If msg_open = False Then
@@ -403,7 +403,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
                     Do_Data = Do_Data + 1
 
                 Else
-                    Dim fm_Message As New fm_Message(0, "超過第一筆資料!!!", FontStyle.Regular)
+                    Dim fm_Message As New fm_Message(0, "超過第一筆資料!!!", 0)
                     fm_Message.ShowDialog()
                     Exit For
                 End If
@@ -414,12 +414,12 @@ Partial Public Class fm_39_002_RCPT_BackFill
             OleDbT.Commit()
 
 
-            Dim fm_Message2 As New fm_Message(0, "發票回填完成!!!", FontStyle.Regular)
+            Dim fm_Message2 As New fm_Message(0, "發票回填完成!!!", 0)
             fm_Message2.ShowDialog()
 
         Catch myException As Exception
             OleDbT.Rollback()
-            Dim fm_Message As New fm_Message(2, "請連絡系統人員" + myException.Message, FontStyle.Regular)
+            Dim fm_Message As New fm_Message(2, "請連絡系統人員" + myException.Message, 0)
             fm_Message.ShowDialog()
         End Try
 
@@ -429,7 +429,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
 
     Private Sub UPDATE_NUM_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPDATE_NUM.Click
         If grd_TranMas1.Rows.Count < 1 Then
-            Dim fm_Message As New fm_Message(0, "目前尚無資料可供更改發票號碼!!!", FontStyle.Regular)
+            Dim fm_Message As New fm_Message(0, "目前尚無資料可供更改發票號碼!!!", 0)
             fm_Message.ShowDialog()
             Exit Sub
         End If
