@@ -435,8 +435,7 @@ namespace VELDATIX.VELDATIXControls {
 
 			if(_isblinking)
 			{
-				m_startCurrentColor = Color.FromArgb(Math.Max(0, (int)(255-(101-TextOpasity)*2.55f)), m_startColor);
-				m_endCurrentColor = Color.FromArgb(Math.Max(0, (int)(255-(101-TextOpasity)*2.55f)), m_endColor);
+				InitColor();
 			}
 			else 
 			{
