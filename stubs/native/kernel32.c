@@ -45,7 +45,12 @@ int CreateProcess(const char *app, const char *cmdline, void *pa, void *ta, int 
             execl(path, path, (char *)NULL);
         _exit(127);
     }
-    if (pi) { pi->hProcess = (void *)(intptr_t)pid; pi->hThread = 0; pi->dwProcessId = pid; pi->dwThreadId = 0; }
+    /* The handles are descriptors of /dev/null, so that CloseHandle on them closes nothing else. */
+    if (pi) {
+        pi->hProcess = (void *)(intptr_t)open("/dev/null", O_RDONLY);
+        pi->hThread = (void *)(intptr_t)open("/dev/null", O_RDONLY);
+        pi->dwProcessId = pid; pi->dwThreadId = 0;
+    }
     free(path);
     return 1;
 }
