@@ -70,19 +70,23 @@ Public Class FM_36_015_002_MONTH_NUM1
         ' 報表
         strQry = Rpt_Pwd & "RPT_RCPT_MonthRpt1.rpt"
         ' Rpt_Pwd is joined directly to the file name, so it must end with a path separator.
-        oRpt.Load(strQry)
+        Try
+            oRpt.Load(strQry)
 
-        ' The report is filled from a fresh query, so it shows the data as it stands at print
-        ' time, not the rows in the grid.
-        Main_Form.fOraCon.SELECT_SQL_Execute(wkDs, pRCPT_MonthRpt1_strSQL)
+            ' The report is filled from a fresh query, so it shows the data as it stands at print
+            ' time, not the rows in the grid.
+            Main_Form.fOraCon.SELECT_SQL_Execute(wkDs, pRCPT_MonthRpt1_strSQL)
 
-        oRpt.SetDataSource(wkDs.Tables(0))
+            oRpt.SetDataSource(wkDs.Tables(0))
 
-        ' One copy, uncollated; start and end page 0 print every page.
-        oRpt.PrintToPrinter(1, False, 0, 0)
-
-        '釋放資源
-        wkDs = Nothing
+            ' One copy, uncollated; start and end page 0 print every page.
+            oRpt.PrintToPrinter(1, False, 0, 0)
+        Finally
+            '釋放資源
+            oRpt.Close()
+            oRpt.Dispose()
+            wkDs = Nothing
+        End Try
     End Sub
 
     Private Sub FM_36_015_002_MONTH_NUM1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

@@ -45,6 +45,17 @@ Namespace CrystalDecisions.CrystalReports.Engine
             File.WriteAllText(target, sb.ToString(), New UTF8Encoding(False))
         End Sub
 
+        ''' <summary>Lets go of the report file, its data and its subreports.</summary>
+        Public Sub Close()
+            fileName = Nothing
+            data = Nothing
+            subs.Clear()
+        End Sub
+
+        Public Sub Dispose()
+            Close()
+        End Sub
+
         Private Sub Render(ByVal sb As StringBuilder)
             For Each p As KeyValuePair(Of String, ParameterFieldDefinition) In DataDefinition.ParameterFields.Fields
                 sb.AppendLine("Parameter " & p.Key & " = " & String.Join(", ", p.Value.Values))
