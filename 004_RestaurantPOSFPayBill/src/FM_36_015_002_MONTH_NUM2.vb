@@ -52,6 +52,7 @@ Public Class FM_36_015_002_MONTH_NUM2
         Dim dtTmp As New DataSet
 
         rpt = New CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Try
         ReportName = ""
         sPrinterName = ""
         tmpSub = ""
@@ -85,6 +86,10 @@ Public Class FM_36_015_002_MONTH_NUM2
 
         dtTmp = Nothing
 
+        Finally
+            rpt.Close()
+            rpt.Dispose()
+        End Try
     End Sub
 
     Private Sub FM_36_015_002_MONTH_NUM2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
