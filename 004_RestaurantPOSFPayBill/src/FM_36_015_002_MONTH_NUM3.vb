@@ -54,6 +54,7 @@ Public Class FM_36_015_002_MONTH_NUM3
         Dim strPrinterName As String = ""
         Dim strComputerName As String = ""
 
+        Try
         ' Returns without any message when the grid is empty or no query was stored.
         If grd_MONTH_PRT3.Rows.Count = 0 Then
             Exit Sub
@@ -78,6 +79,10 @@ Public Class FM_36_015_002_MONTH_NUM3
         ' Prints one copy, not collated; a start and end page of 0 print every page.
         CrRpt.PrintToPrinter(1, False, 0, 0)
         ds = Nothing
+        Finally
+            CrRpt.Close()
+            CrRpt.Dispose()
+        End Try
 
     End Sub
 
