@@ -21,9 +21,9 @@ Public Class IdleTime
 
 		GetLastInputInfo(lastInputInfo)
 
-		' Values are in milliseconds. Convert.ToUInt32 throws OverflowException once
-		' Environment.TickCount has gone negative.
-		Return CUInt(CType(Convert.ToUInt32(Environment.TickCount), System.Int64) - CType(lastInputInfo.dwTime, System.Int64))
+		' Values are in milliseconds. The difference is taken modulo 2^32, so a tick
+		' count that has gone negative or wrapped still gives the elapsed time.
+		Return CUInt((CType(Environment.TickCount, System.Int64) - CType(lastInputInfo.dwTime, System.Int64)) And &HFFFFFFFFL)
 	End Function
 
 	Public Class Win32Wrapper
@@ -40,7 +40,7 @@ Public Class IdleTime
 
 			GetLastInputInfo(lastInputInfo)
 
-			Return Convert.ToUInt32(Environment.TickCount) - lastInputInfo.dwTime
+			Return CUInt((CType(Environment.TickCount, System.Int64) - CType(lastInputInfo.dwTime, System.Int64)) And &HFFFFFFFFL)
 		End Function
 
 		<DllImport("User32.dll")> _
@@ -61,7 +61,7 @@ Public Class IdleTime
 			If GetLastInputInfo(lastInputInfo) Then
 				' Converts milliseconds to seconds. CInt rounds to even, so 4500 ms gives 4 and
 				' 5500 ms gives 6.
-				Return CInt((Environment.TickCount - lastInputInfo.dwTime) / 1000)
+				Return CInt(((CType(Environment.TickCount, System.Int64) - CType(lastInputInfo.dwTime, System.Int64)) And &HFFFFFFFFL) / 1000)
 			End If
 			' Nothing for an Integer is 0, so a failed call reads as zero idle seconds.
 			Return Nothing
