@@ -84,7 +84,7 @@ Module NUMBER
             ' The text comparison against ten zeros leaves out all-zero receipt numbers. The ORDER
             ' BY is required because the grouping treats each row as following the one before it.
             strSql = strSql & " WHERE  RCPT_NUMBER >'0000000000'   "
-            strSql = strSql & " and END_TIME between " & tempJ & " and  " & tempK & " "
+            strSql = strSql & " and END_TIME >= " & tempJ & " and END_TIME < " & tempK & " "
             ' Format(Val(mon_nType), "0") gives whole-number text to match PRINT_RCPT, e.g. "2.0"
             ' becomes "2".
             strSql = strSql & " and PRINT_RCPT='" & Format(Val(mon_nType), "0") & "'"
@@ -139,9 +139,9 @@ Module NUMBER
                         strSql = strSql & " '" & tempA1 & "')   "
                         Call Main_Form.fOraCon.INSERT_SQL_Execute(strSql)
                     Else
-                        ' A list of 40 characters or more is written as Int(Len/40) rows, e.g. 95
-                        ' characters give 2 rows. Every row repeats the run's totals.
-                        For tempG1 = 1 To Int(Len(tempA1) / 40)
+                        ' A list of 40 characters or more is written in 40-character pieces, one
+                        ' row each, e.g. 95 characters give 3 rows. Every row repeats the run's totals.
+                        For tempG1 = 1 To Int((Len(tempA1) + 39) / 40)
                             strSql = "Insert Into MONTH_RPT3 (REC_DATE,NUMBER_NO,TOTAL,Sale_MON,TAX,TAXFREE,CRPT_TYPE,MONTH_TAG,VOID_LST) Values ("
                             strSql = strSql & " " & tempJ & ",   "
                             strSql = strSql & " '" & tempNo1 & "-" & Mid(tempB1, 8, 3) & "',   "
@@ -151,7 +151,7 @@ Module NUMBER
                             strSql = strSql & " '" & CStr(totalno) & "',   "
                             strSql = strSql & " '2',   "
                             strSql = strSql & " '" & strTmp_YEAR & "/" & strTmp_MONTH & "',   "
-                            strSql = strSql & " '" & Mid(tempA1, (tempG1 * 40) + 1, 40) & "'  "
+                            strSql = strSql & " '" & Mid(tempA1, ((tempG1 - 1) * 40) + 1, 40) & "'  "
                             strSql = strSql & " )   "
                             Call Main_Form.fOraCon.INSERT_SQL_Execute(strSql)
                         Next
@@ -250,7 +250,7 @@ VOID_NO:
                 strSql = strSql & " '" & tempA1 & "')   "
                 Call Main_Form.fOraCon.INSERT_SQL_Execute(strSql)
             Else
-                For tempG1 = 1 To Int(Len(tempA1) / 40)
+                For tempG1 = 1 To Int((Len(tempA1) + 39) / 40)
                     strSql = "Insert Into MONTH_RPT3 (REC_DATE,NUMBER_NO,TOTAL,Sale_MON,TAX,TAXFREE,CRPT_TYPE,MONTH_TAG,VOID_LST) Values ("
                     strSql = strSql & " " & tempJ & ",   "
                     strSql = strSql & " '" & tempNo1 & "-" & Mid(tempB1, 8, 3) & "',   "
@@ -260,7 +260,7 @@ VOID_NO:
                     strSql = strSql & " '" & CStr(totalno) & "',   "
                     strSql = strSql & " '2',   "
                     strSql = strSql & " '" & strTmp_YEAR & "/" & strTmp_MONTH & "',   "
-                    strSql = strSql & " '" & Mid(tempA1, (tempG1 * 40) + 1, 40) & "'  "
+                    strSql = strSql & " '" & Mid(tempA1, ((tempG1 - 1) * 40) + 1, 40) & "'  "
                     strSql = strSql & " )   "
                     Call Main_Form.fOraCon.INSERT_SQL_Execute(strSql)
                 Next
@@ -353,7 +353,7 @@ NNNEXT:
 
             strSql = "SELECT * FROM TRAN_MAS "
             strSql = strSql & " WHERE  RCPT_NUMBER >'0000000000'   "
-            strSql = strSql & " and END_TIME between " & tempJ & " and " & tempK & "   "
+            strSql = strSql & " and END_TIME >= " & tempJ & " and END_TIME < " & tempK & "   "
             strSql = strSql & " and PRINT_RCPT='" & Format(Val(mon_nType), "0") & "'"
             strSql = strSql & " ORDER BY RCPT_NUMBER"
 
@@ -371,6 +371,7 @@ NNNEXT:
                     ' number of the new block.
                     If tempNo1 = "" Then
                         tempNo1 = MainDataSet.Tables(0).Rows(tempD).Item("RCPT_NUMBER")
+                        GoTo TURNXX
                     End If
 
                     '相同 就掠過
@@ -554,7 +555,7 @@ VOID_NO:
 
             strSql = "SELECT * FROM TRAN_MAS "
             strSql = strSql & " WHERE  RCPT_NUMBER >'0000000000'   "
-            strSql = strSql & " and END_TIME between " & tempJ & " and " & tempK & "   "
+            strSql = strSql & " and END_TIME >= " & tempJ & " and END_TIME < " & tempK & "   "
             strSql = strSql & " and PRINT_RCPT='" & Format(Val(mon_nType), "0") & "'"
             strSql = strSql & " ORDER BY RCPT_NUMBER"
 
@@ -646,8 +647,8 @@ VOID_NO:
     End Sub
 
     ''' <summary>
-    ''' Writes MONTH_RPT4 rows only when a receipt's last three digits are 000, 250, 500 or 750.
-    ''' There is no close at a gap or at the day's last receipt.
+    ''' Writes a MONTH_RPT4 row when a receipt's last three digits are 000, 250, 500 or 750, and
+    ''' at the day's last receipt. There is no close at a gap.
     ''' </summary>
     Public Sub Month_Rpt4_F_CRY()
 
@@ -714,7 +715,7 @@ VOID_NO:
 
             strSql = "SELECT * FROM TRAN_MAS "
             strSql = strSql & " WHERE  RCPT_NUMBER >'0000000000'   "
-            strSql = strSql & " and END_TIME between " & tempJ & " and " & tempK & "   "
+            strSql = strSql & " and END_TIME >= " & tempJ & " and END_TIME < " & tempK & "   "
             strSql = strSql & " and PRINT_RCPT='" & Format(Val(mon_nType), "0") & "'"
             strSql = strSql & " ORDER BY RCPT_NUMBER"
 
@@ -762,8 +763,9 @@ VOID_NO:
                     tempNoX = Mid(MainDataSet.Tables(0).Rows(tempD).Item("RCPT_NUMBER"), 1, 2) & Format(Val(Mid(MainDataSet.Tables(0).Rows(tempD).Item("RCPT_NUMBER"), 3, 8)) + 1, "00000000")
 
 
-                    ' The boundary receipt is included in the block it closes.
-                    If Mid(tempB1, 8, 3) = "000" Or Mid(tempB1, 8, 3) = "250" Or Mid(tempB1, 8, 3) = "500" Or Mid(tempB1, 8, 3) = "750" Then
+                    ' The boundary receipt is included in the block it closes; the day's last receipt
+                    ' closes the day's last block.
+                    If Mid(tempB1, 8, 3) = "000" Or Mid(tempB1, 8, 3) = "250" Or Mid(tempB1, 8, 3) = "500" Or Mid(tempB1, 8, 3) = "750" Or tempD = (MainDataSet.Tables(0).Rows.Count - 1) Then
                         strSql = "Insert Into MONTH_RPT4 (REC_DATE,NUMBER_NO,TOTAL,Sale_MON,TAX,TAXFREE,CRPT_TYPE,MONTH_TAG,ORDER_NO) Values ("
                         strSql = strSql & "" & tempJ & ",   "
                         strSql = strSql & " '" & tempNo1 & "-" & Mid(tempB1, 8, 3) & "',   "
@@ -777,7 +779,7 @@ VOID_NO:
                         strSql = strSql & " )   "
                         Call Main_Form.fOraCon.INSERT_SQL_Execute(strSql)
 
-                        tempNo1 = CStr(MainDataSet.Tables(0).Rows(0).Item("RCPT_NUMBER"))
+                        If tempD < MainDataSet.Tables(0).Rows.Count - 1 Then tempNo1 = CStr(MainDataSet.Tables(0).Rows(tempD + 1).Item("RCPT_NUMBER"))
                         tempB1 = ""
                         totNum1 = 0
                         segNo = 0
