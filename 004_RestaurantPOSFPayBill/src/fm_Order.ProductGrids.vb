@@ -223,7 +223,11 @@ Partial Public Class fm_Order
             iStr = "update PRD_MAS set SELL_OUT = '" & aa & "' " & "where PRD_ID = '" & Get_Dsc("PRD_ID", "PRD_MAS", "PRD_CH_NAME", dgv_PrdName.CurrentRow.Cells(e.ColumnIndex).Value) & "' "
             Main_Form.fOraCon.UPDATE_SQL_Execute(iStr)
             btn_SellOut.ForeColor = Color.DarkGreen
-            Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value))
+            If dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value = "餐飲招待" Then
+                Show_PRD_Name_Shadow(dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value)
+            Else
+                Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", dgv_PrdClass.CurrentRow.Cells(dgv_PrdClass.CurrentCell.ColumnIndex).Value))
+            End If
             Exit Sub
         End If
         If IsDBNull(dgv_PrdName.CurrentRow.Cells(e.ColumnIndex).Value) = False Then
