@@ -121,11 +121,16 @@ Public Class fm_08_001_ImmediateShift
                 eminute = eminute + 30
                 sminute = eminute - 60
 
-                If eminute > nowminute And nowminute > sminute Then
+                ' A window that crosses midnight is matched a day later or earlier, and the key
+                ' then takes the date the shift ends on.
+                Dim dayOffset As Integer = 0
+                If eminute > nowminute + 1440 And nowminute + 1440 > sminute Then dayOffset = -1
+                If eminute > nowminute - 1440 And nowminute - 1440 > sminute Then dayOffset = 1
+                If (eminute > nowminute And nowminute > sminute) Or dayOffset <> 0 Then
                     Me.lbl_nowshift.Text = shift_name(i) & "  " & ShiftBeginTime(i) & "~" & ShiftEndTime(i)
                     ' Key format is the date as yyyyMMdd, an underscore, then the shift index;
                     ' shift 10 ends in "_10".
-                    shiftbuffer = Format(Me.dtp_shifttime.Value, "yyyyMMdd") + "_" & i
+                    shiftbuffer = Format(Me.dtp_shifttime.Value.AddDays(dayOffset), "yyyyMMdd") + "_" & i
                     Exit For
                 End If
             Else
@@ -142,7 +147,7 @@ Public Class fm_08_001_ImmediateShift
 
                 ' In chosen-shift mode a matching shift is only preselected; the user can still
                 ' pick another.
-                If eminute > nowminute And nowminute > sminute Then
+                If (eminute > nowminute And nowminute > sminute) Or (eminute > nowminute + 1440 And nowminute + 1440 > sminute) Or (eminute > nowminute - 1440 And nowminute - 1440 > sminute) Then
                     If i = 1 Then
                         Me.rdb_Shift1.Checked = True
                         Exit For
@@ -431,6 +436,11 @@ Public Class fm_08_001_ImmediateShift
                     shiftbuffer = Format(Me.dtp_shifttime.Value, "yyyyMMdd") + "_9"
                 ElseIf Me.rdb_Shift10.Checked = True Then
                     shiftbuffer = Format(Me.dtp_shifttime.Value, "yyyyMMdd") + "_10"
+                End If
+                If shiftbuffer = "" Then
+                    Message_Form = New fm_Message(0, "請選擇班別!!!", 0)
+                    Message_Form.ShowDialog()
+                    Exit Sub
                 End If
 
 
