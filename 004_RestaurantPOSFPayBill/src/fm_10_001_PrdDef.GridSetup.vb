@@ -109,7 +109,6 @@ Partial Public Class fm_10_001_PrdDef
                 Fun_ClickPrdNameList()
             Else
                 fm_SuperKeyBoard.Fun_PopupMessage("請點選「新增」鍵來新增該餐別餐點!")
-                Exit Sub
             End If
         End If
 
