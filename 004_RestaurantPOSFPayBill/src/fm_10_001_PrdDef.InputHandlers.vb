@@ -124,7 +124,7 @@ Partial Public Class fm_10_001_PrdDef
                 ' 1 = 1.
                 Dim temp_columnindex As Integer = Val(Mid(lbl_FunMapNo2.Text, 3, 2)) - 1
                 Dim temp_rowindex As Integer = Val(Mid(lbl_FunMapNo2.Text, 1, 2)) - 1
-                dgv_PrdName(temp_columnindex, temp_rowindex).Selected = True
+                dgv_PrdName.CurrentCell = dgv_PrdName(temp_columnindex, temp_rowindex)
                 ' Scrolls so the reselected row is the first visible row.
                 dgv_PrdName.FirstDisplayedScrollingRowIndex = temp_rowindex
             End If
@@ -135,7 +135,7 @@ Partial Public Class fm_10_001_PrdDef
             Fun_ClickPrdNameList()
         Catch ex As Exception
             ' Undoes the update and shows the exception text, so staff can pass it on.
-            tra.Rollback()
+            If tra.Connection IsNot Nothing Then tra.Rollback()
             Dim fm2 As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             fm2.ShowDialog()
         End Try
@@ -464,6 +464,10 @@ Partial Public Class fm_10_001_PrdDef
         rdi_Edit_FreeFlagDisable.Checked = False
         rdi_Edit_FORCE_FLAVOR.Checked = False
         rdi_Edit_NonFORCE_FLAVOR.Checked = False
+        rdi_Edit_CHK_CUR_QTY.Checked = False
+        rdi_Edit_NonCHK_CUR_QTY.Checked = False
+        rdi_Edit_PrtPrompt.Checked = False
+        rdi_Edit_NonPrtPrompt.Checked = False
 
     End Sub
 
@@ -490,6 +494,10 @@ Partial Public Class fm_10_001_PrdDef
         rdi_Add_FreeFlagDisable.Checked = False
         rdi_Add_FORCE_FLAVOR.Checked = False
         rdi_Add_NonFORCE_FLAVOR.Checked = False
+        rdi_Add_CHK_CUR_QTY.Checked = False
+        rdi_Add_NonCHK_CUR_QTY.Checked = False
+        rdi_Add_PrtPrompt.Checked = False
+        rdi_Add_NonPrtPrompt.Checked = False
 
     End Sub
 
@@ -555,7 +563,7 @@ Partial Public Class fm_10_001_PrdDef
         ' an empty filter instead of selecting a flavour.
         If e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0 Then
             ' Empty cells in the grid are ignored, so clicking a blank slot changes nothing.
-            If Not IsDBNull(dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value) And dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value <> "" Then
+            If Not IsDBNull(dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value) AndAlso dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value <> "" Then
                 ' The ID and amount are looked up in FLAVOR_ID_DEF by description.
                 FFLAVOR_ID = Get_Dsc("FLAVOR_ID", "FLAVOR_ID_DEF", "DESCPT",
                                      dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value)

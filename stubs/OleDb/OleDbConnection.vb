@@ -39,19 +39,29 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function BeginTransaction() As OleDbTransaction
-            Return New OleDbTransaction With {.Inner = Inner.BeginTransaction(IsolationLevel.ReadCommitted)}
+            Return New OleDbTransaction With {.Inner = Inner.BeginTransaction(IsolationLevel.ReadCommitted), .Owner = Me}
         End Function
     End Class
 
     Public Class OleDbTransaction
         Friend Inner As MySqlTransaction
+        Friend Owner As OleDbConnection
+
+        ''' <summary>The connection, or Nothing once the transaction is committed or rolled back.</summary>
+        Public ReadOnly Property Connection As OleDbConnection
+            Get
+                Return Owner
+            End Get
+        End Property
 
         Public Sub Commit()
             Inner.Commit()
+            Owner = Nothing
         End Sub
 
         Public Sub Rollback()
             Inner.Rollback()
+            Owner = Nothing
         End Sub
     End Class
 
