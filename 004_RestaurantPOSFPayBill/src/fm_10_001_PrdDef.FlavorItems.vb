@@ -88,7 +88,7 @@ Partial Public Class fm_10_001_PrdDef
     Private Sub btn_SetDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_SetDefault.Click
         ' Mono's grid, unlike .NET's, makes no row current when it is filled again; the code reads CurrentRow.
         If dgv_FlavorItem.CurrentCell Is Nothing AndAlso dgv_FlavorItem.RowCount > 0 Then dgv_FlavorItem.CurrentCell = dgv_FlavorItem(0, 0)
-        If dgv_FlavorItem.CurrentRow.Index >= 0 Then
+        If dgv_FlavorItem.CurrentRow IsNot Nothing AndAlso dgv_FlavorItem.CurrentRow.Index >= 0 Then
             If Not IsDBNull(dgv_FlavorItem.CurrentRow.Cells(dgv_FlavorItem.CurrentCell.ColumnIndex).Value) Then
                 If dgv_FlavorItem.CurrentRow.Cells(dgv_FlavorItem.CurrentCell.ColumnIndex).Value <> "" Then
                     ' Clearing the group's current default before setting the new one keeps at
