@@ -151,6 +151,9 @@ Partial Public Class fm_10_001_PrdDef
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing AndAlso cellBackImage1 IsNot Nothing Then
+            cellBackImage1.Dispose()
+        End If
         ' Call the base class every time, on both paths, so the window handle and the child
         ' controls are released.
         MyBase.Dispose(disposing)

@@ -8,6 +8,9 @@ Partial Class fm_12_001_PrescriptionDef
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing AndAlso cellBackImage1 IsNot Nothing Then
+            cellBackImage1.Dispose()
+        End If
         MyBase.Dispose(disposing)
     End Sub
 

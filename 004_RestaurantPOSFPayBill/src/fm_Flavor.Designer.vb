@@ -9,6 +9,9 @@ Partial Class fm_Flavor
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing AndAlso cellBackImage1 IsNot Nothing Then
+                cellBackImage1.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
