@@ -281,6 +281,8 @@ Partial Public Class fm_10_004_PrdClass_Def
             End If
 
         Else
+            btn_Upload2.Visible = False
+            btn_Download2.Visible = False
             ' An empty class gets a message only when a class name is set. Exiting here skips
             ' qtr.Clear.
             If FPRD_CLASS_NAME <> "" Then
@@ -460,7 +462,9 @@ Partial Public Class fm_10_004_PrdClass_Def
             qtr.Clear()
 
         Catch ex As Exception
-            Otr.Rollback()
+            If Otr.Connection IsNot Nothing Then
+                Otr.Rollback()
+            End If
             Dim fm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             fm.ShowDialog()
         End Try
@@ -571,7 +575,9 @@ Partial Public Class fm_10_004_PrdClass_Def
                 Fun_ClickPrdClassList()
 
             Catch ex As Exception
-                Otr.Rollback()
+                If Otr.Connection IsNot Nothing Then
+                    Otr.Rollback()
+                End If
                 Dim fm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                 fm.ShowDialog()
             End Try
