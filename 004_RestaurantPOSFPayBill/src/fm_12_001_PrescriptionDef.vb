@@ -375,7 +375,9 @@ Public Class fm_12_001_PrescriptionDef
         btn_ItemEdit.Enabled = True
         btn_ItemDelete.Enabled = True
         ' Restores the preview to the current group's colour after a swatch or Insert changed it.
-        lbl_FlavorGroupColor.BackColor = Color.FromArgb(FFCOLOR)
+        If FFCOLOR <> "" Then
+            lbl_FlavorGroupColor.BackColor = Color.FromArgb(FFCOLOR)
+        End If
     End Sub
 #Region "FavorGroup"
     Private Sub btn_GroupInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_GroupInsert.Click
@@ -424,6 +426,7 @@ Public Class fm_12_001_PrescriptionDef
         End If
         Dim k As Integer
         Dim l As Integer
+        Dim committed As Boolean = False
         ' The transaction opens before FFLAVOR_CLASS is checked, so the empty-class path must roll
         ' back before leaving.
         Dim tran As System.Data.OleDb.OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
@@ -451,6 +454,7 @@ Public Class fm_12_001_PrescriptionDef
             "Where  FLAVOR_CLASS = '" & SqlStr(FFLAVOR_CLASS) & "'"
             Main_Form.fOraCon.UPDATE_SQL_TExecute(LtSQL, tran)
             tran.Commit()
+            committed = True
             ShowFlavorGroup()
             If dgv_FlavorGroup.RowCount > 0 Then
                 ' lbl_FunMapNo holds the clicked cell as 1-based "RRCC", so "0103" is row 0,
@@ -461,14 +465,16 @@ Public Class fm_12_001_PrescriptionDef
 
                 ' Reselects the edited cell after the grid is rebuilt and scrolls back to the page
                 ' that was showing.
-                dgv_FlavorGroup(k, l).Selected = True
+                dgv_FlavorGroup.CurrentCell = dgv_FlavorGroup(k, l)
                 dgv_FlavorGroup.FirstDisplayedScrollingRowIndex = temp_nowindex_Class
             End If
             fm_SuperKeyBoard.Fun_PopupMessage("修改 調味群組：「" & Trim(txt_GroupName.Text) & "」 成功!")
             GSDS1.Clear()
             Fun_ClickFlavorGroupList()
         Catch ex As Exception
-            tran.Rollback()
+            If Not committed Then
+                tran.Rollback()
+            End If
             Dim fm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             fm.ShowDialog()
         End Try
@@ -515,7 +521,7 @@ Public Class fm_12_001_PrescriptionDef
                     Exit Sub
                 End If
             Catch ex As Exception
-                tran.Rollback()
+                If tran.Connection IsNot Nothing Then tran.Rollback()
                 Dim fmm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                 fmm.ShowDialog()
             End Try
@@ -557,15 +563,16 @@ Public Class fm_12_001_PrescriptionDef
             fmm.ShowDialog()
             Exit Sub
         End If
-        ' The price box is reset to 0 here and its text is written as DIF_MON below, so every edit
-        ' stores a price of 0.
-        txt_FlavorItemDifMon.Text = "0"
+        ' An empty price box is set to 0 here, and its text is written as DIF_MON below.
+        If Trim(txt_FlavorItemDifMon.Text) = "" Then
+            txt_FlavorItemDifMon.Text = "0"
+        End If
         ' The name lookup spans all classes. A name held by an item with a different FLAVOR_ID in
-        ' any group stops the edit.
+        ' the same group stops the edit.
         LtSQL = "Select * From FLAVOR_ID_DEF Where DESCPT='" & SqlStr(Trim(txt_ItemName.Text)) & "'"
         Main_Form.fOraCon.SELECT_SQL_Execute(GSDS1, LtSQL)
         If GSDS1.Tables(0).Rows.Count > 0 Then
-            If GSDS1.Tables(0).Rows(0)("FLAVOR_ID").ToString <> FFLAVOR_ID Then
+            If GSDS1.Tables(0).Select("FLAVOR_CLASS='" & SqlStr(FFLAVOR_CLASS) & "' and FLAVOR_ID<>'" & SqlStr(FFLAVOR_ID) & "'").Length > 0 Then
                 Dim fm As New fm_Message(0, "調味種類名稱：" & Trim(txt_ItemName.Text) & " 資料已存在!!無法修改！請確認!!!", 0)
                 fm.Size = New Size(400, 150)
                 fm.lbl_Msg.Size = New Size(340, 90)
@@ -731,9 +738,9 @@ Public Class fm_12_001_PrescriptionDef
         Dim fstr As String
         If e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0 Then
             If IsDBNull(dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value) = False Then
-                ' Items are looked up by name alone, across all classes.
-                FFLAVOR_ID = Get_Dsc("FLAVOR_ID", "FLAVOR_ID_DEF", "DESCPT", dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value)
-                FFLAVOR_MON = Get_Dsc("DIF_MON", "FLAVOR_ID_DEF", "DESCPT", dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value)
+                ' Items are looked up by name within the current class.
+                FFLAVOR_ID = Get_Dsc1("FLAVOR_ID", "FLAVOR_ID_DEF", "FLAVOR_CLASS", FFLAVOR_CLASS, "DESCPT", dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value)
+                FFLAVOR_MON = Get_Dsc1("DIF_MON", "FLAVOR_ID_DEF", "FLAVOR_CLASS", FFLAVOR_CLASS, "DESCPT", dgv_FlavorItem.CurrentRow.Cells(e.ColumnIndex).Value)
                 ix = e.RowIndex + 1
                 iy = e.ColumnIndex + 1
                 fstr = Format(ix, "00") & Format(iy, "00")
