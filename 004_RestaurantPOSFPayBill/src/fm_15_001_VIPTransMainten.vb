@@ -251,6 +251,7 @@ Public Class fm_15_001_VIPTransMainten
             ' Both reads and both writes share one transaction, so the new VIP_TRANS row and the
             ' VIP_DATA balance commit or roll back together.
             Dim tran As OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
+            Dim bCommitted As Boolean = False
             Try
                 ' SER_NO is numbered per card over manual rows only; with a highest manual number
                 ' of 4 the new row gets 5, and the first one gets 1.
@@ -294,6 +295,7 @@ Public Class fm_15_001_VIPTransMainten
                 Main_Form.fOraCon.INSERT_SQL_TExecute(strSQL, tran)
 
                 tran.Commit()
+                bCommitted = True
 
                 fm_TrueKeyboard.Close()
 
@@ -311,9 +313,9 @@ Public Class fm_15_001_VIPTransMainten
                 Call gdv_VipTrans_Refresh()
 
             Catch ex As Exception
-                ' The insert and the update are both undone, leaving the panel open with the
-                ' entered values.
-                tran.Rollback()
+                ' Before the commit, the insert and the update are both undone, leaving the panel
+                ' open with the entered values.
+                If Not bCommitted Then tran.Rollback()
                 '傳回錯誤顯示顯示回到輸入畫面
                 fm = New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                 fm.ShowDialog()
@@ -372,6 +374,8 @@ Public Class fm_15_001_VIPTransMainten
         '不顯示報表，直接印表
         oRpt.PrintToPrinter(1, False, 0, 0)
 
+        oRpt.Close()
+        oRpt.Dispose()
         myDS = Nothing
 
     End Sub
