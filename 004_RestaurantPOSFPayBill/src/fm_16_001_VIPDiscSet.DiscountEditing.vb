@@ -370,7 +370,7 @@ Partial Public Class fm_16_001_VIPDiscSet
         ElseIf (temp_nowindex_TableList + temp_TableCount >= temp_TableList_quonum) Then
             ' This jumps to the first row of the last full page. For example, 25 rows with a page
             ' of 10 gives (24 \ 10) * 10 = 20.
-            Me.grd_PrdIdDisc.FirstDisplayedScrollingRowIndex = (temp_TableList_quonum - 1) \ temp_TableCount * temp_TableCount
+            Me.grd_PrdIdDisc.FirstDisplayedScrollingRowIndex = ((temp_TableList_quonum - 1) \ temp_TableCount) * temp_TableCount
         End If
 
     End Sub
@@ -398,7 +398,7 @@ Partial Public Class fm_16_001_VIPDiscSet
             temp_nowindex_TableList2 = temp_nowindex_TableList2 + temp_TableCount2
             Me.grd_PrdClassDisc.FirstDisplayedScrollingRowIndex = temp_nowindex_TableList2
         ElseIf (temp_nowindex_TableList2 + temp_TableCount2 >= temp_TableList_quonum2) Then
-            Me.grd_PrdClassDisc.FirstDisplayedScrollingRowIndex = (temp_TableList_quonum2 - 1) \ temp_TableCount2 * temp_TableCount2
+            Me.grd_PrdClassDisc.FirstDisplayedScrollingRowIndex = ((temp_TableList_quonum2 - 1) \ temp_TableCount2) * temp_TableCount2
         End If
     End Sub
 

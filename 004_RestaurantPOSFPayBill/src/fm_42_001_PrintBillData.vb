@@ -257,7 +257,7 @@ Public Class fm_42_001_PrintBillData
         ElseIf temp_nowindex_MasList + temp_MasCount >= temp_MasList_quonum Then
             ' When no full page remains, scroll to the first row of the last page. With 20 rows
             ' and 8 per page, (20 - 1) \ 8 * 8 = 16.
-            dgv_TrkMasList.FirstDisplayedScrollingRowIndex = (temp_MasList_quonum - 1) \ temp_MasCount * temp_MasCount
+            dgv_TrkMasList.FirstDisplayedScrollingRowIndex = ((temp_MasList_quonum - 1) \ temp_MasCount) * temp_MasCount
         End If
     End Sub
 
@@ -280,7 +280,7 @@ Public Class fm_42_001_PrintBillData
         ElseIf temp_nowindex_DetList + temp_DetCount >= temp_DetList_quonum Then
             ' Same last-page rule for the dish list: 40 rows at 15 per page start the last page at
             ' row 30.
-            dgv_TrkDetList.FirstDisplayedScrollingRowIndex = (temp_DetList_quonum - 1) \ temp_DetCount * temp_DetCount
+            dgv_TrkDetList.FirstDisplayedScrollingRowIndex = ((temp_DetList_quonum - 1) \ temp_DetCount) * temp_DetCount
         End If
     End Sub
 
