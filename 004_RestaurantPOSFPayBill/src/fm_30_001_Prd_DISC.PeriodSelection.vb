@@ -158,7 +158,7 @@ Partial Public Class fm_30_001_Prd_DISC
         ' not, so at hour 8 it reads "9:00:00" until an hour or minute button rewrites it as
         ' HH:mm:ss.
         lbl_DayS.Text = Format(Int(Now.Hour), "00") & ":00" & ":00"
-        lbl_DayE.Text = (Now.Hour + 1).ToString & ":00" & ":00"
+        lbl_DayE.Text = ((Now.Hour + 1) Mod 24).ToString & ":00" & ":00"
         pnl_DiscPrice.Visible = True
         moc_DateS.Visible = False
         moc_DateE.Visible = False
