@@ -103,8 +103,8 @@ Partial Public Class fm_30_001_Prd_DISC
                 End If
                 If iChk1 = False Then
                     dgv_MealList.Rows.RemoveAt(iCur)
-                    iCur = iCur - 1
                     iCnt = iCnt - 1
+                    Continue Do
                 End If
             End If
 
@@ -338,7 +338,9 @@ Partial Public Class fm_30_001_Prd_DISC
             trans.Commit()
             dgv_PrdName_SelectionChanged(sender, e)
         Catch Ex
-            trans.Rollback()
+            If trans.Connection IsNot Nothing Then trans.Rollback()
+            Dim fm As fm_Message = New fm_Message(2, "請連絡系統人員" & Ex.Message, 0)
+            fm.ShowDialog()
         End Try
     End Sub
 
