@@ -189,8 +189,12 @@ Partial Public Class fm_30_001_Prd_DISC
         ' Only the first table of the result set is read below.
         Main_Form.fOraCon.SELECT_SQL_Execute(W_Tab, txt_sql)
 
-        ' Old items are cleared first, so an empty result leaves the list empty.
-        Q_Line3.Clear()
+        ' The combo grid gets a fresh table of temp_count columns named "00", "01" and so on, so
+        ' an empty result leaves the list empty.
+        Dim Q_Combo As New DataTable
+        For J = 0 To temp_count - 1
+            Q_Combo.Columns.Add(Format(J, "00"))
+        Next
         If W_Tab.Tables(0).Rows.Count = 0 Then
 
         Else
@@ -201,7 +205,7 @@ Partial Public Class fm_30_001_Prd_DISC
             Dim temp_prdname_remainder As Integer = (W_Tab.Tables(0).Rows.Count - 1) Mod temp_count
 
             For i = 0 To temp_combo_quonum
-                row = Q_Line3.NewRow()
+                row = Q_Combo.NewRow()
                 For j = 0 To temp_count - 1
                     row(Format(j, "00")) = Get_Dsc("PRD_NAME",
                                                     "PRD_MAS",
@@ -215,9 +219,10 @@ Partial Public Class fm_30_001_Prd_DISC
                     End If
 
                 Next
-                Q_Line3.Rows.Add(row)
+                Q_Combo.Rows.Add(row)
             Next
         End If
+        dgv_ComboData.DataSource = Q_Combo
         W_Tab = Nothing
     End Sub
     '=======================================================================================
