@@ -58,9 +58,9 @@ Public Class fm_31_001_StoreContact
 
             Next
 
-            ' These lines replace the visibility set from the privileges. When a row exists, only
-            ' the save button shows, whatever pbInsert and pbEdit say.
-            btn_OK.Visible = True
+            ' When a row exists, the add button is hidden and the save button shows only when
+            ' pbEdit allows it.
+            btn_OK.Visible = pbEdit
             btn_Insert.Visible = False
 
             txt_StoreName.Focus()
@@ -71,7 +71,7 @@ Public Class fm_31_001_StoreContact
             Call CleanInfo()
 
             btn_OK.Visible = False
-            btn_Insert.Visible = True
+            btn_Insert.Visible = pbInsert
 
         End If
 
@@ -123,9 +123,8 @@ Public Class fm_31_001_StoreContact
         ' characters.
         If Trim(txt_RcptID.Text) <> "" Then
 
-            ' IsNumeric accepts more than plain digits, such as "-12" or "1.5E3", so a value can
-            ' pass here and still not be all digits.
-            If IsNumeric(Trim(txt_RcptID.Text)) = False Then
+            ' Only plain digits pass here; text such as "-12" or "1.5E3" is refused.
+            If Trim(txt_RcptID.Text) Like "*[!0-9]*" Then
 
                 Dim msg As New fm_Message(0, "統一編號請輸入數字!!!", 0)
                 msg.ShowDialog()
@@ -137,7 +136,7 @@ Public Class fm_31_001_StoreContact
 
         If Trim(txt_TaxNo.Text) <> "" Then
 
-            If IsNumeric(Trim(txt_TaxNo.Text)) = False Then
+            If Trim(txt_TaxNo.Text) Like "*[!0-9]*" Then
 
                 Dim msg As New fm_Message(0, "稅籍編號請輸入數字!!!", 0)
                 msg.ShowDialog()
@@ -230,7 +229,7 @@ Public Class fm_31_001_StoreContact
 
         If Trim(txt_RcptID.Text) <> "" Then
 
-            If IsNumeric(Trim(txt_RcptID.Text)) = False Then
+            If Trim(txt_RcptID.Text) Like "*[!0-9]*" Then
 
                 Dim msg As New fm_Message(0, "統一編號請輸入數字!!!", 0)
                 msg.ShowDialog()
@@ -252,7 +251,7 @@ Public Class fm_31_001_StoreContact
 
         If Trim(txt_TaxNo.Text) <> "" Then
 
-            If IsNumeric(Trim(txt_TaxNo.Text)) = False Then
+            If Trim(txt_TaxNo.Text) Like "*[!0-9]*" Then
 
                 Dim msg As New fm_Message(0, "稅籍編號請輸入數字!!!", 0)
                 msg.ShowDialog()
