@@ -50,8 +50,8 @@ Public Class fm_34_001_StoreControl
         ' The keypad writes to the search box until a quantity box gets focus.
         temp_btn = txt_Info
         ' Pages hold 14 rows. With 30 rows and index 14, the label reads page 14 \ 14 + 1 = 2 of
-        ' 30 \ 14 + 1 = 3.
-        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & temp_PrdStoreList_quonum \ 14 + 1 & " ]頁"
+        ' (30 - 1) \ 14 + 1 = 3.
+        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & (temp_PrdStoreList_quonum - 1) \ 14 + 1 & " ]頁"
 
         ' Without edit rights for this function code, the update button is hidden.
         Get_Priv("P1-12-01", pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail)
@@ -372,9 +372,11 @@ Public Class fm_34_001_StoreControl
             grd_View1.FirstDisplayedScrollingRowIndex = temp_nowindex_PrdStoreList
         ElseIf (temp_nowindex_PrdStoreList - 14) <= 0 Then
             temp_nowindex_PrdStoreList = 0
-            grd_View1.FirstDisplayedScrollingRowIndex = 0
+            If grd_View1.RowCount > 0 Then
+                grd_View1.FirstDisplayedScrollingRowIndex = 0
+            End If
         End If
-        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & temp_PrdStoreList_quonum \ 14 + 1 & " ]頁"
+        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & (temp_PrdStoreList_quonum - 1) \ 14 + 1 & " ]頁"
     End Sub
 
     '下一頁
@@ -385,9 +387,11 @@ Public Class fm_34_001_StoreControl
         ElseIf (temp_nowindex_PrdStoreList + 14) >= temp_PrdStoreList_quonum Then
             ' With 30 rows this scrolls to (29 \ 14) * 14 = 28, the first row of the last page.
             ' temp_nowindex_PrdStoreList is left unchanged here.
-            grd_View1.FirstDisplayedScrollingRowIndex = ((temp_PrdStoreList_quonum - 1) \ 14) * 14
+            If grd_View1.RowCount > 0 Then
+                grd_View1.FirstDisplayedScrollingRowIndex = ((temp_PrdStoreList_quonum - 1) \ 14) * 14
+            End If
         End If
-        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & temp_PrdStoreList_quonum \ 14 + 1 & " ]頁"
+        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & (temp_PrdStoreList_quonum - 1) \ 14 + 1 & " ]頁"
     End Sub
 
     Private Sub grd_View1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles grd_View1.CellFormatting
@@ -475,7 +479,7 @@ Public Class fm_34_001_StoreControl
         ' the reload.
         Call Fun_ClickPrdStoreList()
 
-        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & temp_PrdStoreList_quonum \ 14 + 1 & " ]頁"
+        GroupBox1.Text = "<產品列表>    目前在第[ " & temp_nowindex_PrdStoreList \ 14 + 1 & " ]頁/共[ " & (temp_PrdStoreList_quonum - 1) \ 14 + 1 & " ]頁"
 
     End Sub
 
