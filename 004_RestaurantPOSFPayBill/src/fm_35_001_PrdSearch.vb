@@ -143,6 +143,7 @@ Public Class fm_35_001_PrdSearch
                 ds_SearchProductClass.Clear()
             End If
         Else
+            cmb_PrdClass.Items.Clear()
             strSQL = "Select PRD_CLASS,CLASS_DESC From PRD_CLASS_DEF Order By PRD_CLASS"
             Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchProductClass, strSQL)
             If ds_SearchProductClass.Tables(0).Rows.Count > 0 Then
@@ -151,6 +152,7 @@ Public Class fm_35_001_PrdSearch
                 Next
             End If
             ds_SearchProductClass.Clear()
+            cmb_PrdID.Items.Clear()
             strSQL = "Select PRD_ID From PRD_MAS Order By PRD_ID "
             Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchProductClass, strSQL)
             If ds_SearchProductClass.Tables(0).Rows.Count > 0 Then
@@ -159,6 +161,7 @@ Public Class fm_35_001_PrdSearch
                 Next
             End If
             ds_SearchProductClass.Clear()
+            cmb_PrdName.Items.Clear()
             strSQL = "Select PRD_NAME From PRD_MAS Order By PRD_MAS.PRD_ID "
             Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchProductClass, strSQL)
             If ds_SearchProductClass.Tables(0).Rows.Count > 0 Then
@@ -205,6 +208,7 @@ Public Class fm_35_001_PrdSearch
                 ds_SearchProductClass.Clear()
             End If
         Else
+            cmb_PrdClass.Items.Clear()
             strSQL = "Select PRD_CLASS,CLASS_DESC From PRD_CLASS_DEF Order By PRD_CLASS"
             Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchProductClass, strSQL)
             If ds_SearchProductClass.Tables(0).Rows.Count > 0 Then
@@ -213,6 +217,7 @@ Public Class fm_35_001_PrdSearch
                 Next
             End If
             ds_SearchProductClass.Clear()
+            cmb_PrdID.Items.Clear()
             strSQL = "Select PRD_ID From PRD_MAS Order By PRD_ID "
             Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchProductClass, strSQL)
             If ds_SearchProductClass.Tables(0).Rows.Count > 0 Then
@@ -221,6 +226,7 @@ Public Class fm_35_001_PrdSearch
                 Next
             End If
             ds_SearchProductClass.Clear()
+            cmb_PrdName.Items.Clear()
             strSQL = "Select PRD_NAME From PRD_MAS Order By PRD_MAS.PRD_ID "
             Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchProductClass, strSQL)
             If ds_SearchProductClass.Tables(0).Rows.Count > 0 Then
@@ -296,6 +302,7 @@ Public Class fm_35_001_PrdSearch
         ' The count is kept for the Next button. An empty result still binds the grid, clearing
         ' old rows before the message appears.
         temp_PrdList_quonum = ds_SearchPrdInfo.Tables(0).Rows.Count
+        temp_nowindex_PrdList = 0
         If (ds_SearchPrdInfo.Tables(0).Rows.Count = 0) Then
             Dim frm_Msg As New fm_Message(0, "找不到查詢條件的資料，請確認查詢條件是否有誤!!!", 0)
             frm_Msg.Size = New Size(400, 150)
@@ -324,7 +331,7 @@ Public Class fm_35_001_PrdSearch
         If (temp_nowindex_PrdList - 11 > 0) Then
             temp_nowindex_PrdList = temp_nowindex_PrdList - 11
             grd_PrdInfo.FirstDisplayedScrollingRowIndex = temp_nowindex_PrdList
-        ElseIf (temp_nowindex_PrdList - 11 <= 0) Then
+        ElseIf (temp_nowindex_PrdList - 11 <= 0 And temp_PrdList_quonum > 0) Then
             temp_nowindex_PrdList = 0
             grd_PrdInfo.FirstDisplayedScrollingRowIndex = 0
         End If
@@ -335,7 +342,7 @@ Public Class fm_35_001_PrdSearch
         If (temp_nowindex_PrdList + 11 < temp_PrdList_quonum) Then
             temp_nowindex_PrdList = temp_nowindex_PrdList + 11
             grd_PrdInfo.FirstDisplayedScrollingRowIndex = temp_nowindex_PrdList
-        ElseIf (temp_nowindex_PrdList + 1 >= temp_PrdList_quonum) Then
+        ElseIf (temp_nowindex_PrdList + 1 >= temp_PrdList_quonum And temp_PrdList_quonum > 0) Then
             ' (temp_PrdList_quonum \ 11) * 11 is the start of the last block of 11 rows. For 25
             ' rows it is 22.
             grd_PrdInfo.FirstDisplayedScrollingRowIndex = (temp_PrdList_quonum \ 11) * 11
@@ -364,6 +371,8 @@ Public Class fm_35_001_PrdSearch
                & " where a.PRD_ID=c.PRD_ID and b.PRD_CLASS=c.PRD_CLASS and 1=2 "
         Main_Form.fOraCon.SELECT_SQL_Execute(ds_SearchPrdInfo, strSQL) '查詢數據
         grd_PrdInfo.DataSource = ds_SearchPrdInfo.Tables(0)
+        temp_PrdList_quonum = 0
+        temp_nowindex_PrdList = 0
     End Sub
 
     ''' <summary>
