@@ -122,6 +122,7 @@ Public Class fm_36_002_ShiftRpt1
         Dim ticket_mon As Integer = 0
         Dim credit_cd_mon As Integer = 0
         Dim exceed_ticket As Integer = 0
+        Dim bill_disc_mon As Integer = 0
         Dim actual_mon As Integer = 0
         Dim income As Integer = 0
         Dim balance As Integer = 0
@@ -136,11 +137,12 @@ Public Class fm_36_002_ShiftRpt1
             credit_cd_mon = Int(Trim(grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_CREDIT_CD_MON").Value))
             exceed_ticket = Int(Trim(grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_EXCEED_TICKET").Value))
             income = Int(Trim(grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_INCOME").Value))
+            bill_disc_mon = Int(Trim(CType(grd_ShiftRpt1_2.CurrentRow.DataBoundItem, DataRowView).Item("BILL_DISC_MON")))
 
-            ' Example: TOTAL_MON 1000, VIP 100, ticket 200, card 300 and exceeded ticket 50 give
-            ' 450. With income 500 the balance is 50. Int floors each cell value, so 12.7 becomes
-            ' 12.
-            actual_mon = creditcard_mon - vip_disc_mon - ticket_mon - credit_cd_mon + exceed_ticket
+            ' Example: TOTAL_MON 1000, VIP 100, ticket 200, card 300, exceeded ticket 50 and bill
+            ' discount 20 give 430. With income 500 the balance is 70. Int floors each cell value,
+            ' so 12.7 becomes 12.
+            actual_mon = creditcard_mon - vip_disc_mon - ticket_mon - credit_cd_mon + exceed_ticket - bill_disc_mon
             balance = income - actual_mon
 
             grd_ShiftRpt1_2.CurrentRow.Cells("Rpt1_2_ACTUAL_MON").Value = actual_mon
@@ -217,7 +219,7 @@ Public Class fm_36_002_ShiftRpt1
             Dim fm_AlertMessage As New fm_Message(0, "班別：" & Assigned_Shift & "，收銀機盈虧班報表，重建完成!!!", 0)
             fm_AlertMessage.ShowDialog()
         Catch ex As Exception
-            tran.Rollback()
+            If tran.Connection IsNot Nothing Then tran.Rollback()
             Dim fm_AlertMessage As New fm_Message(2, "請連絡系統人員" + ex.Message, 0)
             fm_AlertMessage.ShowDialog()
         End Try
@@ -306,6 +308,8 @@ Public Class fm_36_002_ShiftRpt1
 
         ' This prints one copy, uncollated. Start and end page 0 print every page.
         rptdoc.PrintToPrinter(1, False, 0, 0)
+        rptdoc.Close()
+        rptdoc.Dispose()
         ds_print = Nothing
     End Sub
 End Class
