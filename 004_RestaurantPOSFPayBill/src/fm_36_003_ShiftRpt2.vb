@@ -75,7 +75,7 @@ Public Class fm_36_003_ShiftRpt2
             If Trim(e.Value.ToString) <> "" Then
                 SQLStr = "Select DESCPT From FLAVOR_ID_DEF Where FLAVOR_ID = '" & Replace(e.Value.ToString, "'", "''") & "'"
                 Main_Form.fOraCon.SELECT_SQL_Execute(ds1, SQLStr)
-                If Not IsDBNull(ds1.Tables(0).Rows(0).Item("DESCPT")) Then
+                If ds1.Tables(0).Rows.Count > 0 AndAlso Not IsDBNull(ds1.Tables(0).Rows(0).Item("DESCPT")) Then
                     e.Value = ds1.Tables(0).Rows(0).Item("DESCPT")
                 Else
                     e.Value = ""
@@ -91,7 +91,7 @@ Public Class fm_36_003_ShiftRpt2
 
             Main_Form.fOraCon.SELECT_SQL_Execute(ds1, SQLStr)
 
-            If Not IsDBNull(ds1.Tables(0).Rows(0).Item("DESCPT")) Then
+            If ds1.Tables(0).Rows.Count > 0 AndAlso Not IsDBNull(ds1.Tables(0).Rows(0).Item("DESCPT")) Then
                 e.Value = ds1.Tables(0).Rows(0).Item("DESCPT")
             Else
                 e.Value = ""
@@ -203,7 +203,8 @@ Public Class fm_36_003_ShiftRpt2
         Dim SQLStr As String = ""
 
         Dim Transaction As OleDb.OleDbTransaction
-        ' The transaction starts before the Try, so the Catch can always roll it back.
+        Dim Committed As Boolean = False
+        ' The transaction starts before the Try, so the Catch can roll it back while it is uncommitted.
         Transaction = Main_Form.fOraCon.OraCon.BeginTransaction()
 
         Try
@@ -219,6 +220,7 @@ Public Class fm_36_003_ShiftRpt2
             Create_ShiftRpt2_Data(Assigned_Shift, Transaction)
 
             Transaction.Commit()
+            Committed = True
 
             ' The grid is reloaded only after the commit, so it shows the rebuilt rows.
             Refresh_ShiftRpt_Data()
@@ -228,7 +230,7 @@ Public Class fm_36_003_ShiftRpt2
 
         Catch ex As Exception
             ' Attempt to roll back the transaction.
-            Transaction.Rollback()
+            If Not Committed Then Transaction.Rollback()
             iMsg = New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             iMsg.ShowDialog()
 
@@ -240,7 +242,7 @@ Public Class fm_36_003_ShiftRpt2
 
         Dim ds1 As New DataSet
         Dim iMsg As fm_Message
-        Dim rpt1 As New ReportDocument
+        Dim rpt1 As ReportDocument
         Dim Rpt_Name, SheetName As String
         Dim CurPrinterStr As String
 
@@ -268,6 +270,7 @@ Public Class fm_36_003_ShiftRpt2
         ' The report file path is Rpt_Pwd followed by the file name.
         Rpt_Name = Rpt_Pwd & "RPT_36_003_ShiftRpt2_RPT.rpt"
 
+        rpt1 = New ReportDocument
         rpt1.Load(Rpt_Name)
 
         ' The print data is fetched again rather than taken from the grid, so it reflects the
@@ -284,6 +287,8 @@ Public Class fm_36_003_ShiftRpt2
 
         ' Prints one uncollated copy. A start page and end page of 0 print all pages.
         rpt1.PrintToPrinter(1, False, 0, 0)
+        rpt1.Close()
+        rpt1.Dispose()
         ds1 = Nothing
 
     End Sub
