@@ -74,9 +74,8 @@ Public Class fm_36_004_ShiftRpt3
                 ' costs one query.
                 sqlstr = "Select DESCPT From FLAVOR_ID_DEF Where FLAVOR_ID = '" & Replace(Convert.ToString(e.Value), "'", "''") & "'"
                 Main_Form.fOraCon.SELECT_SQL_Execute(temp_ds, sqlstr)
-                ' Each non-blank code must have a row in FLAVOR_ID_DEF, because an empty result
-                ' throws at Rows(0).
-                If IsDBNull(temp_ds.Tables(0).Rows(0)("DESCPT")) = False Then
+                ' A code with no row in FLAVOR_ID_DEF shows blank.
+                If temp_ds.Tables(0).Rows.Count > 0 AndAlso IsDBNull(temp_ds.Tables(0).Rows(0)("DESCPT")) = False Then
                     e.Value = temp_ds.Tables(0).Rows(0)("DESCPT")
                 Else
                     e.Value = ""
@@ -88,7 +87,7 @@ Public Class fm_36_004_ShiftRpt3
         If e.ColumnIndex = 12 Then        ''TRAN_CLASS釋義
             sqlstr = "Select DESCPT From TRAN_CLASS_DEF Where TRAN_CLASS = '" & Replace(Convert.ToString(e.Value), "'", "''") & "'"
             Main_Form.fOraCon.SELECT_SQL_Execute(temp_ds, sqlstr)
-            If IsDBNull(temp_ds.Tables(0).Rows(0)("DESCPT")) = False Then
+            If temp_ds.Tables(0).Rows.Count > 0 AndAlso IsDBNull(temp_ds.Tables(0).Rows(0)("DESCPT")) = False Then
                 e.Value = temp_ds.Tables(0).Rows(0)("DESCPT")
             Else
                 e.Value = ""
@@ -167,7 +166,7 @@ Public Class fm_36_004_ShiftRpt3
             fm.ShowDialog()
 
         Catch ex As Exception
-            DbTrans.Rollback()
+            If DbTrans.Connection IsNot Nothing Then DbTrans.Rollback()
             Dim fm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             fm.ShowDialog()
         End Try
@@ -223,6 +222,8 @@ Public Class fm_36_004_ShiftRpt3
         crReportDocument.DataDefinition.ParameterFields("QueryStr").ApplyCurrentValues(pvalues)
         ' One copy, uncollated; start and end page 0 print every page.
         crReportDocument.PrintToPrinter(1, False, 0, 0)
+        crReportDocument.Close()
+        crReportDocument.Dispose()
         Crtemp_ds = Nothing
     End Sub
 End Class
