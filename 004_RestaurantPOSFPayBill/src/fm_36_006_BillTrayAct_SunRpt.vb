@@ -124,7 +124,7 @@ Public Class fm_36_006_BillTrayAct_SunRpt
                      "SUM(EXCEED_TICKET) AS EXCEED_TICKET " & _
                      "From BILL_TRAY_ACT_LOG " & _
                      " Where LOGIN_TIME > = To_Date('" & StartTime & "','yyyy/mm/dd hh24:mi:ss') " & _
-                     " And LOGIN_TIME < To_Date('" & EndTime & "','yyyy/mm/dd hh24:mi:ss') " & _
+                     " And LOGIN_TIME <= To_Date('" & EndTime & "','yyyy/mm/dd hh24:mi:ss') " & _
                      " And COUNTER_NO = " & grd_BillTrayAct1.CurrentRow.Cells("BillTrayAct_COUNTER_NO").Value & " " & _
                      " GROUP BY COUNTER_NO,SETTLE_ID ORDER BY COUNTER_NO,SETTLE_ID "
             main_form.fOraCon.SELECT_SQL_Execute(vRecordSet, strSQL)
@@ -141,40 +141,45 @@ Public Class fm_36_006_BillTrayAct_SunRpt
         Dim DefaultPtr As String = ""  '取得目前預設印表機
         Dim crParameters As CrystalDecisions.Shared.ParameterValues
 
-        crParameter = New CrystalDecisions.Shared.ParameterDiscreteValue
+        Try
+            crParameter = New CrystalDecisions.Shared.ParameterDiscreteValue
 
-        If grd_BillTrayAct1.Rows.Count = 0 Then Exit Sub
-        ' Printing needs a prior search with at least one summary row.
-        If pRCPT_BillTrayAct_SunRpt_strSQL = "" Then Exit Sub
+            If grd_BillTrayAct1.Rows.Count = 0 Then Exit Sub
+            ' Printing needs a prior search with at least one summary row.
+            If pRCPT_BillTrayAct_SunRpt_strSQL = "" Then Exit Sub
 
-        '載入印表機名稱-------
-        If Get_InstalledPrinters_Info(PrinterName, DefaultPtr) = True Then
-            fm_SuperKeyBoard.Fun_PopupMessage("目前預設印表機名稱：「" & DefaultPtr & "」")
-        Else
-            Dim eMsg As fm_Message
-            eMsg = New fm_Message(0, "查無預設印表機!!!", 0)
-            eMsg.ShowDialog()
-            Exit Sub
-        End If
+            '載入印表機名稱-------
+            If Get_InstalledPrinters_Info(PrinterName, DefaultPtr) = True Then
+                fm_SuperKeyBoard.Fun_PopupMessage("目前預設印表機名稱：「" & DefaultPtr & "」")
+            Else
+                Dim eMsg As fm_Message
+                eMsg = New fm_Message(0, "查無預設印表機!!!", 0)
+                eMsg.ShowDialog()
+                Exit Sub
+            End If
 
-        ReportFile = Rpt_Pwd & "RPT_36_006_BillTrayAct_SunRpt.rpt"
-        CrReportDocument.Load(ReportFile)
+            ReportFile = Rpt_Pwd & "RPT_36_006_BillTrayAct_SunRpt.rpt"
+            CrReportDocument.Load(ReportFile)
 
-        ' The saved query is run again at print time, so the report shows the log as it is now.
-        ' This can differ from the grid.
-        main_form.fOraCon.SELECT_SQL_Execute(vRecordSet, pRCPT_BillTrayAct_SunRpt_strSQL)
+            ' The saved query is run again at print time, so the report shows the log as it is now.
+            ' This can differ from the grid.
+            main_form.fOraCon.SELECT_SQL_Execute(vRecordSet, pRCPT_BillTrayAct_SunRpt_strSQL)
 
-        CrReportDocument.SetDataSource(vRecordSet.Tables(0))
+            CrReportDocument.SetDataSource(vRecordSet.Tables(0))
 
-        crParameter.Value = temp_QueryStr
-        crParameters = New CrystalDecisions.Shared.ParameterValues
-        crParameters.Add(crParameter)
+            crParameter.Value = temp_QueryStr
+            crParameters = New CrystalDecisions.Shared.ParameterValues
+            crParameters.Add(crParameter)
 
-        CrReportDocument.DataDefinition.ParameterFields("QueryStr").ApplyCurrentValues(crParameters)
+            CrReportDocument.DataDefinition.ParameterFields("QueryStr").ApplyCurrentValues(crParameters)
 
-        ' Prints one uncollated copy; start and end page 0 print every page.
-        CrReportDocument.PrintToPrinter(1, False, 0, 0)
+            ' Prints one uncollated copy; start and end page 0 print every page.
+            CrReportDocument.PrintToPrinter(1, False, 0, 0)
 
-        vRecordSet = Nothing
+            vRecordSet = Nothing
+        Finally
+            CrReportDocument.Close()
+            CrReportDocument.Dispose()
+        End Try
     End Sub
 End Class
