@@ -174,9 +174,9 @@ Public Class fm_36_007_SalesmanRpt
                             "Where INVALID = 0 And FINISHED = 1 " & _
                             " And LOGIN_TIME >= To_Date('" & StartTime & "','yyyy/mm/dd hh24:mi:ss') " & _
                             " And LOGIN_TIME <= To_Date('" & EndTime & "','yyyy/mm/dd hh24:mi:ss') "
-            ' With all cashiers chosen, no SETTLE_ID filter is added. The grid then lists every
-            ' cashier's bills, whatever row is selected.
-            If Settle_ID <> "所有使用人員" Then stTranMasTMPSql = stTranMasTMPSql & " And SETTLE_ID = '" & Replace(Convert.ToString(grd_SalesmanRpt.CurrentRow.Cells("Sales_SETTLE_ID").Value), "'", "''") & "' "
+            ' The SETTLE_ID filter always follows the selected row, so the grid lists only that
+            ' cashier's bills, even with all cashiers chosen.
+            stTranMasTMPSql = stTranMasTMPSql & " And SETTLE_ID = '" & Replace(Convert.ToString(grd_SalesmanRpt.CurrentRow.Cells("Sales_SETTLE_ID").Value), "'", "''") & "' "
             stTranMasTMPSql = stTranMasTMPSql & " )"
 
             stTranMasSql = "( SELECT LOGIN_TIME,SER_NO,MON1,TOTAL_DISC_MON,TOTAL_DIF_MON,VIP_DISC_MON, BILL_DISC_MON, SERVICE_FEE,TOTAL_MON,CREDIT_CD_MON,CREDIT_MON,TICKET_MON,EXCEED_TICKET,TAKEOUT,RCPT_NUMBER " & _
@@ -184,7 +184,7 @@ Public Class fm_36_007_SalesmanRpt
                             "Where INVALID = 0 And FINISHED = 1 " & _
                             " And LOGIN_TIME >= To_Date('" & StartTime & "','yyyy/mm/dd hh24:mi:ss') " & _
                             " And LOGIN_TIME <= To_Date('" & EndTime & "','yyyy/mm/dd hh24:mi:ss') "
-            If Settle_ID <> "所有使用人員" Then stTranMasSql = stTranMasSql & " And SETTLE_ID = '" & Replace(Convert.ToString(grd_SalesmanRpt.CurrentRow.Cells("Sales_SETTLE_ID").Value), "'", "''") & "' "
+            stTranMasSql = stTranMasSql & " And SETTLE_ID = '" & Replace(Convert.ToString(grd_SalesmanRpt.CurrentRow.Cells("Sales_SETTLE_ID").Value), "'", "''") & "' "
             stTranMasSql = stTranMasSql & " ) "
 
             sqlstr = "SELECT LOGIN_TIME,SER_NO,MON1,TOTAL_DISC_MON,TOTAL_DIF_MON,VIP_DISC_MON, BILL_DISC_MON, SERVICE_FEE,TOTAL_MON,CREDIT_CD_MON,CREDIT_MON,TICKET_MON,EXCEED_TICKET,TAKEOUT,RCPT_NUMBER FROM (" & _
@@ -258,6 +258,8 @@ Public Class fm_36_007_SalesmanRpt
         rptReport.DataDefinition.ParameterFields("QueryStr").ApplyCurrentValues(dtvValue) 'RcptReprint_Search程式的查詢條件說明字串
         ' This prints one copy, not collated. Start and end page 0 mean all pages.
         rptReport.PrintToPrinter(1, False, 0, 0)              'RcptReprint_Search程式的此行必須改為此行
+        rptReport.Close()
+        rptReport.Dispose()
 
         DS = Nothing
     End Sub
