@@ -110,6 +110,7 @@ Public Class fm_36_008_SalesSum_DayRpt
 
         strRptPath = Rpt_Pwd & "RPT_36_008_SalesSum_DayRpt.rpt"
 
+        Try
         cryRpt.Load(strRptPath)
 
         'Oracle
@@ -129,6 +130,10 @@ Public Class fm_36_008_SalesSum_DayRpt
         cryRpt.PrintToPrinter(1, False, 0, 0)
 
         ds = Nothing
+        Finally
+            cryRpt.Close()
+            cryRpt.Dispose()
+        End Try
 
     End Sub
 
