@@ -200,6 +200,8 @@ Public Class fm_36_009_SelesDet_DayRpt
 
         ' Prints one uncollated copy. Page range 0 to 0 prints all pages.
         rep.PrintToPrinter(1, False, 0, 0)
+        rep.Close()
+        rep.Dispose()
 
         pDs = Nothing
     End Sub
