@@ -134,13 +134,17 @@ Public Class fm_36_010_Business_DayRpt
         Dim tempDefPrintName As String = ""
 
         ' Nothing prints until a search has been run.
-        If pRCPT_Business_DayRpt_strSQL = "" Then Exit Sub
+        If pRCPT_Business_DayRpt_strSQL = "" Then
+            cryRpt.Dispose()
+            Exit Sub
+        End If
 
         If Get_InstalledPrinters_Info(Prt_Name, tempDefPrintName) Then
             fm_SuperKeyBoard.Fun_PopupMessage("目前預設印表機名稱：「" + tempDefPrintName + "」")
         Else
             Dim fms As New fm_Message(0, "查無預設印表機!!!", 0)
             fms.ShowDialog()
+            cryRpt.Dispose()
             Exit Sub
         End If
 
@@ -160,6 +164,9 @@ Public Class fm_36_010_Business_DayRpt
 
         ' This prints one copy, uncollated; a page range of 0 to 0 prints every page.
         cryRpt.PrintToPrinter(1, False, 0, 0)
+
+        cryRpt.Close()
+        cryRpt.Dispose()
 
         fOraDs = Nothing
 
