@@ -77,6 +77,7 @@ Public Class fm_36_011_HourSale_Rpt
         Dim vPrinterName As String = ""
         Dim ds_rpt As New DataSet
         Dim myReportDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument       '水晶報表物件
+        Try
 
         If grd_SalesHourRpt.Rows.Count = 0 Then
             fm_SuperKeyBoard.Fun_PopupMessage("無資料，請重新查詢!")
@@ -116,5 +117,9 @@ Public Class fm_36_011_HourSale_Rpt
         ' Prints one copy, uncollated; page 0 to 0 prints all pages.
         myReportDocument.PrintToPrinter(1, False, 0, 0)
         ds_rpt = Nothing
+        Finally
+            myReportDocument.Close()
+            myReportDocument.Dispose()
+        End Try
     End Sub
 End Class
