@@ -225,13 +225,13 @@ Public Class fm_36_012_BillStatus_RPT
                 "FINISHED,MANUAL,INVALID,TMP_SAVE " & _
         "From TRAN_MAS_TMP " & _
             "Where LOGIN_TIME >= to_date('" & s_str & "','yyyy/mm/dd hh24:mi:ss') " & _
-            "And LOGIN_TIME < to_date('" & My_end_date & "','yyyy/mm/dd hh24:mi:ss') "
+            "And LOGIN_TIME <= to_date('" & My_end_date & "','yyyy/mm/dd hh24:mi:ss') "
         strQueryStrH = _
            "Select COUNTER_NO,SETTLE_ID,LOGIN_TIME,SER_NO,RCPT_SER_NO,TOTAL_TAX_MON," & _
                "TOTAL_DIF_MON,TOTAL_DISC_MON,TOTAL_MON,MON1,SERVICE_FEE,VIP_DISC_MON,BILL_DISC_MON," & _
                "FINISHED,MANUAL,INVALID,TMP_SAVE " & _
            "From TRAN_MAS " & _
-           "Where LOGIN_TIME >= to_date('" & s_str & "','yyyy/mm/dd hh24:mi:ss') and LOGIN_TIME < to_date('" & My_end_date & "','yyyy/mm/dd hh24:mi:ss') "
+           "Where LOGIN_TIME >= to_date('" & s_str & "','yyyy/mm/dd hh24:mi:ss') and LOGIN_TIME <= to_date('" & My_end_date & "','yyyy/mm/dd hh24:mi:ss') "
 
         ' UNION merges the held and posted tables and drops rows identical in every selected
         ' column. "Where 1=1" lets each later filter start with "and".
@@ -412,6 +412,8 @@ Public Class fm_36_012_BillStatus_RPT
 
         ' One copy, uncollated; page range 0 to 0 prints every page.
         crReportdocument.PrintToPrinter(1, False, 0, 0)
+        crReportdocument.Close()
+        crReportdocument.Dispose()
 
         Main_Form_DataSet = Nothing
     End Sub
