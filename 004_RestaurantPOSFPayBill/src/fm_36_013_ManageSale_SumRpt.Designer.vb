@@ -189,7 +189,7 @@ Partial Class fm_36_013_ManageSale_SumRpt
         Me.cmbx_EndHour.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.cmbx_EndHour.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.cmbx_EndHour.FormattingEnabled = True
-        Me.cmbx_EndHour.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "20", "21", "22", "23"})
+        Me.cmbx_EndHour.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23"})
         Me.cmbx_EndHour.Location = New System.Drawing.Point(491, 50)
         Me.cmbx_EndHour.MaxDropDownItems = 24
         Me.cmbx_EndHour.Name = "cmbx_EndHour"
@@ -202,7 +202,7 @@ Partial Class fm_36_013_ManageSale_SumRpt
         Me.cmbx_StartHour.Font = New System.Drawing.Font("微軟正黑體", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.cmbx_StartHour.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.cmbx_StartHour.FormattingEnabled = True
-        Me.cmbx_StartHour.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "20", "21", "22", "23"})
+        Me.cmbx_StartHour.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23"})
         Me.cmbx_StartHour.Location = New System.Drawing.Point(491, 7)
         Me.cmbx_StartHour.MaxDropDownItems = 24
         Me.cmbx_StartHour.Name = "cmbx_StartHour"

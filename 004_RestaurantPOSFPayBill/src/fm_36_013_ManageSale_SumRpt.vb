@@ -40,8 +40,8 @@ Public Class fm_36_013_ManageSale_SumRpt
     Dim pbInsert, pbEdit, pbDelete, pbExec, pbPrint, pbTrans, pbEmail As Boolean
 
     Private Sub fm_36_013_ManageSale_SumRpt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The hour lists hold only 00 to 09 and 20 to 23. Taking the first and last items makes
-        ' the default range run from 00:00:00 on the start date to 23:59:59 on the end date.
+        ' The hour lists hold 00 to 23. Taking the first and last items makes the default range
+        ' run from 00:00:00 on the start date to 23:59:59 on the end date.
         cmbx_StartHour.SelectedIndex = 0
         cmbx_EndHour.SelectedIndex = cmbx_EndHour.Items.Count - 1
         Call CreatTable_Q_Line1()
