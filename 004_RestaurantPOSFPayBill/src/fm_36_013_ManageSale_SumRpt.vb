@@ -329,7 +329,7 @@ Public Class fm_36_013_ManageSale_SumRpt
         sStr = "select sum(TOTAL_DISC_MON) as S_TOTAL_DISC_MON,sum(TOTAL_DIF_MON) as S_TOTAL_DIF_MON,sum(TOTAL_TAX_MON) as S_TOTAL_TAX_MON,sum(TOTAL_MON) AS S_TOTAL_MON,sum(VIP_DISC_MON) as S_VIP_DISC_MON ,sum(BILL_DISC_MON) as S_BILL_DISC_MON ,sum(MON1) as S_MON1 ,sum(SERVICE_FEE) as S_SERVICE_FEE" & _
                 " from TRAN_MAS" & _
                 " where LOGIN_TIME >= to_date('" & tmp_S & "','yyyy/mm/dd hh24:mi:ss')" & _
-                " and LOGIN_TIME < to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
+                " and LOGIN_TIME <= to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
 
         Call Main_Form.fOraCon.SELECT_SQL_Execute(data_set, sStr)
 
@@ -424,7 +424,7 @@ Public Class fm_36_013_ManageSale_SumRpt
         sStr = "select count(*) as C_NO" & _
                " from TRAN_MAS" & _
                " where LOGIN_TIME >= to_date('" & tmp_S & "','yyyy/mm/dd hh24:mi:ss')" & _
-               " and LOGIN_TIME < to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
+               " and LOGIN_TIME <= to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
 
         Call Main_Form.fOraCon.SELECT_SQL_Execute(data_set, sStr)
 
@@ -446,7 +446,7 @@ Public Class fm_36_013_ManageSale_SumRpt
         sStr = "select sum(TOTAL_MON) as S_TOTAL_MON,sum(P_ITEM) as S_P_ITEM" & _
                 " from TRAN_MAS" & _
                 " where LOGIN_TIME >= to_date('" & tmp_S & "','yyyy/mm/dd hh24:mi:ss')" & _
-                " and LOGIN_TIME < to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
+                " and LOGIN_TIME <= to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
 
         Call Main_Form.fOraCon.SELECT_SQL_Execute(data_set, sStr)
 
@@ -519,7 +519,7 @@ Public Class fm_36_013_ManageSale_SumRpt
                " and B.S_ITEM = 0" & _
                " and B.FLAVOR_ITEM = 0" & _
                " and A.LOGIN_TIME >= to_date('" & tmp_S & "','yyyy/mm/dd hh24:mi:ss')" & _
-               " and A.LOGIN_TIME < to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss')" & _
+               " and A.LOGIN_TIME <= to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss')" & _
                " group by B.PRD_CLASS,B.PRICE, C.CLASS_DESC" & _
                " order by B.PRICE desc"
 
@@ -593,7 +593,7 @@ Public Class fm_36_013_ManageSale_SumRpt
                " and B.S_ITEM = 0" & _
                " and B.FLAVOR_ITEM = 0" & _
                " and A.LOGIN_TIME >= to_date('" & tmp_S & "','yyyy/mm/dd hh24:mi:ss')" & _
-               " and A.LOGIN_TIME < to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss')" & _
+               " and A.LOGIN_TIME <= to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss')" & _
                " group by B.PRD_ID,B.PRICE,C.PRD_NAME" & _
                " order by B.PRICE desc"
 
@@ -659,7 +659,7 @@ Public Class fm_36_013_ManageSale_SumRpt
         sStr = "select sum(TOTAL_MON) as S_TOTAL_MON, sum(VIP_DISC_MON) as S_VIP_DISC_MON ,sum(BILL_DISC_MON) as S_BILL_DISC_MON ,sum(CREDIT_CD_MON) as S_CREDIT_CD_MON,sum(CREDIT_MON) as S_CREDIT_MON,sum(TICKET_MON) as S_TICKET_MON ,sum(EXCEED_TICKET) as S_EXCEED_TICKET" & _
                " from TRAN_MAS" & _
                " where LOGIN_TIME >= to_date('" & tmp_S & "','yyyy/mm/dd hh24:mi:ss')" & _
-               " and LOGIN_TIME < to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
+               " and LOGIN_TIME <= to_date('" & tmp_E & "','yyyy/mm/dd hh24:mi:ss') "
 
         Call Main_Form.fOraCon.SELECT_SQL_Execute(data_set, sStr)
 
@@ -794,6 +794,9 @@ Public Class fm_36_013_ManageSale_SumRpt
 
         ' Prints one copy, not collated; start and end page 0 print all pages.
         rpt4.PrintToPrinter(1, False, 0, 0) '列印
+        rpt4.Close()
+        rpt4.Dispose()
+        RPTDOC.Dispose()
         data_set = Nothing
     End Sub
 End Class
