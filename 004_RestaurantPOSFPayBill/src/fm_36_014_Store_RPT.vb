@@ -242,6 +242,12 @@ Public Class fm_36_014_Store_RPT
             row = Q_Line1.NewRow
             row.Item("CLASS_DESC") = ""
 
+            If IsDBNull(q_ds.Tables(0).Rows(i).Item("PRD_ID")) Then
+                row.Item("PRD_ID") = ""
+            Else
+                row.Item("PRD_ID") = q_ds.Tables(0).Rows(i).Item("PRD_ID")
+            End If
+
             If IsDBNull(q_ds.Tables(0).Rows(i).Item("PRD_NAME")) Then
                 row.Item("PRD_NAME") = ""
             Else
@@ -309,6 +315,7 @@ Public Class fm_36_014_Store_RPT
         Dim myDiscreteValue As ParameterDiscreteValue
         Dim paramFields As ParameterValues
 
+        Try
         ' If no search has been run or it found nothing, printing does nothing.
         If Q_Line1.Rows.Count <= 0 Then
             Exit Sub
@@ -343,6 +350,11 @@ Public Class fm_36_014_Store_RPT
         Rpt_Doc.PrintToPrinter(1, False, 0, 0)
 
         q_ds = Nothing
+
+        Finally
+            Rpt_Doc.Close()
+            Rpt_Doc.Dispose()
+        End Try
 
     End Sub
 End Class
