@@ -94,7 +94,7 @@ Public Class fm_37_001_HistoryData
         temp_Count = 0
         ' Time-based tables use the start of the following day as the bound, so the whole picked
         ' day goes. For 2022-06-15 this gives "2022/06/16", and rows stamped exactly at that
-        ' midnight are also deleted.
+        ' midnight are kept.
         NextDate = Format(DateAdd(DateInterval.Day, 1, dtp_Date.Value), "yyyy/MM/dd")
         ' Shift keys are compared as strings. For a picked date of 2022-06-15 the bound is
         ' "20220615_30", which takes in keys for that day whose suffix sorts at or below "_30".
@@ -120,15 +120,15 @@ Public Class fm_37_001_HistoryData
                 temp_Count += 1
                 ' Each table has its own cut-off column. Log, transaction and member tables
                 ' compare a timestamp, while shift reports compare the shift key.
-                If sTABLE_NAME = "BILL_TRAY_ACT_LOG" Then strSQL = "DELETE BILL_TRAY_ACT_LOG WHERE LOGIN_TIME <= to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
+                If sTABLE_NAME = "BILL_TRAY_ACT_LOG" Then strSQL = "DELETE BILL_TRAY_ACT_LOG WHERE LOGIN_TIME < to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
                 If sTABLE_NAME = "SHIFT_RPT1" Then strSQL = "DELETE SHIFT_RPT1 WHERE SHIFT <= '" & yyyyMMdd & "'"
                 If sTABLE_NAME = "SHIFT_RPT2" Then strSQL = "DELETE SHIFT_RPT2 WHERE SHIFT <= '" & yyyyMMdd & "'"
                 If sTABLE_NAME = "SHIFT_RPT3" Then strSQL = "DELETE SHIFT_RPT3 WHERE SHIFT <= '" & yyyyMMdd & "'"
                 If sTABLE_NAME = "SHIFT_RPT4" Then strSQL = "DELETE SHIFT_RPT4 WHERE SHIFT <= '" & yyyyMMdd & "'"
-                If sTABLE_NAME = "TRACE_LOG" Then strSQL = "DELETE TRACE_LOG WHERE LOG_TIME <= to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
-                If sTABLE_NAME = "TRAN_DET" Then strSQL = "DELETE TRAN_DET WHERE LOGIN_TIME <= to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
-                If sTABLE_NAME = "TRAN_MAS" Then strSQL = "DELETE TRAN_MAS WHERE LOGIN_TIME <= to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
-                If sTABLE_NAME = "VIP_TRANS" Then strSQL = "DELETE VIP_TRANS WHERE PUR_TIME <= to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
+                If sTABLE_NAME = "TRACE_LOG" Then strSQL = "DELETE TRACE_LOG WHERE LOG_TIME < to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
+                If sTABLE_NAME = "TRAN_DET" Then strSQL = "DELETE TRAN_DET WHERE LOGIN_TIME < to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
+                If sTABLE_NAME = "TRAN_MAS" Then strSQL = "DELETE TRAN_MAS WHERE LOGIN_TIME < to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
+                If sTABLE_NAME = "VIP_TRANS" Then strSQL = "DELETE VIP_TRANS WHERE PUR_TIME < to_date('" & NextDate & "','yyyy/mm/dd hh24:mi:ss')"
 
                 Main_Form.fOraCon.SELECT_SQL_TExecute(D_Temp, strSQL, Myoratran)
 
