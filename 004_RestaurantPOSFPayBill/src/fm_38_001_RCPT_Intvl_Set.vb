@@ -471,7 +471,8 @@ Public Class fm_38_001_RCPT_Intvl_Set
     End Sub
 
     ''' <summary>
-    ''' Performs the same steps as CmdDel_Click, whose menu item is hidden in the designer. This
+    ''' Performs the steps of CmdDel_Click, but also matches the row on type. CmdDel_Click's menu
+    ''' item is hidden in the designer. This
     ''' button is the visible way to delete.
     ''' </summary>
     Private Sub btn_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Delete.Click
@@ -505,7 +506,7 @@ Public Class fm_38_001_RCPT_Intvl_Set
         Else
             myTrans = Main_Form.fOraCon.OraCon.BeginTransaction()
             Try
-                strSql = "DELETE RCPT_SERIAL_NO WHERE" & "  RCPT_DATE_REC = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("RCPT_DATE_REC").Value.ToString.Trim & "' " & "AND SERIAL_START = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("SERIAL_START").Value.ToString.Trim & "'" & " AND SERIAL_END = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("SERIAL_END").Value.ToString.Trim & "'"
+                strSql = "DELETE RCPT_SERIAL_NO WHERE" & "  RCPT_DATE_REC = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("RCPT_DATE_REC").Value.ToString.Trim & "' " & "AND SERIAL_START = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("SERIAL_START").Value.ToString.Trim & "'" & " AND SERIAL_END = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("SERIAL_END").Value.ToString.Trim & "'" & " AND RCPT_TYPE = '" & grdData.Rows(grdData.CurrentCell.RowIndex).Cells("RCPT_TYPE").Value.ToString.Trim & "'"
                 Main_Form.fOraCon.DELETE_SQL_TExecute(strSql, myTrans)
                 myTrans.Commit()
                 cm = New fm_Message(MessageText:="刪除紀錄成功!")
