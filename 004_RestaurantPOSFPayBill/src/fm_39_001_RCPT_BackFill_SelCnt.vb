@@ -74,8 +74,8 @@ Public Class fm_39_001_RCPT_BackFill_SelCnt
                  "And PARAM_ID = 'COUNTER_NUM' And INVALID = 0 "
         Main_Form.fOraCon.SELECT_SQL_Execute(BufDs, SqlStr)
 
-        ' A NULL count leaves every register button hidden.
-        If IsDBNull(BufDs.Tables(0).Rows(0).Item("PARAM_VALUE")) Then
+        ' A missing row or a NULL count leaves every register button hidden.
+        If BufDs.Tables(0).Rows.Count = 0 OrElse IsDBNull(BufDs.Tables(0).Rows(0).Item("PARAM_VALUE")) Then
             ErrMsg = New fm_Message(0, "發票機尚未設定 [SYSTEM_CONF]，請確認!!!", 0)
             ErrMsg.ShowDialog()
             Exit Sub
@@ -83,7 +83,7 @@ Public Class fm_39_001_RCPT_BackFill_SelCnt
 
         ' PARAM_VALUE sets how many registers are shown, and each one gets the label that the
         ' confirm step reads.
-        For i As Integer = 1 To CInt(BufDs.Tables(0).Rows(0).Item("PARAM_VALUE"))
+        For i As Integer = 1 To Min(6, CInt(BufDs.Tables(0).Rows(0).Item("PARAM_VALUE")))
             rb(i).Text = "收銀機" & Format(i, "00")
             rb(i).Visible = True
             If i = BufDs.Tables(0).Rows.Count - 1 Then
@@ -100,6 +100,7 @@ Public Class fm_39_001_RCPT_BackFill_SelCnt
         Dim ErrMsg As fm_Message
 
         '選收銀機
+        BufMachine = ""
         For i As Integer = 1 To 6
             If rb(i).Checked = True Then
                 ' Text is "收銀機" plus a two-digit number, so character 5 is the last digit: "收銀機03"
@@ -108,6 +109,11 @@ Public Class fm_39_001_RCPT_BackFill_SelCnt
                 fm_39_002_RCPT_BackFill.Assign_Counter_No = BufMachine
             End If
         Next
+        If BufMachine = "" Then
+            ErrMsg = New fm_Message(0, "請選擇收銀機!!!", 0)
+            ErrMsg.ShowDialog()
+            Exit Sub
+        End If
 
         '選發票格式
         If rb_rcpt2.Checked = True Then
