@@ -165,7 +165,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
         Dim strDelTableSQL As String = vbNullString
         strDelTableSQL = "Select MACHINE_NO,END_TIME,RCPT_NUMBER,LOGIN_TIME,SER_NO,M_TABLE_NO,S_TABLE_NO,COUNTER_NO,SHIFT_TIME,SHIFT,STN_NO,CUR_ORDER_TIMES,VIP_NO,DISC_CLASS,VIP_DISC_MON,PAYMENT_TYPE,CREDIT_CD_MON,CREDIT_CARD,CREDIT_MON,COMPANY_ID,TICKET_MON,MON1,TOTAL_DISC_MON,TOTAL_DIF_MON,TOTAL_TAX_MON,TOTAL_TAX_FREE,SERVICE_FEE,TOTAL_MON,EXCEED_TICKET,RCPT_ID,CUSTOMER_MNT,PRINT_RCPT,RCPT_SER_NO,FINISHED,DELIVER_ADDR,DELIVER_PHONE,CUSTOMER,REQ_TIME,REMARKS,INVALID From TRAN_MAS Where 1=1 "
         strDelTableSQL = strDelTableSQL & " AND PRINT_RCPT = " & Assign_PRT_RCPT & " AND COUNTER_NO = " & Assign_Counter_No
-        strDelTableSQL += " AND FINISHED = 1  and  　RCPT_NUMBER=''　　"
+        strDelTableSQL += " AND FINISHED = 1 AND RCPT_NUMBER IS NULL "
         strDelTableSQL += " Order By END_TIME"
 
         Main_Form.fOraCon.SELECT_SQL_Execute(grst, strDelTableSQL)
@@ -304,7 +304,7 @@ Partial Public Class fm_39_002_RCPT_BackFill
                         ' number order, and it is reported as a duplicate.
                         If Val(Mid(qry_seq, 3, 8)) > Val(Mid(inseq, 3, 8)) Then
                             '先看有無跳號  跳號後判斷  本號不是00000000或000000250  前號不是完結號如00000249 or 00000999 為跳號'code 2009/5/22
-                            If Not (Val(Mid(qry_seq, 8, 3)) = "249" Or Val(Mid(qry_seq, 8, 3)) = "499" Or Val(Mid(qry_seq, 8, 3)) = "749" Or Val(Mid(qry_seq, 8, 3)) = "999") And Not (Val(Mid(inseq, 8, 3)) = "000" Or Val(Mid(inseq, 8, 3)) = "250" Or Val(Mid(inseq, 8, 3)) = "500" Or Val(Mid(inseq, 8, 3)) = "750") Then
+                            If Not (Val(Mid(inseq, 8, 3)) = "249" Or Val(Mid(inseq, 8, 3)) = "499" Or Val(Mid(inseq, 8, 3)) = "749" Or Val(Mid(inseq, 8, 3)) = "999") And Not (Val(Mid(qry_seq, 8, 3)) = "000" Or Val(Mid(qry_seq, 8, 3)) = "250" Or Val(Mid(qry_seq, 8, 3)) = "500" Or Val(Mid(qry_seq, 8, 3)) = "750") Then
                                 Dim fm_Message As New fm_Message(0, qry_seq + " 跳號！", 0)
                                 fm_Message.ShowDialog()
                                 inseq = "" '2007/6/1 add
