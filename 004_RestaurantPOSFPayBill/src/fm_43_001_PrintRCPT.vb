@@ -42,8 +42,13 @@ Public Class fm_43_001_PrintRCPT
             Exit Sub
         Else
             ' Val reads only the leading number. "120元" gives 120, and text with no leading digits
-            ' gives 0, which still passes.
+            ' gives 0, which is refused below.
             Mon = Val(Trim(txt_Mon.Text))
+        End If
+        If Mon = 0 Then
+            Dim sDialog_Massage As New fm_Message(0, "請輸入發票金額!!", 0)
+            sDialog_Massage.ShowDialog()
+            Exit Sub
         End If
         ' Int throws if fm_Order.Label2 does not hold a number. A zero stops here, before anything
         ' is printed.
@@ -52,9 +57,29 @@ Public Class fm_43_001_PrintRCPT
             sDialog_Massage.ShowDialog()
             Exit Sub
         End If
+        ' A missing key gives an empty counter number.
+        sCOUNTER_NO = NewConfig.GetString("機器設定", "收銀機號", "")
+
+        ' The sale serial is taken before printing, because the receipt shows it.
+        tTransation = Main_Form.fOraCon.OraCon.BeginTransaction()
+        Try
+            SerNo = Get_SerNo(tTransation)
+            tTransation.Commit()
+        Catch ex As Exception
+            tTransation.Rollback()
+            Dim sDialog_Massage As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
+            sDialog_Massage.ShowDialog()
+            Exit Sub
+        End Try
         ' This must run before the advance below. It prints the current v2_number and v2_serial,
         ' which are kept in tmp0_number and tmp0_serial and written to the database.
-        Call Prt_RCPT2()
+        Try
+            Call Prt_RCPT2()
+        Catch ex As Exception
+            Dim sDialog_Massage As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
+            sDialog_Massage.ShowDialog()
+            Exit Sub
+        End Try
         tmp0_number = v2_number
         tmp0_serial = v2_serial
         NUMBER_CLASS = 2    '發票機器類別
@@ -81,14 +106,10 @@ Public Class fm_43_001_PrintRCPT
         'update serial_number
         Call UPDATE_RCPT_SER_NO(v2_serial)
 
-        ' A missing key gives an empty counter number.
-        sCOUNTER_NO = NewConfig.GetString("機器設定", "收銀機號", "")
-
         ' The receipt is printed and the number and serial are updated before this transaction
         ' starts, so a rollback undoes only the insert below.
         tTransation = Main_Form.fOraCon.OraCon.BeginTransaction()
         Try
-            SerNo = Get_SerNo(tTransation)
             ' The to_date mask must match the format Load sets on lbl_Time. The row stores the
             ' printed tmp0_serial and tmp0_number, not the advanced values.
             sSql = "Insert Into TRAN_MAS_TMP (LOGIN_TIME,SER_NO,TOTAL_MON, MON1,USER_ID,MACHINE_NO,COUNTER_NO,PRINT_RCPT,RCPT_SER_NO,RCPT_NUMBER,MANUAL,FINISHED) Values (to_date('" & Trim(lbl_Time.Text) & "','yyyy/mm/dd hh24:mi:ss')," & "'" &
@@ -152,11 +173,11 @@ Public Class fm_43_001_PrintRCPT
             ' attributes. The port stays exclusive until CloseHandle.
             iHandle = NUM_PRINT.CreateFile(printnumbet_comm, NUM_PRINT.GENERIC_READ Or NUM_PRINT.GENERIC_WRITE, 0, IntPtr.Zero, NUM_PRINT.OPEN_EXISTING, NUM_PRINT.FILE_ATTRIBUTE_NORMAL, IntPtr.Zero)
 
-            ' -1 is INVALID_HANDLE_VALUE. A failed open or setup only clears numbercom, and the
-            ' writes below still run.
+            ' -1 is INVALID_HANDLE_VALUE. A failed open clears numbercom and stops the print. A
+            ' failed setup only clears numbercom, and the writes below still run.
             If iHandle.ToInt32 = -1 Then
                 numbercom = False
-
+                Throw New System.IO.IOException("Receipt printer port cannot be opened.")
             End If
             commapi32res = NUM_PRINT.GetCommState(iHandle, comDcb)
 
@@ -388,9 +409,10 @@ Public Class fm_43_001_PrintRCPT
             commapi32res = NUM_PRINT.WriteFile(iHandle, buf_cha, buf_cha.Length, iBytesWritten, IntPtr.Zero)
 
         Catch ex As Exception
-            ' Errors are only written to the console and not rethrown, so the caller advances the
-            ' number and records the sale even if nothing printed.
+            ' Errors are written to the console and rethrown, so the caller does not advance the
+            ' number or record the sale.
             Console.WriteLine(ex.Message)
+            Throw
         Finally
             ' This also runs when the open failed. Closing the invalid handle then fails and
             ' clears numbercom.
