@@ -86,6 +86,7 @@ Public Class fm_Flavor
                         Dim sPaint2 As New SolidBrush(Color.FromArgb(Q_Line4.Rows(e.RowIndex).Item(e.ColumnIndex)))
 
                         e.Graphics.FillRectangle(sPaint2, e.CellBounds)
+                        sPaint2.Dispose()
 
                         Dim nPaintParts As DataGridViewPaintParts = e.PaintParts And Not nPaintPartsBack
                         e.Paint(e.ClipBounds, nPaintParts)
@@ -100,6 +101,7 @@ Public Class fm_Flavor
                         Dim sPaint2 As New SolidBrush(Color.FromArgb(Q_Line4.Rows(e.RowIndex).Item(e.ColumnIndex)))
 
                         e.Graphics.FillRectangle(sPaint2, e.CellBounds)
+                        sPaint2.Dispose()
 
                         ' The check mark is placed 25 pixels left of the cell centre and 2 pixels
                         ' below its top.
@@ -304,7 +306,7 @@ Public Class fm_Flavor
                             strAddFoodSQL = strAddFoodSQL & " AND S_ITEM = '" & SqlText(ptemp_SItem) & "' AND FLAVOR_ITEM = 0"
                             Main_Form.fOraCon.SELECT_SQL_TExecute(da_02, strAddFoodSQL, OraTran)
 
-                            If da_03.Tables(0).Rows.Count <> 0 Then
+                            If da_02.Tables(0).Rows.Count <> 0 Then
                                 strAmount = da_02.Tables(0).Rows(0).Item("AMOUNT").ToString
                                 strPrdClass = da_02.Tables(0).Rows(0).Item("PRD_CLASS").ToString
                             Else
