@@ -59,7 +59,6 @@ Partial Public Class fm_Order
                 sql = "DELETE FROM TRAN_MAS_TMP WHERE FINISHED = '0' AND TMP_SAVE='0' AND MACHINE_NO = '" & MachineNo & "' "
                 Main_Form.fOraCon.DELETE_SQL_TExecute(sql, ts_Multi)
                 pSerNo = Get_SerNo(ts_Multi)
-                pFlag_AddMeal = True
                 pSerNo_AddMeal = pSerNo
 
                 lTakeOut = objIniFile.GetString("機器設定", "預設餐點內用外帶狀態", "")
@@ -120,7 +119,7 @@ Partial Public Class fm_Order
                     sql = sql & "'" & iMItem.ToString.Trim & "',"
                     sql = sql & "'" & sItem.ToString.Trim & "',"
                     sql = sql & "'" & pPrdID & "',"
-                    sql = sql & "'" & sPrdName & "',"
+                    sql = sql & "'" & sPrdName.Replace("'", "''") & "',"
                     sql = sql & "'1',"
                     sql = sql & "'" & Get_Dsc_Trans("PRICE", "PRD_MAS", "PRD_ID", pPrdID, ts_Multi) & "',"
                     sql = sql & "'1',"
@@ -180,7 +179,7 @@ Partial Public Class fm_Order
                             sql = sql & "'" & iMItem.ToString.Trim & "',"
                             sql = sql & "'" & sItem.ToString.Trim & "',"
                             sql = sql & "'" & orderDs.Tables(0).Rows(i).Item("PRD_ID").ToString.Trim & "',"
-                            sql = sql & "'" & sPrdName & "',"
+                            sql = sql & "'" & sPrdName.Replace("'", "''") & "',"
                             sql = sql & "'1',"
                             sql = sql & "'0',"
                             sql = sql & "'1',"
@@ -269,7 +268,7 @@ Partial Public Class fm_Order
                         sql = sql & "'" & iMItem.ToString.Trim & "',"
                         sql = sql & "'" & sItem.ToString.Trim & "',"
                         sql = sql & "'" & pPrdID & "',"
-                        sql = sql & "'" & sPrdName & "',"
+                        sql = sql & "'" & sPrdName.Replace("'", "''") & "',"
                         sql = sql & "'0',"
                         sql = sql & "'" & sPrice & "',"
                         sql = sql & "'1',"
@@ -316,7 +315,7 @@ Partial Public Class fm_Order
                     sql = sql & "'" & iMItem.ToString.Trim & "',"
                     sql = sql & "'" & sItem.ToString.Trim & "',"
                     sql = sql & "'" & pPrdID & "',"
-                    sql = sql & "'" & sPrdName & "',"
+                    sql = sql & "'" & sPrdName.Replace("'", "''") & "',"
                     sql = sql & "'0',"
                     sql = sql & "'" & Get_Dsc_Trans("PRICE", "PRD_MAS", "PRD_ID", pPrdID, ts_Multi) & "',"
                     sql = sql & "'1',"
@@ -348,6 +347,7 @@ Partial Public Class fm_Order
 
             '交易完成
             ts_Multi.Commit()
+            pFlag_AddMeal = True
 
             '記錄師傅點到那一個料號,若在不同套餐中,則先處理第一筆
             GlobalVB.GSerNo = pSerNo
