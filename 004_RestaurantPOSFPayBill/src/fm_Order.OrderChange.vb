@@ -82,6 +82,7 @@ Partial Public Class fm_Order
         ElseIf (temp_nowindex_OC + 4 >= temp_prdname_quonum_OC) Then
             ' Jumps to the start of the last group of 4. With 10 rows, 10 \ 4 * 4 = 8, so rows 8
             ' and 9 show.
+            temp_nowindex_OC = (temp_prdname_quonum_OC \ 4) * 4
             dgv_PrdName_OC.FirstDisplayedScrollingRowIndex = (temp_prdname_quonum_OC \ 4) * 4
         End If
 

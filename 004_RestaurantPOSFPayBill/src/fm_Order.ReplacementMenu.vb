@@ -307,7 +307,8 @@ Partial Public Class fm_Order
             temp_nowindex_Class_OC = temp_nowindex_Class_OC + 2
             dgv_PrdClass_OC.FirstDisplayedScrollingRowIndex = temp_nowindex_Class_OC
         ElseIf (temp_nowindex_Class_OC + 2) = temp_prdclass_quonum_OC Then
-            dgv_PrdClass_OC.FirstDisplayedScrollingRowIndex = temp_prdclass_quonum_OC \ 2 * 2
+            temp_nowindex_Class_OC = (temp_prdclass_quonum_OC \ 2) * 2
+            dgv_PrdClass_OC.FirstDisplayedScrollingRowIndex = (temp_prdclass_quonum_OC \ 2) * 2
         End If
     End Sub
     Public Sub dgv_PrdClass_OC_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgv_PrdClass_OC.CellClick
