@@ -121,6 +121,8 @@ Partial Public Class fm_SuperKeyBoard
             adTran.Commit()
         Catch ex As Exception
             adTran.Rollback()
+            Dim fmMsg As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
+            fmMsg.ShowDialog()
         End Try
         ds2 = Nothing
         ds = Nothing
