@@ -309,7 +309,11 @@ Partial Public Class fm_SuperKeyBoard
                 If Index_ouur * temp_count + Index_iner >= temp_data.Tables(0).Rows.Count Then
                     row(Format(Index_iner, "00")) = ""
                 Else
-                    row(Format(Index_iner, "00")) = Get_Dsc("FUNCTION_NAME", "POS_FUNCTION_LIST", "FUNCTION_ID", CStr(temp_data.Tables(0).Rows(Index_ouur * temp_count + Index_iner).Item("FUNCTION_ID")))
+                    If IsDBNull(temp_data.Tables(0).Rows(Index_ouur * temp_count + Index_iner).Item("FUNCTION_ID")) = False Then
+                        row(Format(Index_iner, "00")) = Get_Dsc("FUNCTION_NAME", "POS_FUNCTION_LIST", "FUNCTION_ID", CStr(temp_data.Tables(0).Rows(Index_ouur * temp_count + Index_iner).Item("FUNCTION_ID")))
+                    Else
+                        row(Format(Index_iner, "00")) = ""
+                    End If
                 End If
                 If Index_ouur = (((temp_MainFunction_quonum \ 5) + 1) * 5) - 1 And Index_iner = temp_ouur Then
                     Exit For
@@ -327,7 +331,7 @@ Partial Public Class fm_SuperKeyBoard
         P_SQL_COM = "select BB from (select * from POS_FUNCTION_MAP where FIX_TYPE=0 and FUNCTION_ID is not null order by MAP_NO desc) where rownum=1"
         Main_Form.fOraCon.SELECT_SQL_Execute(temp_data, P_SQL_COM)
 
-        If IsDBNull(temp_data.Tables(0).Rows(0).Item("BB")) = False Then
+        If temp_data.Tables(0).Rows.Count > 0 AndAlso IsDBNull(temp_data.Tables(0).Rows(0).Item("BB")) = False Then
             '(temp_data.Tables(0).Rows(0).Item("BB") - 1) \ 5 = 不滿5筆的也要將未滿5筆的頁數算進去
             Get_FunctionListCount = (temp_data.Tables(0).Rows(0).Item("BB") - 1) \ 5
         End If
