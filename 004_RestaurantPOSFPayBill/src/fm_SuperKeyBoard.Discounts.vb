@@ -39,6 +39,7 @@ Partial Public Class fm_SuperKeyBoard
 
                 Dim Frm1 As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                 Frm1.ShowDialog()
+                Exit Sub
             End Try
 
             fm_04_006_OrderMeal2.Refresh_Data(pSerNo_AddMeal)    '作廢時更新
@@ -143,9 +144,9 @@ Partial Public Class fm_SuperKeyBoard
                            "' where SER_NO = '" & pSerNo & "' and M_ITEM = '" & pMitem & "' and S_ITEM = '" & pSitem & "' AND FLAVOR_ITEM = '0' "
 
                     Main_Form.fOraCon.UPDATE_SQL_Execute(pSQL)
+                    pPrdName = dsSELECT.Tables(0).Rows(0).Item("PRD_NAME").ToString()
                     Fun_PopupMessage("餐點：" & Trim(pPrdName) & "已取消折扣! 請重新選擇!")
                     Refresh_Data()
-                    pPriceNo = ""
                     pAmount = ""
                     pTotleDisc = 0
                 End If
@@ -153,7 +154,7 @@ Partial Public Class fm_SuperKeyBoard
         End If
 
         If ChkDifMon(txt_Info.Text) = True Then
-            If Int(txt_Info.Text) > Int(pPriceNo) Then
+            If Int(txt_Info.Text) > Val(pPriceNo) Then
                 Dim Frm As New fm_Message(0, "折扣金額大於產品價格，請確認 並重新輸入!!!", 0)
                 Frm.ShowDialog()
                 txt_Info.Text = ""
@@ -249,6 +250,7 @@ Partial Public Class fm_SuperKeyBoard
                                "' where SER_NO = '" & pSerNo1 & "' and M_ITEM = '" & pMitem1 & "' and S_ITEM = '" & pSitem1 & "' AND FLAVOR_ITEM = '0' "
 
                         Main_Form.fOraCon.UPDATE_SQL_Execute(pSQL)
+                        pPrdName = dsSELECT.Tables(0).Rows(0).Item("PRD_NAME").ToString()
                         Fun_PopupMessage("餐點：" & Trim(pPrdName) & "已取消折扣! 請重新選擇!")
                         Refresh_Data()
                         pLvl = ""
