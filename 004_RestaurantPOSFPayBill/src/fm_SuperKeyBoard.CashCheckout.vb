@@ -113,7 +113,7 @@ Partial Public Class fm_SuperKeyBoard
         Dim mSQL, Cur_Number, Cur_Serial As String
         Dim MyDr, MyDr2 As New DataSet
         Dim Pay_Int As Integer = 0
-        Dim Old_Mon As Integer = 0
+        Dim Old_Mon As Integer = fm09001_ACTUAL_MON
         Dim Change_Mon As Integer = 0
         Dim Msg As String
 
@@ -384,6 +384,7 @@ Partial Public Class fm_SuperKeyBoard
                 ' back together. Printing and the invoice-number update above run before this
                 ' transaction, so a rollback does not undo them.
                 Dim tran As OleDbTransaction
+                Dim tranDone As Boolean = False
 
                 tran = Main_Form.fOraCon.OraCon.BeginTransaction
                 Try
@@ -428,17 +429,32 @@ Partial Public Class fm_SuperKeyBoard
                     Call Update_CUR_Qty(pSerNo_AddMeal, tran)
 
                     tran.Commit()
+                    tranDone = True
                     fm_Order.Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value))
                     Call Refresh_Default_Data()
 
                     '開錢箱
                     Call Fun_OPEN_CASHBOX(1)
                 Catch ex As Exception
-                    ' After a rollback, execution still falls through to the order reset below.
-                    tran.Rollback()
+                    If Not tranDone Then tran.Rollback()
                     Dim mfm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                     mfm.ShowDialog()
                 End Try
+                ' The invoice above was printed and its number stored either way. Only after an
+                ' issued invoice do the shown invoice number advance and the remaining count drop.
+                ' Below 10 the count turns red.
+                If Cur_Serial <> "-1" Then
+                    '加號後更新顏色與撤單功能一樣
+                    fm_Order.lbl_RCPT_Number.Text = AddRCPTNumber(fm_Order.lbl_RCPT_Number.Text)
+                    fm_Order.Label2.Text = Int(Mid$(fm_Order.Label2.Text, 1, fm_Order.Label2.Text.Length)) - 1
+                    If Int(fm_Order.Label2.Text) < 10 Then
+                        fm_Order.Label2.ForeColor = Color.Red
+                    Else
+                        fm_Order.Label2.ForeColor = fm_Order.lbl_RCPT_Number.ForeColor
+                    End If
+                End If
+                ' After a rollback, the order is kept and the routine exits before the reset below.
+                If Not tranDone Then Exit Sub
 
             End If
             ' Clears the current order so the next keypad action starts a new one.
@@ -448,18 +464,6 @@ Partial Public Class fm_SuperKeyBoard
             '結帳完成要刷新
             fm_04_006_OrderMeal2.Refresh_Data(pSerNo_AddMeal)
 
-            ' Only after an issued invoice do the shown invoice number advance and the remaining
-            ' count drop. Below 10 the count turns red.
-            If Cur_Serial <> "-1" Then
-                '加號後更新顏色與撤單功能一樣
-                fm_Order.lbl_RCPT_Number.Text = AddRCPTNumber(fm_Order.lbl_RCPT_Number.Text)
-                fm_Order.Label2.Text = Int(Mid$(fm_Order.Label2.Text, 1, fm_Order.Label2.Text.Length)) - 1
-                If Int(fm_Order.Label2.Text) < 10 Then
-                    fm_Order.Label2.ForeColor = Color.Red
-                Else
-                    fm_Order.Label2.ForeColor = fm_Order.lbl_RCPT_Number.ForeColor
-                End If
-            End If
             fm_Order.lbl_Rcpt_Id.Text = ""
             Call fm_Order.Fun_TAKEOUT("")
             fm_Order.lbl_credit_id.Text = ""
