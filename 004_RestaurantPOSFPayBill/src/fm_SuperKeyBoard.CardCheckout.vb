@@ -212,6 +212,7 @@ Partial Public Class fm_SuperKeyBoard
 				pVIPNO = Trim(fm_Order.lbl_vip_id.Text)
 			End If
 			Dim transaction As OleDb.OleDbTransaction
+			Dim pCommitted As Boolean = False
 			transaction = Main_Form.fOraCon.OraCon.BeginTransaction()
 			Try
 				'****************************************************************
@@ -286,6 +287,7 @@ Partial Public Class fm_SuperKeyBoard
 				Get_Open_CashBox(0, pSerNo_AddMeal, fm09001_AR, fm09001_ACTUAL_MON, fm09001_CREDIT_CD_MON, fm09001_TICKET_MON, 0, fm09001_REFUND_MON, fm09001_EXCEED_TICKET, transaction) '09/2002	'0303
 				Update_CUR_Qty(pSerNo_AddMeal, transaction)
 				transaction.Commit()
+				pCommitted = True
 
 				fm_Order.Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value))
 
@@ -293,14 +295,17 @@ Partial Public Class fm_SuperKeyBoard
 
 				Fun_OPEN_CASHBOX(1)
 			Catch excp As Exception
-				transaction.Rollback()
+				If Not pCommitted Then
+					transaction.Rollback()
+					' The bill stays open; a retry takes the card amount from the outstanding amount again.
+					fm09001_CREDIT_CD_MON = 0
+					Cal_AR_Mon()
+					txt_CASH.Text = fm09001_OA
+				End If
 				Dim msg_Dlg4 As New fm_Message(2, "請連絡系統人員" & excp.Message, 0)
 				msg_Dlg4.ShowDialog()
 			End Try
-			' This clean-up runs whether the transaction committed or rolled back.
-			pFlag_AddMeal = False
-			pSerNo_AddMeal = ""
-			fm_04_006_OrderMeal2.Refresh_Data(pSerNo_AddMeal)
+			' The invoice was printed and its number stored either way.
 			If sRcptSerNo <> "-1" Then
 				fm_Order.lbl_RCPT_Number.Text = AddRCPTNumber(fm_Order.lbl_RCPT_Number.Text)
 				' One invoice fewer is left; below 10 the count turns red.
@@ -311,6 +316,11 @@ Partial Public Class fm_SuperKeyBoard
 					fm_Order.Label2.ForeColor = fm_Order.lbl_RCPT_Number.ForeColor
 				End If
 			End If
+			If Not pCommitted Then Exit Sub
+			' This clean-up runs only once the transaction has committed.
+			pFlag_AddMeal = False
+			pSerNo_AddMeal = ""
+			fm_04_006_OrderMeal2.Refresh_Data(pSerNo_AddMeal)
 			fm_Order.lbl_Rcpt_Id.Text = ""
 			fm_Order.Fun_TAKEOUT("")
 			fm_Order.lbl_credit_id.Text = ""
