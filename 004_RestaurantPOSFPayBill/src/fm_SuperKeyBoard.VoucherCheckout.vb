@@ -20,7 +20,7 @@ Partial Public Class fm_SuperKeyBoard
         Dim rsSQL As New DataSet
         Dim rsSysDate As New DataSet
         Dim vCASH_MON As Integer = 0
-        Dim vOldTICKET_MON As Integer = 0
+        Dim vOldTICKET_MON As Integer = fm09001_TICKET_MON
         Dim vCash As Integer = 0
         Dim vCreCard As Integer = 0
 
@@ -285,6 +285,7 @@ Partial Public Class fm_SuperKeyBoard
                 ' quantity update commit or roll back together. Invoice and bill printing and the
                 ' invoice counter updates were already issued before this point.
                 transaction = Main_Form.fOraCon.OraCon.BeginTransaction
+                Dim bCommitted As Boolean = False
                 Try
                     ' FINISHED = 1 drops the order out of the open-order query at the top of this
                     ' method, so the same order is not settled twice.
@@ -326,6 +327,7 @@ Partial Public Class fm_SuperKeyBoard
                     '更新餐點為已結帳台數
                     Call [GLOBAL].Update_CUR_Qty([GLOBAL].pSerNo_AddMeal, transaction)
                     transaction.Commit()
+                    bCommitted = True
                     '2009/09/06 start '133703
                     fm_Order.Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value))
                     '2009/09/06 end
@@ -334,20 +336,13 @@ Partial Public Class fm_SuperKeyBoard
                     ' for this sale goes through Get_Open_CashBox inside the transaction.
                     Fun_OPEN_CASHBOX(1)
                 Catch ex As Exception
-                    transaction.Rollback()
+                    If Not bCommitted Then transaction.Rollback()
                     Dim fm_M1 As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                     fm_M1.ShowDialog()
                 End Try
-                ' This runs after both commit and rollback, so the current order is cleared from
-                ' the screen either way.
-                vCash = 0
-                pFlag_AddMeal = False
-                pSerNo_AddMeal = ""
-
-
-                fm_04_006_OrderMeal2.Refresh_Data(pSerNo_AddMeal)
-                ' Only an issued invoice advances the shown number and lowers the remaining count.
-                ' Below 10 the count turns red.
+                ' The invoice was printed and its number stored either way. Only an issued
+                ' invoice advances the shown number and lowers the remaining count. Below 10 the
+                ' count turns red.
                 If vRcpt_Ser_No <> "-1" Then
                     '2009/9/17 start ---
                     fm_Order.lbl_RCPT_Number.Text = AddRCPTNumber(fm_Order.lbl_RCPT_Number.Text)
@@ -360,6 +355,14 @@ Partial Public Class fm_SuperKeyBoard
                     End If
                     '2009/9/17 end
                 End If
+                ' After a rollback the order stays on screen to be settled again.
+                If Not bCommitted Then Exit Sub
+                vCash = 0
+                pFlag_AddMeal = False
+                pSerNo_AddMeal = ""
+
+
+                fm_04_006_OrderMeal2.Refresh_Data(pSerNo_AddMeal)
                 fm_Order.lbl_Rcpt_Id.Text = ""
                 fm_Order.Fun_TAKEOUT("")
                 fm_Order.lbl_credit_id.Text = ""
