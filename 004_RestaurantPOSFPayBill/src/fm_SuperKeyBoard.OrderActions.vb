@@ -336,7 +336,7 @@ Partial Public Class fm_SuperKeyBoard
                     ssql = "update TRAN_DET_TMP set DISC_MON =  '0' ,TOTAL_MON= '" & psOld_TOTAL_MON & "' where SER_NO = '" & GSerNo & "' and M_ITEM = '" & GMItem & "' and S_ITEM = '" & GSItem & "' AND FLAVOR_ITEM = '0' "
 
                     Main_Form.fOraCon.UPDATE_SQL_Execute(ssql)
-                    Fun_PopupMessage("餐點：" & Trim(sPrdName) & "已取消折扣! 請重新選擇!")
+                    Fun_PopupMessage("餐點：" & Trim(DataSet1.Tables(0).Rows(0).Item("PRD_NAME").ToString) & "已取消折扣! 請重新選擇!")
                     Call Refresh_Data()
                     pOld_PRICE = ""
                     pOld_AMOUNT = ""
