@@ -285,6 +285,7 @@ Partial Public Class fm_SuperKeyBoard
         X6_Title = 0
         X7_Title = 0
         font = New System.Drawing.Font("細明體", 10) '設定字型
+        font.Dispose()
         font = New System.Drawing.Font("細明體", 8, Drawing.FontStyle.Bold)
 
         i = 0
@@ -299,37 +300,44 @@ Partial Public Class fm_SuperKeyBoard
                 ' Each line moves down by the height of the font used for the line above, plus a
                 ' small gap.
                 Yposition = Yposition + Top_Margin + font.GetHeight(e.Graphics) + 3
+                font.Dispose()
                 font = New System.Drawing.Font("細明體", 8, Drawing.FontStyle.Bold)
                 e.Graphics.DrawString(V3NAME, font, Brushes.Black, X_Point, Yposition, New StringFormat)
                 i = i + 1
             Else
                 Yposition = Yposition + Top_Margin + font.GetHeight(e.Graphics) + 3
+                font.Dispose()
                 font = New System.Drawing.Font("細明體", 10, Drawing.FontStyle.Bold)
                 e.Graphics.DrawString(V3NAME, font, Brushes.Black, X_Point, Yposition, New StringFormat)
                 i = i + 1
             End If
         Else
             Yposition = Yposition + Top_Margin + font.GetHeight(e.Graphics) + 2
+            font.Dispose()
             font = New System.Drawing.Font("細明體", 12, Drawing.FontStyle.Bold)
             e.Graphics.DrawString(V3NAME, font, Brushes.Black, X_Point, Yposition, New StringFormat)
             i = i + 1
         End If
         Yposition = Yposition + Top_Margin + font.GetHeight(e.Graphics) + 2
+        font.Dispose()
         font = New System.Drawing.Font("細明體", 10, Drawing.FontStyle.Bold)
         e.Graphics.DrawString("$" + V3SPRICE, font, Brushes.Black, X_Point, Yposition, New StringFormat)
         i = i + 1
 
         X_Point = 10
         Yposition = Yposition + Top_Margin + font.GetHeight(e.Graphics) + 2
+        font.Dispose()
         font = New System.Drawing.Font("細明體", 8, Drawing.FontStyle.Bold)
         e.Graphics.DrawString(test_end.Text, font, Brushes.Black, X_Point, Yposition, New StringFormat)
         i = i + 1
 
         X_Point = 15
         Yposition = Yposition + Top_Margin + font.GetHeight(e.Graphics) + 6
+        font.Dispose()
         font = New System.Drawing.Font("細明體", 8, Drawing.FontStyle.Bold)
         e.Graphics.DrawString("外送專線:" + strTEL, font, Brushes.Black, X_Point, Yposition, New StringFormat)
         i = i + 1
+        font.Dispose()
     End Sub
 
     '水庫部再列印
