@@ -109,7 +109,8 @@ Public Class frm_PRIV_UserSet
                 End With
             End If
         Catch ex As Exception
-
+            Dim msg2 As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
+            msg2.ShowDialog()
         End Try
 
     End Sub
@@ -138,10 +139,10 @@ Public Class frm_PRIV_UserSet
                             Next
                             I = InStr(Trim(TreeView_Role.SelectedNode.Text), "(")
                             Acc = Mid(Trim(TreeView_Role.SelectedNode.Text), 1, I - 1)
-                            Dstr = "SELECT * FROM POS_ACCOUNT  WHERE  UCODE='" & Acc & "'   "
+                            Dstr = "SELECT * FROM POS_ACCOUNT  WHERE  UCODE='" & SqlText(Acc) & "'   "
                             Main_Form.fOraCon.SELECT_SQL_Execute(Tdate_SET, Dstr)
                             Me.txt_pass.Text = (Tdate_SET.Tables(0).Rows(0).Item("PASS"))
-                            Dstr = "SELECT * FROM EMPLOYEE_DATA  WHERE  EMPLOYEE_ID='" & Acc & "'   "
+                            Dstr = "SELECT * FROM EMPLOYEE_DATA  WHERE  EMPLOYEE_ID='" & SqlText(Acc) & "'   "
                             Main_Form.fOraCon.SELECT_SQL_Execute(Tdate_SET, Dstr)
                             txt_vname.Text = Tdate_SET.Tables(0).Rows(0).Item("EMPLOYEE_ID")
                             TXT_ADDNAME.Text = Tdate_SET.Tables(0).Rows(0).Item("EMPLOYEE_NAME")
@@ -201,7 +202,8 @@ Public Class frm_PRIV_UserSet
             Me.GB2.Text = "角色:"
             GridClear()
         Catch ex As Exception
-
+            Dim msg2 As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
+            msg2.ShowDialog()
         End Try
 
     End Sub
@@ -311,6 +313,7 @@ Public Class frm_PRIV_UserSet
                 Rolenode(0).Nodes.AddRange(Rootnode)
             Next
 
+            Unitnode(0) = New TreeNode()
             For i = 0 To TTemp2.Tables(0).Rows.Count - 1
                 Namesmode(0) = New TreeNode
                 Namesmode(0).Text = TTemp2.Tables(0).Rows(i).Item("UCODE")
@@ -369,7 +372,7 @@ Public Class frm_PRIV_UserSet
         Role_ucode = Trim(TTemp1.Tables(0).Rows(0).Item("ROLE_ID"))
         Constr = "SELECT V.PCODE,G.PNAME,V.P_QUERY,V.P_INSERT,V.P_EDIT,V.P_DELETE,V.P_EXEC,V.P_PRINT,V.P_TRANS,V.P_EMAIL FROM " & _
                  T_PRIV & " V," & T_PROG & " G WHERE G.PCODE = V.PCODE and " & _
-                 "V.ROLE_ID = '" & Trim(Role_ucode) & "' order by V.PCODE"
+                 "V.ROLE_ID = '" & SqlText(Trim(Role_ucode)) & "' order by V.PCODE"
 
 
 
@@ -396,7 +399,7 @@ Public Class frm_PRIV_UserSet
         If Position > 1 Then
             Role_ucode = Mid(Role_ucode, 1, Position - 1)
         End If
-        Constr = "SELECT * FROM POS_PRIV_ROLE WHERE UCODE = '" & Role_ucode & "' "
+        Constr = "SELECT * FROM POS_PRIV_ROLE WHERE UCODE = '" & SqlText(Role_ucode) & "' "
         Main_Form.fOraCon.SELECT_SQL_Execute(TTemp, Constr)
         If str = "" Then
             str = TTemp.Tables(0).Rows(0).Item("ROLE_ID")
@@ -429,7 +432,7 @@ Public Class frm_PRIV_UserSet
 
         GB1.Text = "使用者：" & Role_ucode
 
-        Constr = "SELECT * FROM EMPLOYEE_DATA WHERE EMPLOYEE_ID = '" & Role_ucode & "' "
+        Constr = "SELECT * FROM EMPLOYEE_DATA WHERE EMPLOYEE_ID = '" & SqlText(Role_ucode) & "' "
         Main_Form.fOraCon.SELECT_SQL_Execute(TTemp1, Constr)
 
         TXT_ID.Text = TTemp1.Tables(0).Rows(0).Item("EMPLOYEE_ID")
@@ -681,15 +684,15 @@ Public Class frm_PRIV_UserSet
             OleTran = Main_Form.fOraCon.OraCon.BeginTransaction
 
             Try
-                Dstr = "SELECT * FROM " & T_ACCOUNT & " WHERE UCODE = '" & Acc & "'"
+                Dstr = "SELECT * FROM " & T_ACCOUNT & " WHERE UCODE = '" & SqlText(Acc) & "'"
                 Main_Form.fOraCon.SELECT_SQL_TExecute(Tdate_SET, Dstr, OleTran)
                 If Tdate_SET.Tables(0).Rows.Count <> 0 Then
-                    DeleteStr = "delete FROM " & T_ACCOUNT & " WHERE UCODE = '" & Acc & "'"
+                    DeleteStr = "delete FROM " & T_ACCOUNT & " WHERE UCODE = '" & SqlText(Acc) & "'"
                     Main_Form.fOraCon.DELETE_SQL_TExecute(DeleteStr, OleTran)
 
-                    DeleteStr = "delete FROM " & T_PRIV_ROLE & " WHERE UCODE = '" & Acc & "'"
+                    DeleteStr = "delete FROM " & T_PRIV_ROLE & " WHERE UCODE = '" & SqlText(Acc) & "'"
                     Main_Form.fOraCon.DELETE_SQL_TExecute(DeleteStr, OleTran)
-                    DeleteStr = "delete FROM EMPLOYEE_DATA WHERE EMPLOYEE_ID = '" & Acc & "'"
+                    DeleteStr = "delete FROM EMPLOYEE_DATA WHERE EMPLOYEE_ID = '" & SqlText(Acc) & "'"
                     Main_Form.fOraCon.DELETE_SQL_TExecute(DeleteStr, OleTran)
                 End If
                 OleTran.Commit()
@@ -753,7 +756,7 @@ Public Class frm_PRIV_UserSet
                 Dstr = ""
                 Dstr = "insert into EMPLOYEE_DATA (EMPLOYEE_ID,EMPLOYEE_NAME,EMPLOYEE_ROLE,EMPLOYEE_TITLE,LEAVE_JOB,BRTHDAY,TEL,CELL_PHONE,E_MAIL,ADDRESS,LST_UPT) "
                 Dstr = Dstr & " values (  "
-                Dstr = Dstr & " '" & Trim(txt_vname.Text) & "',   "
+                Dstr = Dstr & " '" & SqlText(Trim(txt_vname.Text)) & "',   "
                 Dstr = Dstr & " '" & SqlText(Trim(TXT_ADDNAME.Text)) & "', "
                 Dstr = Dstr & " '" & Trim(cmb_ROLE_ID.Text) & "', "
                 Dstr = Dstr & " '" & SqlText(Trim(cmb_ROLE_NAME.Text)) & "', "
@@ -775,14 +778,14 @@ Public Class frm_PRIV_UserSet
                 Dstr = ""
                 Dstr = "insert into　POS_PRIV_ROLE (ucode,ROLE_id) "
                 Dstr = Dstr & " values (  "
-                Dstr = Dstr & " '" & Trim(txt_vname.Text) & "',   "
+                Dstr = Dstr & " '" & SqlText(Trim(txt_vname.Text)) & "',   "
                 Dstr = Dstr & " '" & Trim(cmb_ROLE_ID.Text) & "' )"
 
                 Main_Form.fOraCon.INSERT_SQL_TExecute(Dstr, OleTran)
                 Dstr = ""
                 Dstr = "insert into　POS_ACCOUNT (ucode,uname,pass,kind,DISABLE,LAST_LOGIN_DATE) "
                 Dstr = Dstr & " values (  "
-                Dstr = Dstr & " '" & Trim(txt_vname.Text) & "',     "   ' UCODE 人員編號
+                Dstr = Dstr & " '" & SqlText(Trim(txt_vname.Text)) & "',     "   ' UCODE 人員編號
                 Dstr = Dstr & " '" & SqlText(Trim(TXT_ADDNAME.Text)) & "',   "   ' UNAME 名字
                 Dstr = Dstr & " '" & SqlText(Trim(txt_pass.Text)) & "',      "   '密碼
                 Dstr = Dstr & " 'E',       "    ' KIND 'E'
@@ -818,6 +821,7 @@ Public Class frm_PRIV_UserSet
         Else
             Dim OleTran As OleDb.OleDbTransaction
             OleTran = Main_Form.fOraCon.OraCon.BeginTransaction
+            Dim Committed As Boolean = False
 
             Try
                 Dstr = ""
@@ -836,13 +840,13 @@ Public Class frm_PRIV_UserSet
                 Dstr = Dstr & " E_MAIL= '" & SqlText(Trim(txt_email.Text)) & "',   "
                 Dstr = Dstr & " ADDRESS='" & SqlText(Trim(txt_Add_EmpAddr.Text)) & "',   "
                 Dstr = Dstr & " LST_UPT = SYSDATE  "
-                Dstr = Dstr & " where  EMPLOYEE_ID='" & Trim(txt_vname.Text) & "'  "
+                Dstr = Dstr & " where  EMPLOYEE_ID='" & SqlText(Trim(txt_vname.Text)) & "'  "
 
                 Main_Form.fOraCon.UPDATE_SQL_TExecute(Dstr, OleTran)
 
                 Dstr = "update  POS_PRIV_ROLE set "
                 Dstr = Dstr & "ROLE_id='" & Trim(cmb_ROLE_ID.Text) & "'"
-                Dstr = Dstr & " where  ucode='" & Trim(txt_vname.Text) & "'  "
+                Dstr = Dstr & " where  ucode='" & SqlText(Trim(txt_vname.Text)) & "'  "
 
                 Main_Form.fOraCon.UPDATE_SQL_TExecute(Dstr, OleTran)
 
@@ -856,20 +860,23 @@ Public Class frm_PRIV_UserSet
                 End If
                 Dstr = Dstr & " LAST_LOGIN_DATE=SYSDATE "
 
-                Dstr = Dstr & " where  ucode='" & Trim(txt_vname.Text) & "'  "
+                Dstr = Dstr & " where  ucode='" & SqlText(Trim(txt_vname.Text)) & "'  "
 
                 Main_Form.fOraCon.UPDATE_SQL_TExecute(Dstr, OleTran)
 
                 OleTran.Commit()
+                Committed = True
                 Dim Msg1 As New fm_Message(0, "修改完成!!!", 0)
                 Msg1.ShowDialog()
                 gpb_pm_mbr.Visible = False
                 LeftTreeViewFormat()
                 Call GridFormat2(Trim(txt_vname.Text))
             Catch ex As Exception
-                OleTran.Rollback()
-                Dim msg As New fm_Message(0, "修改失敗!!!", 0)
-                msg.ShowDialog()
+                If Not Committed Then
+                    OleTran.Rollback()
+                    Dim msg As New fm_Message(0, "修改失敗!!!", 0)
+                    msg.ShowDialog()
+                End If
                 Dim msg2 As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                 msg2.ShowDialog()
 
