@@ -34,6 +34,11 @@ Public Class Main
             RST = CreateProcess.CreateProcess("c:\\RES_POS\\Restaurant_POS_F_PayBill.exe", vbNullString, IntPtr.Zero, _
            IntPtr.Zero, 0, 0, IntPtr.Zero, _
            vbNullString, StartupInfo, ProcessInfo)
+            If RST = False Then
+                Me.Visible = False
+                Dim Tmpfechoice As New fm_Message(0, "程式啟動失敗!!!", 0)
+                Tmpfechoice.ShowDialog()
+            End If
             End
         Else
             TmpFORMTYPE.pSQL_TYPE = 99
