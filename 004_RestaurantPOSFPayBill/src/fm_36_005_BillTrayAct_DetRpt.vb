@@ -139,6 +139,8 @@ Public Class fm_36_005_BillTrayAct_DetRpt
 
         ' Prints one copy, uncollated; a start and end page of 0 print every page.
         myreport.PrintToPrinter(1, False, 0, 0)
+        myreport.Close()
+        myreport.Dispose()
 
         bill_tray_act_log_ds = Nothing
     End Sub
