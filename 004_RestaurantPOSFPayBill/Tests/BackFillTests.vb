@@ -105,6 +105,8 @@ Public Class BackFillTests
         Assert.Equal("AB00000002 2", report("btnChkRepeat_Click"))
         Assert.Equal("AB00000003 AB00000004 2", report("BTN_JUMP_NUMBER_Click"))
         Assert.Equal("03 10 BF5 0;03 11 BF6 0", report("btn_nonumber_Click"))
+        Press(bf, "btnCmdEty_Click")
+        Assert.Equal("BF5=,BF6=", Grid(bf))
     End Sub
 
     <Fact>

@@ -161,6 +161,9 @@ Public Class BillPanelTests
         Press("折扣金額", "10")
         Assert.Equal("154", Lbl("lbl_TOTAL_MON"))
         Assert.Equal(140, CInt(Grid().Rows(0).Cells("TOTAL_MON").Value))
+        ' A second amount replaces the first.
+        Press("折扣金額", "20")
+        Assert.Equal(130, CInt(Grid().Rows(0).Cells("TOTAL_MON").Value))
     End Sub
 
     <Fact>
