@@ -430,7 +430,8 @@ Partial Public Class fm_SuperKeyBoard
 
                     tran.Commit()
                     tranDone = True
-                    fm_Order.Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value))
+                    Dim sClass As String = fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value
+                    fm_Order.Show_PRD_Name_Shadow(If(sClass = "餐飲招待", sClass, Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", sClass)))
                     Call Refresh_Default_Data()
 
                     '開錢箱

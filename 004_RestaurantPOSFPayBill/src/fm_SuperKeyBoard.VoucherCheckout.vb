@@ -329,7 +329,8 @@ Partial Public Class fm_SuperKeyBoard
                     transaction.Commit()
                     bCommitted = True
                     '2009/09/06 start '133703
-                    fm_Order.Show_PRD_Name_Shadow(Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value))
+                    Dim sClass As String = fm_Order.dgv_PrdClass.CurrentRow.Cells(fm_Order.dgv_PrdClass.CurrentCell.ColumnIndex).Value
+                    fm_Order.Show_PRD_Name_Shadow(If(sClass = "餐飲招待", sClass, Get_Dsc("PRD_CLASS", "PRD_CLASS_DEF", "CLASS_DESC", sClass)))
                     '2009/09/06 end
                     Call Refresh_Default_Data()
                     ' Type 1 opens the drawer without writing the open log. The cash box record
