@@ -19,8 +19,8 @@ Module CreateProcess
         Dim ret As Boolean = Win32CreateProcess("c:\\SELBEFEN_AMHS\\SC\\SELBEFEN_SC.exe", Nothing, IntPtr.Zero, _
             IntPtr.Zero, False, 0, IntPtr.Zero, Nothing, si, pi)
         If ret Then
-            CloseHandle(pi.hProcess)
-            CloseHandle(pi.hThread)
+            NUM_PRINT.CloseHandle(pi.hProcess)
+            NUM_PRINT.CloseHandle(pi.hThread)
         Else
             Console.WriteLine("CreateProcess failed with error " & Marshal.GetLastWin32Error())
         End If
@@ -33,10 +33,6 @@ Module CreateProcess
               ByVal bInheritHandles As Boolean, ByVal dwCreationFlags As UInt32, _
               ByVal lpEnvironment As IntPtr, ByVal lpCurrentDirectory As String, _
               ByRef lpStartupInfo As STARTUPINFO, ByRef lpProcessInformation As PROCESS_INFORMATION) As Boolean
-    End Function
-
-    <DllImport("kernel32.dll", SetLastError:=True)> _
-    Private Function CloseHandle(ByVal hObject As IntPtr) As Boolean
     End Function
     ''' <summary>
     ''' The field order and widths must follow the Win32 STARTUPINFO layout, since the struct is

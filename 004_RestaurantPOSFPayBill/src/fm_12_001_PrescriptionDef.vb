@@ -426,7 +426,6 @@ Public Class fm_12_001_PrescriptionDef
         End If
         Dim k As Integer
         Dim l As Integer
-        Dim committed As Boolean = False
         ' The transaction opens before FFLAVOR_CLASS is checked, so the empty-class path must roll
         ' back before leaving.
         Dim tran As System.Data.OleDb.OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
@@ -454,7 +453,6 @@ Public Class fm_12_001_PrescriptionDef
             "Where  FLAVOR_CLASS = '" & SqlStr(FFLAVOR_CLASS) & "'"
             Main_Form.fOraCon.UPDATE_SQL_TExecute(LtSQL, tran)
             tran.Commit()
-            committed = True
             ShowFlavorGroup()
             If dgv_FlavorGroup.RowCount > 0 Then
                 ' lbl_FunMapNo holds the clicked cell as 1-based "RRCC", so "0103" is row 0,
@@ -472,9 +470,7 @@ Public Class fm_12_001_PrescriptionDef
             GSDS1.Clear()
             Fun_ClickFlavorGroupList()
         Catch ex As Exception
-            If Not committed Then
-                tran.Rollback()
-            End If
+            If tran.Connection IsNot Nothing Then tran.Rollback()
             Dim fm As New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             fm.ShowDialog()
         End Try

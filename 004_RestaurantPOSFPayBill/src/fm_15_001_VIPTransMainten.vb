@@ -251,7 +251,6 @@ Public Class fm_15_001_VIPTransMainten
             ' Both reads and both writes share one transaction, so the new VIP_TRANS row and the
             ' VIP_DATA balance commit or roll back together.
             Dim tran As OleDbTransaction = Main_Form.fOraCon.OraCon.BeginTransaction
-            Dim bCommitted As Boolean = False
             Try
                 ' SER_NO is numbered per card over manual rows only; with a highest manual number
                 ' of 4 the new row gets 5, and the first one gets 1.
@@ -295,7 +294,6 @@ Public Class fm_15_001_VIPTransMainten
                 Main_Form.fOraCon.INSERT_SQL_TExecute(strSQL, tran)
 
                 tran.Commit()
-                bCommitted = True
 
                 fm_TrueKeyboard.Close()
 
@@ -315,7 +313,7 @@ Public Class fm_15_001_VIPTransMainten
             Catch ex As Exception
                 ' Before the commit, the insert and the update are both undone, leaving the panel
                 ' open with the entered values.
-                If Not bCommitted Then tran.Rollback()
+                If tran.Connection IsNot Nothing Then tran.Rollback()
                 '傳回錯誤顯示顯示回到輸入畫面
                 fm = New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
                 fm.ShowDialog()

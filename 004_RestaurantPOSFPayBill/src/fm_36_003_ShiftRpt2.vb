@@ -203,7 +203,6 @@ Public Class fm_36_003_ShiftRpt2
         Dim SQLStr As String = ""
 
         Dim Transaction As OleDb.OleDbTransaction
-        Dim Committed As Boolean = False
         ' The transaction starts before the Try, so the Catch can roll it back while it is uncommitted.
         Transaction = Main_Form.fOraCon.OraCon.BeginTransaction()
 
@@ -220,7 +219,6 @@ Public Class fm_36_003_ShiftRpt2
             Create_ShiftRpt2_Data(Assigned_Shift, Transaction)
 
             Transaction.Commit()
-            Committed = True
 
             ' The grid is reloaded only after the commit, so it shows the rebuilt rows.
             Refresh_ShiftRpt_Data()
@@ -230,7 +228,7 @@ Public Class fm_36_003_ShiftRpt2
 
         Catch ex As Exception
             ' Attempt to roll back the transaction.
-            If Not Committed Then Transaction.Rollback()
+            If Transaction.Connection IsNot Nothing Then Transaction.Rollback()
             iMsg = New fm_Message(2, "請連絡系統人員" & ex.Message, 0)
             iMsg.ShowDialog()
 

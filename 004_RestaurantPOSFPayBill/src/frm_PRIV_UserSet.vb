@@ -821,7 +821,6 @@ Public Class frm_PRIV_UserSet
         Else
             Dim OleTran As OleDb.OleDbTransaction
             OleTran = Main_Form.fOraCon.OraCon.BeginTransaction
-            Dim Committed As Boolean = False
 
             Try
                 Dstr = ""
@@ -865,14 +864,13 @@ Public Class frm_PRIV_UserSet
                 Main_Form.fOraCon.UPDATE_SQL_TExecute(Dstr, OleTran)
 
                 OleTran.Commit()
-                Committed = True
                 Dim Msg1 As New fm_Message(0, "修改完成!!!", 0)
                 Msg1.ShowDialog()
                 gpb_pm_mbr.Visible = False
                 LeftTreeViewFormat()
                 Call GridFormat2(Trim(txt_vname.Text))
             Catch ex As Exception
-                If Not Committed Then
+                If OleTran.Connection IsNot Nothing Then
                     OleTran.Rollback()
                     Dim msg As New fm_Message(0, "修改失敗!!!", 0)
                     msg.ShowDialog()
