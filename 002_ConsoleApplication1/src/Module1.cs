@@ -15,7 +15,11 @@ namespace ConsoleApplication1 {
             
             const string DatabaseName = "RES_POS";
             const string uid = "SA";
-            string pwd = "YOUR_PASSWORD";
+            // The password is the 密碼 line of the POS settings file, c:\RES_POS\POS.conf.
+            string pwd = "";
+            if (System.IO.File.Exists("C:\\RES_POS\\POS.conf"))
+                foreach (string line in System.IO.File.ReadAllLines("C:\\RES_POS\\POS.conf"))
+                    if (line.Trim().StartsWith("密碼=")) pwd = line.Trim().Substring(3);
             
     
             DumpPath = "C:\\RES_POS\\DB_BACKUP";

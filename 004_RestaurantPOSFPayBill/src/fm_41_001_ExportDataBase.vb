@@ -182,7 +182,7 @@ Public Class fm_41_001_ExportDataBase
         Dim ini As New IniFile("c:\RES_POS\POS.conf")
         Dim ODatabase As String = "Res_Pos"
         Dim OOwner As String = "sa"
-        Dim OPassword As String = "YOUR_PASSWORD"
+        Dim OPassword As String = ini.GetString("資料庫", "密碼", "")
         Dim SavePath As String
         Dim Strtemp As String
         Dim sfd As New SaveFileDialog

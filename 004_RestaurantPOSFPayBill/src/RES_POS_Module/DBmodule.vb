@@ -17,7 +17,7 @@ Public Class DBmodule
 	Private objIniFile As IniFile = New IniFile("c:\RES_POS\POS.conf")
 	Private strTNS As String = "RES_POS"
 	Private strUID As String = "SA"
-	Private strPWD As String = "YOUR_PASSWORD"
+	Private strPWD As String = objIniFile.GetString("資料庫", "密碼", "")
 
 	''' <summary>
 	''' The connection string is built once from the three fields above when the instance is

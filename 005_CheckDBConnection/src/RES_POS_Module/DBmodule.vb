@@ -11,7 +11,7 @@ Public Class DBmodule
     Private objIniFile As New IniFile("c:\RES_POS\POS.conf")
     Private strTNS As String = "RES_POS"
     Private strUID As String = "SA"
-    Private strPWD As String = "YOUR_PASSWORD"
+    Private strPWD As String = objIniFile.GetString("資料庫", "密碼", "")
     ''' <summary>
     ''' Field initializers run in declaration order, so strTNS, strUID and strPWD must stay above
     ''' this line.
