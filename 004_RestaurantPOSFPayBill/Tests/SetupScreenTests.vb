@@ -201,7 +201,10 @@ Public Class SetupScreenTests
         Ctl(f, "rdi_Add_NonSELL_OUT").Checked = True
         Run(f, "btn_Add_OK_Click")
         Assert.Equal("測試餐別", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS = '" & id & "'").Rows(0)(0))
+        ' Empty flags select the "not sold out" and "no printing" options.
+        Dflt("Main_Form").fOraCon.UPDATE_SQL_Execute("update PRD_CLASS_DEF set SELL_OUT = NULL, PRINT_FLAG = NULL where PRD_CLASS = '" & id & "'")
         ClickCell(f, "dgv_PrdClass", "測試餐別")
+        Assert.True(Ctl(f, "rdi_Edit_NonSELL_OUT").Checked AndAlso Ctl(f, "rdi_Edit_PrtDisable").Checked)
         SetText(f, "txt_Edit_ClassDesc", "測試甜點")
         Run(f, "btn_EditPrdClass_Click")
         Assert.Equal("測試甜點", Sql("select CLASS_DESC from PRD_CLASS_DEF where PRD_CLASS = '" & id & "'").Rows(0)(0))

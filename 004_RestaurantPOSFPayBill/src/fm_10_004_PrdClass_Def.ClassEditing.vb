@@ -66,7 +66,7 @@ Partial Public Class fm_10_004_PrdClass_Def
             txt_Edit_ClassDesc.Text = qtr.Tables(0).Rows(0)("CLASS_DESC").ToString
             ' A stored 1 selects "sold out". Any other value, including an empty one, selects the
             ' other option.
-            If qtr.Tables(0).Rows(0)("SELL_OUT").ToString = 1 Then
+            If Val(qtr.Tables(0).Rows(0)("SELL_OUT").ToString) = 1 Then
                 rdi_Edit_SELL_OUT.Checked = True
                 rdi_Edit_NonSELL_OUT.Checked = False
             Else
@@ -75,7 +75,7 @@ Partial Public Class fm_10_004_PrdClass_Def
             End If
             txt_Edit_Remarks.Text = qtr.Tables(0).Rows(0)("REMARKS").ToString
             ' The same rule applies to PRINT_FLAG: only 1 enables printing.
-            If qtr.Tables(0).Rows(0)("PRINT_FLAG").ToString = 1 Then
+            If Val(qtr.Tables(0).Rows(0)("PRINT_FLAG").ToString) = 1 Then
                 rdi_Edit_PrtEnable.Checked = True
                 rdi_Edit_PrtDisable.Checked = False
             Else
