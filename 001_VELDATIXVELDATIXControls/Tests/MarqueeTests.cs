@@ -22,6 +22,8 @@ public class MarqueeTests
         Tick(m, "OnTimer_Tick");
         Tick(m, "OnTimer_Tick");
         Assert.Equal("  AB", Field(m, "m_scrollText"));
+        m.Speed = 0;   // the slowest speed, not a division by zero
+        Assert.Equal(10000, ((System.Windows.Forms.Timer)Field(m, "m_timer")).Interval);
     }
 
     [Fact]
@@ -45,6 +47,8 @@ public class MarqueeTests
         Assert.Equal(73, ((Color)Field(m, "m_startCurrentColor")).A);
         Tick(m, "OnTimer_TickBlink");
         Assert.Equal(255, ((Color)Field(m, "m_startCurrentColor")).A);
+        m.BlinkSpeed = 0;
+        Assert.Equal(10000, ((System.Windows.Forms.Timer)Field(m, "m_timerBlink")).Interval);
         m.TextOpasity = 150;
         Assert.Equal(100f, m.TextOpasity);
         m.TextOpasity = 0;

@@ -48,8 +48,8 @@ namespace VELDATIX.VELDATIXControls {
 		private void InitTimer() {
 			
 			m_timer = new System.Windows.Forms.Timer();
-			// Interval is 10000/speed milliseconds, so speed 100 gives 100 ms per tick; a speed of
-			// zero throws DivideByZeroException and a negative one gives an invalid interval.
+			// Interval is 10000/speed milliseconds, so speed 100 gives 100 ms per tick; the Speed
+			// setter keeps the speed at 1 or more.
 			m_timer.Interval = 10000/m_speed;
 			m_timer.Enabled = true;
 			m_timer.Tick += new EventHandler(OnTimer_Tick);						
@@ -162,7 +162,11 @@ namespace VELDATIX.VELDATIXControls {
 				return m_speed;
 			}
 			set {
-				m_speed = value;
+				// Values below 1 become 1, the slowest speed, since the interval divides by it.
+				if(value<1)
+					m_speed=1;
+				else
+					m_speed = value;
 				m_timer.Interval = 10000/m_speed;
 			}
 		}
@@ -174,7 +178,11 @@ namespace VELDATIX.VELDATIXControls {
 				return m_speedBlink;
 			}
 			set {
-				m_speedBlink=value;
+				// The same floor of 1 as Speed.
+				if(value<1)
+					m_speedBlink=1;
+				else
+					m_speedBlink=value;
 				m_timerBlink.Interval=10000/m_speedBlink;
 			}
 		}	
