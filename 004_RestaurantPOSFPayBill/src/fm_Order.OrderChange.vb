@@ -199,7 +199,7 @@ Partial Public Class fm_Order
                         Exit Sub
                     End If
 
-                    If temp_old_form_r.Name = "fm_04_006_OrderMeal2" Then
+                    If temp_old_form_l.Name = "fm_04_006_OrderMeal2" Then
                         ' The side item's stored difference is combined with calculate_sub of the
                         ' new and old dish prices, so repeated swaps add up on one row rather than
                         ' restarting from the base dish.
