@@ -184,6 +184,8 @@ Public Class BillPanelTests
             Threading.Thread.Sleep(200)
         Next
         Assert.True(Printed("COOKIP") > bills)
+        ' The shown invoice number then advances, carrying into the higher digits after a 999.
+        Assert.Equal("AB00001000", Asm.GetType("Restaurant_POS_F_PayBill.GLOBAL").GetMethod("AddRCPTNumber", Any).Invoke(Nothing, {"AB00000999"}))
     End Sub
 
     ''' <summary>Jobs the cups-pdf queue has finished (their PDFs are in ~/PDF).</summary>

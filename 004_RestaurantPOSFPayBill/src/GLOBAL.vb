@@ -946,7 +946,7 @@ Module [GLOBAL]
             If Mid(RcptNumber, I, 1) > "9" Or Mid(RcptNumber, I, 1) < "0" Then Exit For
         Next I
 
-        AddRCPTNumber = Mid(RcptNumber, 1, 2) & Mid(RcptNumber, 3, 5) & Format(Int(Mid(RcptNumber, 8, 3) + 1), "000")
+        AddRCPTNumber = Mid(RcptNumber, 1, 2) & Format(Int(Mid(RcptNumber, 3, 8) + 1), "00000000")
 
     End Function
 
