@@ -171,8 +171,12 @@ Public Class BillPanelTests
         Open()
         Order("牛肉麵")
         Dim serNo As String = Mem("GLOBAL", "pSerNo_AddMeal")
+        ' A member with 7 points: the bill of 165 adds 1 point (one per 100).
+        ReportTests.Sql("update VIP_DATA set BALANCE = 7 where VIP_NO = ?", "00000001")
+        Press("VIP卡號", "00000001")
         Dim port As Long = New IO.FileInfo("COM4").Length, bills As Integer = Printed("COOKIP")
         Press("現金/結帳", "500")
+        Assert.Equal("1 8 8", String.Join(" ", SysUi.Sql("select t.CREDIT, t.BALANCE, d.BALANCE from VIP_TRANS t, VIP_DATA d where d.VIP_NO = t.VIP_NO and t.SER_NO = '" & serNo & "'").Rows(0).ItemArray))
         Assert.Equal("1", SysUi.Sql("select FINISHED from TRAN_MAS_TMP where SER_NO = '" & serNo & "'").Rows(0)(0).ToString)
         Assert.Contains("找零：335元", Lbl("lbl_msg"))
         Assert.Equal(0, Grid().Rows.Count)

@@ -1674,13 +1674,16 @@ Module [GLOBAL]
         If mDS.Tables(0).Rows.Count() <> 0 Then
             For i = 0 To mDS.Tables(0).Rows.Count() - 1
                 mVIP_ACCUMULATION = mDS.Tables(0).Rows(i).Item("" + "ACCUMULATION" + "").ToString()
+                mVIP_BALANCE = mDS.Tables(0).Rows(i).Item("" + "BALANCE" + "").ToString()
             Next
         End If
 
         '更新累計，防止亂改，把精度在逐一更新才正確
         mVIP_ACCUMULATION = mVIP_ACCUMULATION + Int(S3 / VIP_MON_RADIX)
+        mVIP_AMOUNT = Int(S3 / VIP_MON_RADIX)
+        mVIP_BALANCE = mVIP_BALANCE + mVIP_AMOUNT
 
-        mStr = "update VIP_DATA set ACCUMULATION =  '" & (mVIP_ACCUMULATION) & "', BALANCE =  '" & Int(S3 / VIP_MON_RADIX) & "' where VIP_NO = '" & S2 & "' "
+        mStr = "update VIP_DATA set ACCUMULATION =  '" & (mVIP_ACCUMULATION) & "', BALANCE =  '" & (mVIP_BALANCE) & "' where VIP_NO = '" & S2 & "' "
         Call Main_Form.fOraCon.UPDATE_SQL_TExecute(mStr, trans)
 
 
@@ -1689,10 +1692,10 @@ Module [GLOBAL]
         mStr = mStr & "'" & mVIP_SER_NO & "',"
         mStr = mStr & "sysdate,"
         mStr = mStr & "'" & mVIP_NO & "',"
-        mStr = mStr & "'" & mVIP_BALANCE & "',"
+        mStr = mStr & "'" & mVIP_AMOUNT & "',"
         mStr = mStr & "'" & mVIP_MON & "',"
         mStr = mStr & "'" & mVIP_Type & "',"
-        mStr = mStr & "'" & mVIP_AMOUNT & "'"
+        mStr = mStr & "'" & mVIP_BALANCE & "'"
         mStr = mStr & ")"
         Call Main_Form.fOraCon.INSERT_SQL_TExecute(mStr, trans)
 
