@@ -95,4 +95,25 @@ Public Class OrderPanelTests
             f.Close()
         End Try
     End Sub
+
+    ' OR-9: the header names the shift the clock is in, from the shift's first minute, and for a shift that runs past midnight.
+    <Fact>
+    Public Sub OR9_shift_label_names_the_shift_the_clock_is_in()
+        Dim f = Open()
+        Dim g As Type = GetType(fm_Order).Assembly.GetType("Restaurant_POS_F_PayBill.GlobalVB")
+        Dim names As String() = g.GetField("shift_name").GetValue(Nothing), starts As String() = g.GetField("ShiftBeginTime").GetValue(Nothing), ends As String() = g.GetField("ShiftEndTime").GetValue(Nothing)
+        Dim saved() As Object = {g.GetField("shift_count").GetValue(Nothing), names(1), starts(1), ends(1)}
+        Try
+            g.GetField("shift_count").SetValue(Nothing, 1)
+            For Each s In {New String() {"午班", Format(Now, "HH:mm"), "00:00"}, New String() {"夜班", Format(Now.AddHours(-1), "HH:mm"), Format(Now.AddHours(-2), "HH:mm")}}
+                names(1) = s(0) : starts(1) = s(1) : ends(1) = s(2)
+                GetType(fm_Order).GetMethod("Timer1_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                Assert.Equal(s(0), Ctl(f, "lbl_Shift").Text)
+            Next
+        Finally
+            g.GetField("shift_count").SetValue(Nothing, saved(0))
+            names(1) = saved(1) : starts(1) = saved(2) : ends(1) = saved(3)
+            f.Close()
+        End Try
+    End Sub
 End Class

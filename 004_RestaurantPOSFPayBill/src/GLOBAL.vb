@@ -2567,7 +2567,7 @@ Module [GLOBAL]
             If mEnd = 0 Then
                 mEnd = 24 * 60
             End If
-            If mStart < mStart_Now And mStart_Now < mEnd Then
+            If (mStart <= mStart_Now And mStart_Now < mEnd) Or (mEnd < mStart And (mStart <= mStart_Now Or mStart_Now < mEnd)) Then
                 nowshift_v2 = shift_name(i)
                 Exit For
             End If
