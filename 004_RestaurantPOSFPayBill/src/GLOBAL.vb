@@ -1679,8 +1679,8 @@ Module [GLOBAL]
         End If
 
         '更新累計，防止亂改，把精度在逐一更新才正確
-        mVIP_ACCUMULATION = mVIP_ACCUMULATION + Int(S3 / VIP_MON_RADIX)
         mVIP_AMOUNT = Int(S3 / VIP_MON_RADIX)
+        mVIP_ACCUMULATION = mVIP_ACCUMULATION + mVIP_AMOUNT
         mVIP_BALANCE = mVIP_BALANCE + mVIP_AMOUNT
 
         mStr = "update VIP_DATA set ACCUMULATION =  '" & (mVIP_ACCUMULATION) & "', BALANCE =  '" & (mVIP_BALANCE) & "' where VIP_NO = '" & S2 & "' "
